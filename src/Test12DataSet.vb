@@ -1,0 +1,2 @@
+Partial Class Test12DataSet
+End Class

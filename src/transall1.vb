@@ -1,0 +1,162 @@
+Public Class transall1
+
+    Private Sub transall1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            ' Pending edits are saved before the rules and tax assignments are reloaded. Errors
+            ' are ignored and closing goes ahead.
+            Me.Tr1TableAdapter.Update(Me.DataSet1.tr1)
+            Dim c12 As New changetax1
+            c12.loadtrrules1()
+            c12.loadtrtax1()
+            Me.Cursor = Cursors.Default
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub transall1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        ' The lookup tables are filled before tr1 so the combo columns have their value lists when
+        ' rows bind. A value missing from a list raises a grid DataError.
+        Me.TaxTableAdapter.Fill(Me.DataSet1.tax)
+        Me.Category1TableAdapter.Fill(Me.DataSet1.category1)
+        Me.Tbalances11TableAdapter.Fill(Me.DataSet1.tbalances11)
+        Dim c121 As New RuleUpdater
+        ' This runs before tr1 is filled, so the grid loads rows after the update.
+        c121.updateall()
+
+        Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
+
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        Try
+            Me.Tr1TableAdapter.Update(Me.DataSet1.tr1)
+
+        Catch ex As Exception
+            MsgBox("error connecting to database. " & ex.Message.ToString(), 64, "Information")
+        End Try
+    End Sub
+
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+
+
+        Try
+
+            ' Column 12 is the Delete button column, by its position in the designer's AddRange
+            ' order. A header click has RowIndex -1, which throws and is swallowed.
+            If e.ColumnIndex = 12 Then
+                Dim c1 As New TransactionManager
+                c1.deletecol(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
+                ' ClearBeforeFill is set, so this refill discards any grid edits not yet saved
+                ' with Update.
+                Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+    End Sub
+
+    Private Sub DataGridView1_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellContentClick
+
+    End Sub
+
+    Private Sub DataGridView1_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
+
+
+        Try
+
+            If e.ColumnIndex = 5 Then
+                Dim m1 As New frmmessage1
+                m1.title1 = "Attachment Link Options"
+                m1.FirstButtonText = "View"
+                m1.SecondButtonText = "Attach"
+                m1.MessageText = "Select View to view existing file or Attach to attach a new file."
+                m1.settext1()
+                ' Yes is treated as View and No as Attach.
+                Select Case m1.ShowDialog
+                    Case Windows.Forms.DialogResult.Yes
+                        Try
+                            System.Diagnostics.Process.Start(DataGridView1.Rows(e.RowIndex).Cells(5).Value.ToString())
+                        Catch ex As Exception
+
+                            MsgBox("Invalid file, please change the file location", 64, "Information")
+
+                        End Try
+
+                    Case Windows.Forms.DialogResult.No
+
+                        Dim fi As New OpenFileDialog
+                        With fi
+                            .Title = "Please select the scanned image"
+                            .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.Desktop
+                        End With
+
+                        If fi.ShowDialog = Windows.Forms.DialogResult.OK Then
+                            ' Only the grid is changed here. The path is saved by Update or on
+                            ' closing.
+                            Me.DataGridView1.Rows(e.RowIndex).Cells(5).Value = fi.FileName
+                        End If
+
+                End Select
+
+                Me.Button1.Focus()
+
+
+            End If
+
+            If e.ColumnIndex = 3 Then
+                Dim ac1 As New addcategory1
+                ac1.payee1 = DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString()
+                ac1.accounts1 = DataGridView1.Rows(e.RowIndex).Cells(2).Value.ToString()
+
+                ac1.category1 = DataGridView1.Rows(e.RowIndex).Cells(3).Value.ToString()
+
+                ' These settings pass the current values into the dialog, and the dialog's choice
+                ' is read back from them afterwards.
+                My.Settings.category1 = DataGridView1.Rows(e.RowIndex).Cells(3).Value
+                My.Settings.account1 = DataGridView1.Rows(e.RowIndex).Cells(2).Value
+                My.Settings.Save()
+
+                If ac1.payee1.Length > 0 Then
+                    ac1.ShowDialog()
+                    DataGridView1.Rows(e.RowIndex).Cells(3).Value = My.Settings.category1
+                    DataGridView1.Rows(e.RowIndex).Cells(2).Value = My.Settings.account1
+                    My.Settings.account1 = ""
+                    My.Settings.category1 = ""
+                    My.Settings.Save()
+                End If
+
+            End If
+
+            If e.ColumnIndex = 2 Then
+                Dim ac1 As New addcategory1
+                ac1.payee1 = DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString()
+
+                ac1.id = Convert.ToInt32(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString())
+
+                ' Only the account is read back from this dialog.
+                ac1.Button1.Enabled = False
+                ac1.ComboBox1.Enabled = False
+
+                If ac1.payee1.Length > 0 Then
+                    ac1.ShowDialog()
+                    DataGridView1.Rows(e.RowIndex).Cells(2).Value = My.Settings.account1
+                    My.Settings.account1 = ""
+                    My.Settings.Save()
+                End If
+
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+End Class
