@@ -121,13 +121,24 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
+        Try
+            seci1.Close()
+        Catch ex As Exception
 
-
+        End Try
+        seci1.MdiParent = Me
+        seci1.Show()
     End Sub
 
 
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
+        Try
+            NetPresentValueForm.Close()
+        Catch ex As Exception
 
+        End Try
+        NetPresentValueForm.MdiParent = Me
+        NetPresentValueForm.Show()
     End Sub
 
     Private Sub NetPresentGainOrLossAnalysisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NetPresentGainOrLossAnalysisToolStripMenuItem.Click
@@ -150,7 +161,13 @@ Partial Public Class MDIParent1
     End Sub
 
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
+        Try
+            bsenseimport1.Close()
+        Catch ex As Exception
 
+        End Try
+        bsenseimport1.MdiParent = Me
+        bsenseimport1.Show()
     End Sub
 
     Private Sub SearchByCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchByCodeToolStripMenuItem.Click
@@ -188,7 +205,7 @@ Partial Public Class MDIParent1
     Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
 
     End Sub
-    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem18.Click
         Try
             shares1.Close()
         Catch ex As Exception
@@ -197,7 +214,7 @@ Partial Public Class MDIParent1
         shares1.MdiParent = Me
         shares1.Show()
     End Sub
-    Private Sub ToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem22.Click
         Try
             sharesall1.Close()
         Catch ex As Exception
@@ -207,7 +224,7 @@ Partial Public Class MDIParent1
         sharesall1.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem20.Click
         Try
             seci1.Close()
         Catch ex As Exception
@@ -217,7 +234,7 @@ Partial Public Class MDIParent1
         seci1.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem19.Click
         Try
             bsenseimport1.Close()
         Catch ex As Exception
@@ -227,26 +244,26 @@ Partial Public Class MDIParent1
         bsenseimport1.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem21.Click
         Try
-            pv12.Close()
+            NetPresentValueForm.Close()
         Catch ex As Exception
 
         End Try
-        pv12.MdiParent = Me
-        pv12.Show()
+        NetPresentValueForm.MdiParent = Me
+        NetPresentValueForm.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem23.Click
         Try
-            pv1.Close()
+            PresentValueForm.Close()
         Catch ex As Exception
 
         End Try
-        pv1.MdiParent = Me
-        pv1.Show()
+        PresentValueForm.MdiParent = Me
+        PresentValueForm.Show()
     End Sub
-    Private Sub WebImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub WebImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebImportToolStripMenuItem.Click
         Dim st22 As String
         st22 = "WebImport uses a standard web browser to login to your bank and 'read' transactions from the web page."
         st22 = st22 + vbNewLine + "Your username and password never leaves your computer, so it is extremely secure (as secure as using netbanking otherwise)"
@@ -254,8 +271,397 @@ Partial Public Class MDIParent1
         MsgBox(st22, MsgBoxStyle.Information, "Information")
 
     End Sub
+    Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        splash1.Show()
+        Timer1.Start()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, SaveToolStripButton.Click
+        Dim sp1 As New savep1
+        sp1.checkfitid1()
+        sp1.loadtr1(My.Settings.profile)
+        sp1.loadtr11(My.Settings.profile)
+        sp1.loadcategory1(My.Settings.profile)
+        sp1.loadrules1(My.Settings.profile)
+        sp1.loadessentials1()
+        sp1.loadtax1(My.Settings.profile)
+        MsgBox("Profile saved", MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub ResetCategoriesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetCategoriesToolStripMenuItem.Click
+        Dim ds1 As New DatabaseSeeder
+        ds1.install1()
+        ds1.loaddefault1()
+        MsgBox("Categories reset", MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click, NewToolStripButton.Click
+        Try
+            loadprofile1.Close()
+        Catch ex As Exception
+
+        End Try
+        loadprofile1.MdiParent = Me
+        loadprofile1.Show()
+    End Sub
+
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, OpenToolStripButton.Click
+        Try
+            mergeprofile1.Close()
+        Catch ex As Exception
+
+        End Try
+        mergeprofile1.MdiParent = Me
+        mergeprofile1.Show()
+    End Sub
+
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+        Try
+            deleteprofilesall1.Close()
+        Catch ex As Exception
+
+        End Try
+        deleteprofilesall1.MdiParent = Me
+        deleteprofilesall1.Show()
+    End Sub
+
+    Private Sub AddAccountsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddAccountsToolStripMenuItem.Click
+        Try
+            accounts1.Close()
+        Catch ex As Exception
+
+        End Try
+        accounts1.MdiParent = Me
+        accounts1.Show()
+    End Sub
+
+    Private Sub ViewOrEditAccountsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewOrEditAccountsToolStripMenuItem.Click
+        Dim cb1 As New calcallbal1
+        cb1.updateaccts()
+        Try
+            accounts1.Close()
+        Catch ex As Exception
+
+        End Try
+        accounts1.MdiParent = Me
+        accounts1.Show()
+    End Sub
+
+    Private Sub AddTransactionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddTransactionsToolStripMenuItem.Click, EditTransactionsToolStripMenuItem.Click
+        Try
+            transall1.Close()
+        Catch ex As Exception
+
+        End Try
+        transall1.MdiParent = Me
+        transall1.Show()
+    End Sub
+
+    Private Sub QIFFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QIFFormatToolStripMenuItem.Click, MicrosoftMoneyExportToolStripMenuItem.Click
+        Try
+            qifimport1.Close()
+        Catch ex As Exception
+
+        End Try
+        qifimport1.MdiParent = Me
+        qifimport1.Show()
+    End Sub
+
+    Private Sub StateBankOfIndiaFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StateBankOfIndiaFormatToolStripMenuItem.Click
+        My.Settings.bank1 = "sbi"
+        My.Settings.rules1 = ""
+        Try
+            upload1.Close()
+        Catch ex As Exception
+
+        End Try
+        upload1.MdiParent = Me
+        upload1.Show()
+    End Sub
+
+    Private Sub CitibankIndiaFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CitibankIndiaFormatToolStripMenuItem.Click
+        My.Settings.bank1 = "citi"
+        My.Settings.rules1 = ""
+        Try
+            upload1.Close()
+        Catch ex As Exception
+
+        End Try
+        upload1.MdiParent = Me
+        upload1.Show()
+    End Sub
+
+    Private Sub ICICIBankFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ICICIBankFormatToolStripMenuItem.Click
+        My.Settings.bank1 = "icici"
+        My.Settings.rules1 = ""
+        Try
+            upload1.Close()
+        Catch ex As Exception
+
+        End Try
+        upload1.MdiParent = Me
+        upload1.Show()
+    End Sub
+
+    Private Sub ExcelOrCSVFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcelOrCSVFormatToolStripMenuItem.Click
+        My.Settings.bank1 = ""
+        My.Settings.rules1 = "CSV"
+        Try
+            upload1.Close()
+        Catch ex As Exception
+
+        End Try
+        upload1.MdiParent = Me
+        upload1.Show()
+    End Sub
+
+    Private Sub SpendingCategoryRulesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpendingCategoryRulesToolStripMenuItem.Click
+        My.Settings.bank1 = ""
+        My.Settings.rules1 = "rules1"
+        Try
+            upload1.Close()
+        Catch ex As Exception
+
+        End Try
+        upload1.MdiParent = Me
+        upload1.Show()
+    End Sub
+
+    Private Sub TransactionCalendarByMonthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TransactionCalendarByMonthToolStripMenuItem.Click
+        Try
+            calendarall1.Close()
+        Catch ex As Exception
+
+        End Try
+        calendarall1.MdiParent = Me
+        calendarall1.Show()
+    End Sub
+
+    Private Sub ViewExpenseReportsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewExpenseReportsToolStripMenuItem.Click
+        Try
+            expensereports1.Close()
+        Catch ex As Exception
+
+        End Try
+        expensereports1.MdiParent = Me
+        expensereports1.Show()
+    End Sub
+
+    Private Sub AddStocksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddStocksToolStripMenuItem.Click
+        Try
+            shares1.Close()
+        Catch ex As Exception
+
+        End Try
+        shares1.MdiParent = Me
+        shares1.Show()
+    End Sub
+
+    Private Sub ViewStocksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewStocksToolStripMenuItem.Click
+        Try
+            sharesall1.Close()
+        Catch ex As Exception
+
+        End Try
+        sharesall1.MdiParent = Me
+        sharesall1.Show()
+    End Sub
+
+    Private Sub PresentValueToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PresentValueToolStripMenuItem.Click
+        Try
+            PresentValueForm.Close()
+        Catch ex As Exception
+
+        End Try
+        PresentValueForm.MdiParent = Me
+        PresentValueForm.Show()
+    End Sub
+
+    Private Sub MyFriendsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyFriendsToolStripMenuItem.Click
+        Try
+            friendsall1.Close()
+        Catch ex As Exception
+
+        End Try
+        friendsall1.MdiParent = Me
+        friendsall1.Show()
+    End Sub
+
+    Private Sub AddTransactionsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddTransactionsToolStripMenuItem1.Click, ViewTransactionsToolStripMenuItem.Click
+        Try
+            friendstradd1.Close()
+        Catch ex As Exception
+
+        End Try
+        friendstradd1.MdiParent = Me
+        friendstradd1.Show()
+    End Sub
+
+    Private Sub ImportTransactionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportTransactionsToolStripMenuItem.Click
+        Try
+            friendsimporttr1.Close()
+        Catch ex As Exception
+
+        End Try
+        friendsimporttr1.MdiParent = Me
+        friendsimporttr1.Show()
+    End Sub
+
+    Private Sub ImportOnlineTransactionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportOnlineTransactionsToolStripMenuItem.Click
+        Try
+            transimport.Close()
+        Catch ex As Exception
+
+        End Try
+        transimport.MdiParent = Me
+        transimport.Show()
+    End Sub
+
+    Private Sub CategoriesAndBudgetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoriesAndBudgetToolStripMenuItem.Click
+        Try
+            categoryall1.Close()
+        Catch ex As Exception
+
+        End Try
+        categoryall1.MdiParent = Me
+        categoryall1.Show()
+    End Sub
+
+    Private Sub ViewCategoryRulesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewCategoryRulesToolStripMenuItem.Click
+        Try
+            rules1.Close()
+        Catch ex As Exception
+
+        End Try
+        rules1.MdiParent = Me
+        rules1.Show()
+    End Sub
+
+    Private Sub TaxProvisionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxProvisionsToolStripMenuItem.Click
+        Try
+            tax1.Close()
+        Catch ex As Exception
+
+        End Try
+        tax1.MdiParent = Me
+        tax1.Show()
+    End Sub
+
+    Private Sub TaxRulesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxRulesToolStripMenuItem.Click
+        Try
+            taxr1.Close()
+        Catch ex As Exception
+
+        End Try
+        taxr1.MdiParent = Me
+        taxr1.Show()
+    End Sub
+
+    Private Sub ViewTaxRulesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewTaxRulesToolStripMenuItem.Click
+        Try
+            taxr11.Close()
+        Catch ex As Exception
+
+        End Try
+        taxr11.MdiParent = Me
+        taxr11.Show()
+    End Sub
+
+    Private Sub ViewRulesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewRulesToolStripMenuItem.Click
+        Try
+            ViewEssentialsForm.Close()
+        Catch ex As Exception
+
+        End Try
+        ViewEssentialsForm.MdiParent = Me
+        ViewEssentialsForm.Show()
+    End Sub
+
+    Private Sub MyFamilyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyFamilyToolStripMenuItem.Click
+        Try
+            familyall1.Close()
+        Catch ex As Exception
+
+        End Try
+        familyall1.MdiParent = Me
+        familyall1.Show()
+    End Sub
+
+    Private Sub SpendingAnalyzerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpendingAnalyzerToolStripMenuItem.Click
+        Try
+            reportsall1.Close()
+        Catch ex As Exception
+
+        End Try
+        reportsall1.report1 = "Top Spending"
+        reportsall1.MdiParent = Me
+        reportsall1.Show()
+    End Sub
+
+    Private Sub BudgetVsActualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BudgetVsActualToolStripMenuItem.Click
+        Try
+            reportsall1.Close()
+        Catch ex As Exception
+
+        End Try
+        reportsall1.report1 = "BVA"
+        reportsall1.MdiParent = Me
+        reportsall1.Show()
+    End Sub
+
+    Private Sub MyDashboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyDashboardToolStripMenuItem.Click
+        Try
+            dashboardall1.Close()
+        Catch ex As Exception
+
+        End Try
+        dashboardall1.MdiParent = Me
+        dashboardall1.Show()
+    End Sub
+
+    Private Sub HistoricalExpenseAndCreditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HistoricalExpenseAndCreditToolStripMenuItem.Click
+        Try
+            histrical1.Close()
+        Catch ex As Exception
+
+        End Try
+        histrical1.MdiParent = Me
+        histrical1.Show()
+    End Sub
+
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+        Try
+            affordall1.Close()
+        Catch ex As Exception
+
+        End Try
+        affordall1.MdiParent = Me
+        affordall1.Show()
+    End Sub
 End Class
-Public Class moneyimport1
+Public Class qifall1
+    ''' <summary>
+    ''' The account names of tbalances1 are added to the combo box.
+    ''' </summary>
+    Public Sub loadaccounts1(ByVal combobox1 As ComboBox)
+        Using c1 As New SqlCeConnection
+            c1.ConnectionString = My.Settings.Test11ConnectionString
+            c1.Open()
+            Dim sc1 As New SqlCeCommand
+            sc1.Connection = c1
+            sc1.CommandText = "Select name1 from tbalances1"
+            Dim r1 As SqlCeDataReader = sc1.ExecuteReader
+            While r1.Read
+                combobox1.Items.Add(r1.GetValue(0).ToString())
+            End While
+            r1.Close()
+            c1.Close()
+        End Using
+    End Sub
     ''' <summary>
     ''' This adds balance to the stored balance only when the stored date is earlier than date1, and
     ''' moves the stored date forward. For example, 1000 stored on 1/1 plus 200 dated 1/2 gives 1200

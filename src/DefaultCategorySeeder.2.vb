@@ -1,0 +1,4 @@
+Partial Public Class DefaultCategorySeeder
+    Sub adddefault12()
+    End Sub
+End Class

@@ -1,0 +1,3 @@
+Public Class accounts1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class affordall1
+
+End Class

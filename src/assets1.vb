@@ -1,0 +1,3 @@
+Public Class assets1
+
+End Class

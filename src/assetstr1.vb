@@ -1,0 +1,3 @@
+Public Class assetstr1
+
+End Class

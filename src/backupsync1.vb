@@ -1,0 +1,3 @@
+Public Class backupsync1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class backupsync2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class bsenseimport1
+
+End Class

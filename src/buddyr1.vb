@@ -1,0 +1,3 @@
+Public Class buddyr1
+
+End Class

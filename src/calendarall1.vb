@@ -1,0 +1,3 @@
+Public Class calendarall1
+
+End Class

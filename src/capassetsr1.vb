@@ -1,0 +1,3 @@
+Public Class capassetsr1
+
+End Class

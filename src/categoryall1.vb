@@ -1,0 +1,3 @@
+Public Class categoryall1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class dashboardall1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ecv1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class expensereports1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class friendsimporttr1
+
+End Class

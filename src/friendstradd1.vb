@@ -1,0 +1,3 @@
+Public Class friendstradd1
+
+End Class

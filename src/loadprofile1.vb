@@ -1,0 +1,3 @@
+Public Class loadprofile1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class mergeprofile1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class qifimport1
+
+End Class

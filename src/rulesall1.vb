@@ -1,0 +1,3 @@
+Public Class rulesall1
+
+End Class

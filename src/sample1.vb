@@ -1,0 +1,3 @@
+Public Class sample1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class sample2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class seci1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class sharesnetgla1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class splash1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class stockr1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class stockr2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class zip1
+
+End Class
