@@ -12,7 +12,7 @@ Public Class OnlineTests
         IO.Directory.CreateDirectory(IO.Path.Combine(vendorDir, "users", "asha"))
         IO.File.WriteAllText(IO.Path.Combine(vendorDir, "users", "asha", "password.txt"), "pw1")
         Dim port As Integer = 18089
-        vendor = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vendor.exe") & """ " & port & " """ & vendorDir & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        vendor = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vendor.exe") & """ " & port & " """ & vendorDir & """") With {.UseShellExecute = False})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() vendor.Kill()
         For i As Integer = 1 To 50
             Try

@@ -148,7 +148,7 @@ Module VendorServer
         Dim head As String = "HTTP/1.1 " & status & " " & reason & vbCrLf &
             "Content-Type: " & If(status = 200, "application/octet-stream", "text/plain") & vbCrLf &
             "Content-Length: " & body.Length & vbCrLf &
-            "Connection: close" & vbCrLf & vbCrLf
+            "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf
         Dim h As Byte() = Encoding.ASCII.GetBytes(head)
         stream.Write(h, 0, h.Length)
         If withBody Then stream.Write(body, 0, body.Length)
