@@ -642,6 +642,28 @@ Partial Public Class MDIParent1
         affordall1.MdiParent = Me
         affordall1.Show()
     End Sub
+
+    Private Sub TaxAnalysisToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TaxAnalysisToolStripMenuItem.Click
+        Try
+            reportsall1.Close()
+        Catch ex As Exception
+
+        End Try
+        reportsall1.report1 = "Tax Analysis"
+        reportsall1.MdiParent = Me
+        reportsall1.Show()
+    End Sub
+
+    Private Sub MyPotentialSavingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyPotentialSavingsToolStripMenuItem.Click
+        Try
+            reportsall1.Close()
+        Catch ex As Exception
+
+        End Try
+        reportsall1.report1 = "Potential Savings"
+        reportsall1.MdiParent = Me
+        reportsall1.Show()
+    End Sub
 End Class
 Public Class qifall1
     ''' <summary>

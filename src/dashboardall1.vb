@@ -1,3 +1,19 @@
 Public Class dashboardall1
 
+    Private Sub dashboardall1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim obj As New dashboard1
+        obj.loadbalances1(Label5, Label7, Label9)
+    End Sub
+
+    ''' <summary>
+    ''' drawec1 draws through CreateGraphics, so the chart of this month is drawn again on every
+    ''' repaint of the picture box.
+    ''' </summary>
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        Dim obj As New dashboard1
+        Dim dt1 As Date = New Date(Date.Now.Year, Date.Now.Month, 1)
+        obj.calc1(dt1, dt1.AddMonths(1).AddDays(-1))
+        obj.drawec1(PictureBox1)
+    End Sub
+
 End Class
