@@ -42,7 +42,8 @@ Public Class ReportBuilder
         ' Here file1 is a folder. g1.gif in it is overwritten on every call.
         tops11 = file1 & "\g1.gif"
         imagetops11 = tops11
-        bmp.Save(tops11, Imaging.ImageFormat.Gif)
+        ' Bitmap.Save passes the path to GDI+ as it is, so the separator must be the platform's.
+        bmp.Save(tops11.Replace("\", IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Gif)
     End Sub
 
     Sub writefile1(ByVal dataGridView1 As DataGridView, ByVal file1 As String, ByVal date1 As Date, ByVal date2 As Date, ByVal c1 As String)
@@ -155,7 +156,8 @@ Public Class ReportBuilder
         ' g12.gif in the folder is overwritten on every call.
         tops12 = file1 & "\g12.gif"
         imagetops12 = tops12
-        bmp.Save(tops12, Imaging.ImageFormat.Gif)
+        ' Bitmap.Save passes the path to GDI+ as it is, so the separator must be the platform's.
+        bmp.Save(tops12.Replace("\", IO.Path.DirectorySeparatorChar), Imaging.ImageFormat.Gif)
     End Sub
 
 End Class
