@@ -6,10 +6,14 @@ Public Class dashboardall1
     End Sub
 
     ''' <summary>
-    ''' drawec1 draws through CreateGraphics, so the chart of this month is drawn again on every
-    ''' repaint of the picture box.
+    ''' drawec1 draws through CreateGraphics, which the picture box's own painting covers, so the
+    ''' chart of this month is drawn again once each repaint is done.
     ''' </summary>
     Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        Me.BeginInvoke(New MethodInvoker(AddressOf drawchart1))
+    End Sub
+
+    Private Sub drawchart1()
         Dim obj As New dashboard1
         Dim dt1 As Date = New Date(Date.Now.Year, Date.Now.Month, 1)
         obj.calc1(dt1, dt1.AddMonths(1).AddDays(-1))
