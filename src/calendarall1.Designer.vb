@@ -28,6 +28,7 @@ Partial Class calendarall1
         '
         'MonthCalendar1
         '
+        Me.MonthCalendar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MonthCalendar1.Location = New System.Drawing.Point(12, 12)
         Me.MonthCalendar1.MaxSelectionCount = 1
         Me.MonthCalendar1.Name = "MonthCalendar1"
@@ -35,7 +36,7 @@ Partial Class calendarall1
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(260, 12)
+        Me.TextBox1.Location = New System.Drawing.Point(160, 12)
         Me.TextBox1.Multiline = True
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.ReadOnly = True
@@ -48,7 +49,7 @@ Partial Class calendarall1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(594, 326)
+        Me.ClientSize = New System.Drawing.Size(494, 326)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.MonthCalendar1)
         Me.Name = "calendarall1"
