@@ -313,7 +313,7 @@ Public Class TransactionManager
 
         Dim objf1 As New qifall1
         Dim idcnt1 As Integer
-        idcnt1 = objf1.getidcnt1()
+        idcnt1 = objf1.getidcnt1() + 1
         Dim provider1 As System.Globalization.CultureInfo
         provider1 = New System.Globalization.CultureInfo("en-GB", True)
 
@@ -420,7 +420,7 @@ Public Class TransactionManager
 
         Dim txtlog1 As Integer
 
-        txtlog1 = getcount1() + 1
+        txtlog1 = idcnt1 + 1
 
         Dim skip1 As Boolean = False
         Dim skipcnt1 As Integer = 1
@@ -494,8 +494,8 @@ line1:
 
             'get new id number
             sqlcmd1.CommandText = "Select count(*) from tr1"
-            ' The fitid is the row count of tr1 before this insert; for example, 10 existing rows
-            ' give fitid "10". After a deletion the count can repeat a fitid already in use.
+            ' The fitid is k, counted up by parseicici1 from one past the highest tr1 id, so it is
+            ' not in use yet; the row count read here is not used for it.
             sqlrdr1 = sqlcmd1.ExecuteReader()
             While sqlrdr1.Read()
                 id1 = sqlrdr1.GetInt32(0)
@@ -509,7 +509,7 @@ line1:
                 sqlcmd1.Parameters.AddWithValue("@amount", CStr(cred1))
                 sqlcmd1.Parameters.AddWithValue("@credit1", CStr(dr1))
                 sqlcmd1.Parameters.AddWithValue("@accounts1", acct1)
-                sqlcmd1.Parameters.AddWithValue("@fitid", id1.ToString)
+                sqlcmd1.Parameters.AddWithValue("@fitid", k.ToString)
                 Try
                     ' A failed insert is dropped without a message, so the caller cannot tell
                     ' which lines were lost.
@@ -708,8 +708,8 @@ line1:
         sqlcmdbanka1.Connection = sqlconnbanka1
 
         Dim obj2 As New qifall1
-        ' fitid starts one above getidcnt1(), while importciti1 starts at getidcnt1() itself. Here
-        ' it advances only after a successful insert.
+        ' fitid starts one above getidcnt1(), as in every importer. Here it advances only after a
+        ' successful insert.
         idcnt1 = obj2.getidcnt1() + 1
 
         connstr1 = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strf1 & ";Extended Properties=""Excel 8.0;HDR=YES;"""

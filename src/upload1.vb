@@ -25,7 +25,7 @@ Public Class upload1
         Dim idcnt1 As Integer
 
         Dim qif11 As New qifall1
-        idcnt1 = qif11.getidcnt1
+        idcnt1 = qif11.getidcnt1 + 1
 
         Dim objex1, excel1, c1 As Object
         objex1 = CreateObject("Excel.Application")
@@ -146,7 +146,7 @@ aga1:
 
 
         Dim qif11 As New qifall1
-        idcnt1 = qif11.getidcnt1
+        idcnt1 = qif11.getidcnt1 + 1
 
         cell11 = c1.cells(a1, 1).value
 
@@ -249,8 +249,8 @@ aga1:
         c1 = excel1.Worksheets(1)
 
         Dim qif11 As New qifall1
-        ' This importer starts one past getidcnt1, while the SBI and ICICI importers start at
-        ' getidcnt1 itself.
+        ' Like every importer, this one starts one past getidcnt1: a tr1 row's fitid is never
+        ' above its id, so this fitid is not in use yet.
         Dim idcnt1 As Integer = qif11.getidcnt1 + 1
 
         i1 = 1
@@ -361,8 +361,8 @@ aga1:
             com1.Connection = con1
 
 
-            ' fitid is the current max(id) of tr1. On an empty table max returns NULL, GetInt32
-            ' throws, the empty Catch swallows it, and dt1 stays 0.
+            ' fitid is one past the current max(id) of tr1, so it is not in use yet. On an empty
+            ' table max returns NULL, GetInt32 throws, the empty Catch swallows it, and dt1 stays 0.
             com1.CommandText = "Select max(id) from tr1"
             Dim read1 As SqlServerCe.SqlCeDataReader
             read1 = com1.ExecuteReader
@@ -386,7 +386,7 @@ aga1:
                     com1.Parameters.AddWithValue("@amount", Convert.ToDecimal(ar1(2)))
                     com1.Parameters.AddWithValue("@credit1", Convert.ToDecimal(ar1(3)))
                     com1.Parameters.AddWithValue("@accounts1", ComboBox1.SelectedItem.ToString)
-                    com1.Parameters.AddWithValue("@fitid", dt1.ToString)
+                    com1.Parameters.AddWithValue("@fitid", (dt1 + 1).ToString)
                 Else
                     com1.CommandText = "Insert into rules1 (payee,category) values(@payee, @category)"
                     com1.Parameters.Clear()

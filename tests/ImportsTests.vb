@@ -97,6 +97,39 @@ Public Class ImportsTests
         Return calnevel.My.MyProject.Forms.transall1.Visible
     End Function
 
+    ''' <summary>State Bank of India: rows below "Txn Date"/"Value Date"; blank amounts hold a space; row 4 has a bad date.</summary>
+    Private Shared Function SbiFile() As String
+        Return WriteXls("sbi1.xls", {
+            New Object() {"Account Name", "Me"},
+            New Object() {"Txn Date", "Value Date", "Description", "Ref No./Cheque No.", "Debit", "Credit", "Balance"},
+            New Object() {#1/5/2014#, #1/5/2014#, "Grocer Mart", " ", 12.5, " ", 987.5},
+            New Object() {"bad", "bad", "Broken", " ", 1.0, " ", 986.5},
+            New Object() {#1/13/2014#, #1/13/2014#, "Salary", " ", " ", 1000.0, 1986.5}})
+    End Function
+
+    ''' <summary>ICICI Excel: data two rows below "No  ", from the row numbered 1; "Dr   "/"Cr   " marks; day/month/year text dates.</summary>
+    Private Shared Function IciciFile() As String
+        Return WriteXls("icici1.xls", {
+            New Object() {"Statement"},
+            New Object() {"No  ", "Transaction ID", "Txn Posted Date", "Value Date", "Cheque no.", "Description", "Cr/Dr", "Amount"},
+            New Object() {"-"},
+            New Object() {1.0, "S1", "05/01/2014", "05/01/2014", "-", "Grocer Mart", "Dr   ", 12.5},
+            New Object() {2.0, "S2", "13/01/2014", "13/01/2014", "-", "Salary", "Cr   ", 1000.0}})
+    End Function
+
+    ''' <summary>Citibank India: an "Account" line, data three rows below "Date"/"Description", rows until "Total".</summary>
+    Private Shared Function CitiFile() As String
+        Return WriteXls("citi1.xls", {
+            New Object() {"Account Number : 12345"},
+            New Object() {"Statement"},
+            New Object() {"Date", "Description", "Debit", "Credit", "Balance"},
+            New Object() {"-"},
+            New Object() {"Opening"},
+            New Object() {"05/01/2014", "Grocer Mart", 12.5, Nothing, 987.5},
+            New Object() {"13/01/2014", "Salary", Nothing, 1000.0, 1987.5},
+            New Object() {Nothing, "Total"}})
+    End Function
+
     Public Sub TestUploadWithoutAccountSaysSoAndDisablesUpload()
         Dim f As calnevel.upload1 = OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "")
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("Please add accounts")), "asks for accounts")
@@ -150,13 +183,7 @@ Public Class ImportsTests
     End Sub
 
     Public Sub TestSbiImportReportsAndSkipsFailingRows()
-        Dim path As String = WriteXls("sbi1.xls", {
-            New Object() {"Account Name", "Me"},
-            New Object() {"Txn Date", "Value Date", "Description", "Ref No./Cheque No.", "Debit", "Credit", "Balance"},
-            New Object() {#1/5/2014#, #1/5/2014#, "Grocer Mart", " ", 12.5, " ", 987.5},
-            New Object() {"bad", "bad", "Broken", " ", 1.0, " ", 986.5},
-            New Object() {#1/13/2014#, #1/13/2014#, "Salary", " ", " ", 1000.0, 1986.5}})
-        UploadExcel(OpenUpload(Main1().StateBankOfIndiaFormatToolStripMenuItem, "SBI"), path)
+        UploadExcel(OpenUpload(Main1().StateBankOfIndiaFormatToolStripMenuItem, "SBI"), SbiFile())
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("error in row 4")), "failing row reported")
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|SBI|Misc;Salary|2014-01-13|0.00|1000.00|SBI|Misc", String.Join(";", Rows()), "tr1")
         Harness.Check(TransactionsShown(), "transall1 shown")
@@ -173,30 +200,34 @@ Public Class ImportsTests
 
     Public Sub TestIciciExcelImport()
         calnevel.My.MySettings.Default.icici1 = "excel1"
-        Dim path As String = WriteXls("icici1.xls", {
-            New Object() {"Statement"},
-            New Object() {"No  ", "Transaction ID", "Txn Posted Date", "Value Date", "Cheque no.", "Description", "Cr/Dr", "Amount"},
-            New Object() {"-"},
-            New Object() {1.0, "S1", "05/01/2014", "05/01/2014", "-", "Grocer Mart", "Dr   ", 12.5},
-            New Object() {2.0, "S2", "13/01/2014", "13/01/2014", "-", "Salary", "Cr   ", 1000.0}})
-        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, "ICICI"), path)
+        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, "ICICI"), IciciFile())
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|ICICI|Misc;Salary|2014-01-13|0.00|1000.00|ICICI|Misc", String.Join(";", Rows()), "tr1")
     End Sub
 
     Public Sub TestCitiImportUpdatesAccountBalance()
-        Dim path As String = WriteXls("citi1.xls", {
-            New Object() {"Account Number : 12345"},
-            New Object() {"Statement"},
-            New Object() {"Date", "Description", "Debit", "Credit", "Balance"},
-            New Object() {"-"},
-            New Object() {"Opening"},
-            New Object() {"05/01/2014", "Grocer Mart", 12.5, Nothing, 987.5},
-            New Object() {"13/01/2014", "Salary", Nothing, 1000.0, 1987.5},
-            New Object() {Nothing, "Total"}})
-        UploadExcel(OpenUpload(Main1().CitibankIndiaFormatToolStripMenuItem, "Citi"), path)
+        UploadExcel(OpenUpload(Main1().CitibankIndiaFormatToolStripMenuItem, "Citi"), CitiFile())
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|Citi|Misc;Salary|2014-01-13|0.00|1000.00|Citi|Misc", String.Join(";", Rows()), "tr1")
         Harness.Same("1987.50|2014-01-13|Account Number : 12345", String.Join(";", Rows("select balance, date1, acctid from tbalances1")), "account")
         Harness.Check(TransactionsShown(), "transall1 shown")
+    End Sub
+
+    Public Sub TestImportsAfterEarlierRowsTakeUnusedFitids()
+        ' fitid is unique and a row added by hand takes its id as fitid: each importer must start
+        ' above the highest id, or its rows are refused.
+        Sql("insert into tbalances1 (name1, balance) values ('Savings', '0')")
+        Sql("insert into tr1 (payee, date, amount, credit1) values ('Rent', '1/1/2014', '500', '0')")
+        UploadExcel(OpenUpload(Main1().StateBankOfIndiaFormatToolStripMenuItem, ""), SbiFile())
+        UploadExcel(OpenUpload(Main1().CitibankIndiaFormatToolStripMenuItem, ""), CitiFile())
+        calnevel.My.MySettings.Default.icici1 = "excel1"
+        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, ""), IciciFile())
+        calnevel.My.MySettings.Default.icici1 = "text1"
+        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, ""), IO.Path.Combine(Harness.DataDir, "imports", "icici.xls"))
+        Dim f As calnevel.upload1 = OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "")
+        f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "imports", "statement.csv")
+        f.RadioButton1.Checked = True
+        f.Button2.PerformClick()
+        Harness.Pump(50)
+        Harness.Same(12, Rows().Count, "rows: 1 by hand, 2 each from SBI, Citibank, ICICI Excel and text, 3 CSV")
     End Sub
 
     Private Shared Sub ImportQif()
