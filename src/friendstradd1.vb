@@ -1,3 +1,43 @@
 Public Class friendstradd1
 
+    Private Sub friendstradd1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Try
+            Me.Friendstr1TableAdapter.Update(Me.DataSet1.friendstr1)
+            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
+            MsgBox("Buddy transactions updated", MsgBoxStyle.Information, "Information")
+        Catch ex As Exception
+            MsgBox("Error updating buddy transactions.", MsgBoxStyle.Information, "Information")
+        End Try
+    End Sub
+
+    Public Sub deletecol1(ByVal id As Integer)
+        Using con As New SqlServerCe.SqlCeConnection
+            con.ConnectionString = My.Settings.Test11ConnectionString
+            con.Open()
+            Dim cmd As New SqlServerCe.SqlCeCommand
+            cmd.Connection = con
+            cmd.CommandText = "delete from friendstr1 where id=@id"
+            cmd.Parameters.AddWithValue("@id", id)
+            cmd.ExecuteNonQuery()
+            con.Close()
+        End Using
+    End Sub
+
+    Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' Column 6 is the Delete button and cell 0 the hidden id.
+        If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
+            deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value))
+            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
+        End If
+    End Sub
+
+    Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        MsgBox("Amount and Credit must be numbers" & vbCrLf & _
+               "Date must be in mm/dd/yyyy format", MsgBoxStyle.Information, "Information")
+    End Sub
+
 End Class
