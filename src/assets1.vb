@@ -1,13 +1,21 @@
 Public Class assets1
 
-    Private Sub assets1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fill1()
+        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new row
+        ' takes them), so the grid is unbound while the table fills.
+        Me.DataGridView1.DataSource = Nothing
         Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
+        Me.DataGridView1.DataSource = Me.Tblassets1BindingSource
+    End Sub
+
+    Private Sub assets1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Me.Tblassets1TableAdapter.Update(Me.DataSet1.tblassets1)
-            Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
+            fill1()
             MsgBox("Capital assets updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Error updating capital assets.", MsgBoxStyle.Information, "Information")
@@ -31,7 +39,7 @@ Public Class assets1
         ' Column 4 is the Delete button and cell 0 the hidden id.
         If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
             deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value))
-            Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
+            fill1()
         End If
     End Sub
 

@@ -3,7 +3,11 @@ Public Class familyall1
         Dim obj As New sharesclass1
         obj.loadfamily1()
         
+        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new
+        ' row takes them), so the grid is unbound while the table fills.
+        Me.DataGridView1.DataSource = Nothing
         Me.Tblfam1TableAdapter.Fill(Me.DataSet1.tblfam1)
+        Me.DataGridView1.DataSource = Me.Tblfam1BindingSource
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -26,7 +30,9 @@ Public Class familyall1
                            DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString(), _
                            Convert.ToDateTime(DataGridView1.Rows(e.RowIndex).Cells(2).Value))
             ' ClearBeforeFill is set, so this reload also throws away any unsaved grid edits.
+            Me.DataGridView1.DataSource = Nothing
             Me.Tblfam1TableAdapter.Fill(Me.DataSet1.tblfam1)
+            Me.DataGridView1.DataSource = Me.Tblfam1BindingSource
         End If
     End Sub
 

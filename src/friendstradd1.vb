@@ -1,13 +1,21 @@
 Public Class friendstradd1
 
-    Private Sub friendstradd1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fill1()
+        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new row
+        ' takes them), so the grid is unbound while the table fills.
+        Me.DataGridView1.DataSource = Nothing
         Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
+        Me.DataGridView1.DataSource = Me.Friendstr1BindingSource
+    End Sub
+
+    Private Sub friendstradd1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Me.Friendstr1TableAdapter.Update(Me.DataSet1.friendstr1)
-            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
+            fill1()
             MsgBox("Buddy transactions updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Error updating buddy transactions.", MsgBoxStyle.Information, "Information")
@@ -31,7 +39,7 @@ Public Class friendstradd1
         ' Column 6 is the Delete button and cell 0 the hidden id.
         If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
             deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value))
-            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
+            fill1()
         End If
     End Sub
 
