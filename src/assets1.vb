@@ -9,6 +9,11 @@ Public Class assets1
     End Sub
 
     Private Sub assets1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's DataGridView commits its new row as soon as it is clicked, before anything is
+        ' typed, so the table must take that empty row; the database still wants a name.
+        Me.DataSet1.tblassets1.name1Column.AllowDBNull = True
+        Me.DataSet1.tblassets1.descriptionColumn.AllowDBNull = True
+        Me.DataSet1.tblassets1.type1Column.AllowDBNull = True
         fill1()
     End Sub
 
