@@ -9,6 +9,7 @@ Partial Public Class DefaultCategorySeeder
 
             comm.Connection = conn
             comm.CommandText = "insert into category1(category) values('Dining Out')"
+            comm.ExecuteNonQuery()
 
             conn.Close()
 

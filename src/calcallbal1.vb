@@ -16,8 +16,8 @@ Public Class calcallbal1
         Dim cmdd As System.Data.SqlServerCe.SqlCeCommand
         Dim drr As System.Data.SqlServerCe.SqlCeDataReader
         Dim ex As Exception
-        texpense1 = 0.1
-        tcredit1 = 0.1
+        texpense1 = 0
+        tcredit1 = 0
 
 
         cn.ConnectionString = My.Settings.Test11ConnectionString
@@ -31,12 +31,12 @@ Public Class calcallbal1
         cmdd.Parameters.AddWithValue("@acct", If(acctid1, ""))
         drr = cmdd.ExecuteReader
         ' SUM yields NULL when no rows match. That becomes an empty string, fails conversion and
-        ' falls into the Catch.
+        ' falls into the Catch, which counts it as 0.
         While drr.Read()
             Try
                 tcredit1 = Convert.ToDouble(drr.GetValue(0).ToString())
             Catch ex
-                tcredit1 = 0.1
+                tcredit1 = 0
             End Try
         End While
         drr.Close()
@@ -49,7 +49,7 @@ Public Class calcallbal1
             Try
                 texpense1 = Convert.ToDouble(drr.GetValue(0).ToString())
             Catch ex
-                texpense1 = 0.1
+                texpense1 = 0
             End Try
         End While
         drr.Close()

@@ -28,7 +28,16 @@ Public Class transall1
         c121.updateall()
 
         Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
+        ' Transactions are added in the grid's new row, shown only after the fill because Mono's
+        ' grid drops rows filled while it shows that row. tr1 requires a unique fitid, so each
+        ' new row gets one.
+        Me.DataGridView1.AllowUserToAddRows = True
+        AddHandler Me.DataSet1.tr1.TableNewRow, AddressOf tr1_TableNewRow
 
+    End Sub
+
+    Private Sub tr1_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
+        e.Row("fitid") = Guid.NewGuid().ToString()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -53,7 +62,9 @@ Public Class transall1
                 c1.deletecol(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
                 ' ClearBeforeFill is set, so this refill discards any grid edits not yet saved
                 ' with Update.
+                Me.DataGridView1.AllowUserToAddRows = False
                 Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
+                Me.DataGridView1.AllowUserToAddRows = True
             End If
 
         Catch ex As Exception
