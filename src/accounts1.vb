@@ -1,13 +1,6 @@
 Public Class accounts1
     Private Sub accounts1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' calcallbal1.updateaccts reads date1 of every account, so a new account starts with
-        ' today's date and a zero balance.
-        Me.DataSet1.tbalances11.date1Column.DefaultValue = Now.Date
-        Me.DataSet1.tbalances11.balanceColumn.DefaultValue = 0
-        ' Mono's grid drops rows filled while it shows its new row, so that row is added after.
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.Tbalances11TableAdapter.Fill(Me.DataSet1.tbalances11)
-        Me.DataGridView1.AllowUserToAddRows = True
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -16,6 +9,18 @@ Public Class accounts1
             MsgBox("Accounts updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Account name must be given and unique", MsgBoxStyle.Information, "Information")
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adds an account row for the user to fill in and save with Update (Mono's grid fails on its
+    ''' own new row). calcallbal1.updateaccts reads date1 of every account, so it starts today.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Try
+            Me.DataSet1.tbalances11.Addtbalances11Row("", "", "", 0, Now.Date)
+        Catch ex As Exception
+            MsgBox("Please name the new account first", MsgBoxStyle.Information, "Information")
         End Try
     End Sub
 

@@ -1,10 +1,10 @@
 Public Class tax1
 
     Private Sub tax1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid drops rows filled while it shows its new row, so that row is added after.
+        ' Mono's grid drops rows filled while it shows its new row and fails when that row is
+        ' edited, so the grid has none.
         Me.DataGridView1.AllowUserToAddRows = False
         Me.TaxTableAdapter.Fill(Me.DataSet1.tax)
-        Me.DataGridView1.AllowUserToAddRows = True
 
     End Sub
 
@@ -21,9 +21,7 @@ Public Class tax1
             Dim obj As New TransactionManager
             obj.deletetax1(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString)
             ' ClearBeforeFill is True, so this refill also discards any unsaved edits.
-            Me.DataGridView1.AllowUserToAddRows = False
             Me.TaxTableAdapter.Fill(Me.DataSet1.tax)
-            Me.DataGridView1.AllowUserToAddRows = True
         End If
     End Sub
 

@@ -3,10 +3,10 @@ Imports System.Data.Sql
 Public Class taxr11
 
     Private Sub taxr11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid drops rows filled while it shows its new row, so that row is added after.
+        ' Mono's grid drops rows filled while it shows its new row and fails when that row is
+        ' edited, so the grid has none.
         Me.DataGridView1.AllowUserToAddRows = False
         Me.Tax1TableAdapter.Fill(Me.DataSet1.tax1)
-        Me.DataGridView1.AllowUserToAddRows = True
 
     End Sub
 
@@ -17,9 +17,7 @@ Public Class taxr11
                 ' payee. A header click gives row index -1, which throws and is caught below.
                 deletecol1(DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString, DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString)
                 ' The delete bypasses the dataset, so refill to show it.
-                Me.DataGridView1.AllowUserToAddRows = False
                 Me.Tax1TableAdapter.Fill(Me.DataSet1.tax1)
-                Me.DataGridView1.AllowUserToAddRows = True
             End If
         Catch ex As Exception
 

@@ -33,6 +33,7 @@ Partial Class transall1
         Me.Tr1BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.Tr1TableAdapter = New calnevel.DataSet1TableAdapters.tr1TableAdapter()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Tbalances11TableAdapter = New calnevel.DataSet1TableAdapters.tbalances11TableAdapter()
         Me.Category1TableAdapter = New calnevel.DataSet1TableAdapters.category1TableAdapter()
@@ -122,6 +123,17 @@ Partial Class transall1
         Me.Button1.TabIndex = 1
         Me.Button1.Text = "Update"
         Me.Button1.UseVisualStyleBackColor = False
+        '
+        'Button2
+        '
+        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button2.Location = New System.Drawing.Point(556, 288)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(101, 23)
+        Me.Button2.TabIndex = 3
+        Me.Button2.Text = "Add"
+        Me.Button2.UseVisualStyleBackColor = False
         '
         'Label1
         '
@@ -265,6 +277,7 @@ Partial Class transall1
         Me.ClientSize = New System.Drawing.Size(780, 323)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.DataGridView1)
         Me.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -285,6 +298,7 @@ Partial Class transall1
     Friend WithEvents Tr1BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Tr1TableAdapter As calnevel.DataSet1TableAdapters.tr1TableAdapter
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Tbalances11BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Tbalances11TableAdapter As calnevel.DataSet1TableAdapters.tbalances11TableAdapter

@@ -28,16 +28,25 @@ Public Class transall1
         c121.updateall()
 
         Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
-        ' Transactions are added in the grid's new row, shown only after the fill because Mono's
-        ' grid drops rows filled while it shows that row. tr1 requires a unique fitid, so each
-        ' new row gets one.
-        Me.DataGridView1.AllowUserToAddRows = True
-        AddHandler Me.DataSet1.tr1.TableNewRow, AddressOf tr1_TableNewRow
 
     End Sub
 
-    Private Sub tr1_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs)
-        e.Row("fitid") = Guid.NewGuid().ToString()
+    ''' <summary>
+    ''' Adds a transaction row to the grid, dated today on the first account, for the user to fill
+    ''' in and save with Update. tr1 requires an account and a unique fitid.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Me.DataSet1.tbalances11.Rows.Count < 1 Then
+            MsgBox("Please add accounts", MsgBoxStyle.Information, "Information")
+            Exit Sub
+        End If
+        Dim r1 As DataRow = Me.DataSet1.tr1.NewRow()
+        r1("accounts1") = Me.DataSet1.tbalances11.Rows(0)("name1")
+        r1("date") = Now.Date
+        r1("amount") = 0
+        r1("credit1") = 0
+        r1("fitid") = Guid.NewGuid().ToString()
+        Me.DataSet1.tr1.Rows.Add(r1)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -62,9 +71,7 @@ Public Class transall1
                 c1.deletecol(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
                 ' ClearBeforeFill is set, so this refill discards any grid edits not yet saved
                 ' with Update.
-                Me.DataGridView1.AllowUserToAddRows = False
                 Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
-                Me.DataGridView1.AllowUserToAddRows = True
             End If
 
         Catch ex As Exception

@@ -54,9 +54,9 @@ Public Class TransactionsTests
         Exec("insert into category1 (category) values('Grocery'),('Misc')")
         MainWindow().AddTransactionsToolStripMenuItem.PerformClick()
         Dim f As calnevel.transall1 = calnevel.My.MyProject.Forms.transall1
-        Dim row As DataRow = f.DataSet1.tr1.NewRow()
-        row("payee") = "Safeway" : row("accounts1") = "Checking" : row("date") = #3/1/2014# : row("amount") = 12
-        f.DataSet1.tr1.Rows.Add(row)
+        f.Button2.PerformClick()
+        Dim row As DataRow = f.DataSet1.tr1.Rows(0)
+        row("payee") = "Safeway" : row("date") = #3/1/2014# : row("amount") = 12
         f.Button1.PerformClick()
         Harness.Same("Safeway|Checking|12", Rows("select payee,accounts1,amount from tr1"), "saved")
         f.Close()
@@ -103,9 +103,9 @@ Public Class TransactionsTests
         Dim m As calnevel.MDIParent1 = MainWindow()
         m.AddAccountsToolStripMenuItem.PerformClick()
         Dim f As calnevel.accounts1 = calnevel.My.MyProject.Forms.accounts1
-        Dim row As DataRow = f.DataSet1.tbalances11.NewRow()
+        f.Button2.PerformClick()
+        Dim row As DataRow = f.DataSet1.tbalances11.Rows(0)
         row("name1") = "Checking" : row("balance") = 100 : row("date1") = #1/1/2014#
-        f.DataSet1.tbalances11.Rows.Add(row)
         f.Button1.PerformClick()
         AddTr("Salary", "Checking", #2/1/2014#, 0, 50)
         AddTr("Safeway", "Checking", #2/2/2014#, 20, 0)
@@ -132,11 +132,11 @@ Public Class TransactionsTests
     Public Sub TestCategoryAddedAndDeleted()
         MainWindow().CategoriesAndBudgetToolStripMenuItem.PerformClick()
         Dim f As calnevel.categoryall1 = calnevel.My.MyProject.Forms.categoryall1
-        f.DataSet1.category1.Addcategory1Row("Travel", 200)
+        f.Button2.PerformClick()
+        f.DataSet1.category1.Rows(0)("category") = "Travel"
+        f.DataSet1.category1.Rows(0)("budget") = 200
         f.Button1.PerformClick()
         Harness.Same("Travel|200", Rows("select category,budget from category1"), "saved")
-        MainWindow().CategoriesAndBudgetToolStripMenuItem.PerformClick()
-        f = calnevel.My.MyProject.Forms.categoryall1
         ClickCell(f.DataGridView1, 2, 0)
         Harness.Same("", Rows("select category from category1"), "deleted")
     End Sub
@@ -179,12 +179,13 @@ Public Class TransactionsTests
 
     Public Sub TestTaxProvisionMappedToVendorListedAndDeleted()
         AddTr("LIC", "A", #3/1/2014#, 10, 0)
+        Exec("insert into tax (taxp1) values('80C')")
         Dim m As calnevel.MDIParent1 = MainWindow()
         m.TaxProvisionsToolStripMenuItem.PerformClick()
         Dim t As calnevel.tax1 = calnevel.My.MyProject.Forms.tax1
-        t.DataSet1.tax.Rows.Add("80C")
+        t.DataSet1.tax.Rows(0)("short1") = "Life insurance"
         t.Button1.PerformClick()
-        Harness.Same("80C", Rows("select taxp1 from tax"), "provision saved")
+        Harness.Same("80C|Life insurance", Rows("select taxp1,short1 from tax"), "provision edited")
         m.TaxRulesToolStripMenuItem.PerformClick()
         Dim tr As calnevel.taxr1 = calnevel.My.MyProject.Forms.taxr1
         tr.Button2.PerformClick()
@@ -198,8 +199,6 @@ Public Class TransactionsTests
         Dim tv As calnevel.taxr11 = calnevel.My.MyProject.Forms.taxr11
         ClickCell(tv.DataGridView1, 2, 0)
         Harness.Same("", Rows("select payee from tax1"), "mapping deleted")
-        m.TaxProvisionsToolStripMenuItem.PerformClick()
-        t = calnevel.My.MyProject.Forms.tax1
         ClickCell(t.DataGridView1, 2, 0)
         Harness.Same("", Rows("select taxp1 from tax"), "provision deleted")
     End Sub
