@@ -53,6 +53,9 @@ Public Class transall1
 
         Try
             Me.Tr1TableAdapter.Update(Me.DataSet1.tr1)
+            ' Added rows keep their temporary negative id until refilled, and a later Update of
+            ' them would match no row.
+            Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
 
         Catch ex As Exception
             MsgBox("error connecting to database. " & ex.Message.ToString(), 64, "Information")

@@ -58,7 +58,9 @@ Public Class TransactionsTests
         Dim row As DataRow = f.DataSet1.tr1.Rows(0)
         row("payee") = "Safeway" : row("date") = #3/1/2014# : row("amount") = 12
         f.Button1.PerformClick()
-        Harness.Same("Safeway|Checking|12", Rows("select payee,accounts1,amount from tr1"), "saved")
+        f.DataSet1.tr1.Rows(0)("amount") = 13
+        f.Button1.PerformClick()
+        Harness.Same("Safeway|Checking|13", Rows("select payee,accounts1,amount from tr1"), "saved, then edited")
         f.Close()
         Exec("insert into rules1 (payee,category) values('Safeway','Grocery')")
         MainWindow().EditTransactionsToolStripMenuItem.PerformClick()
