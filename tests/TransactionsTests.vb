@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' J7 accounts, J8 transactions, J22 categories, J23 category rules, J24 tax, J25 essentials and
 ''' J31 Reset Categories, then the rule and balance code these rest on.
@@ -40,7 +38,7 @@ Public Class TransactionsTests
 
     ''' <summary>Clicks (or double-clicks) a grid cell as the user would.</summary>
     Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer, Optional ByVal twice As Boolean = False)
-        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
+        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
     Private Shared Function MainWindow() As calnevel.MDIParent1
@@ -154,7 +152,7 @@ Public Class TransactionsTests
         ClickCell(f.DataGridView1, 4, 1)
         Harness.Same("Shell|Gas", Rows("select payee,category from rules1"), "rule deleted")
         f.LinkLabel1.Links(0).Enabled = True
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.LinkLabel1, New Object() {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
+        GetType(LinkLabel).GetMethod("OnLinkClicked", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(f.LinkLabel1, New Object() {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
         Dim r As calnevel.rulesall1 = calnevel.My.MyProject.Forms.rulesall1
         Harness.Same(1, r.TreeView1.Nodes.Count, "only the vendor without a rule")
         Harness.Same("Safeway", r.TreeView1.Nodes(0).Text, "vendor")
