@@ -1,6 +1,9 @@
 Public Class tax1
 
     Private Sub tax1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's grid drops rows filled while it shows its new row and fails when that row is
+        ' edited, so the grid has none.
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.TaxTableAdapter.Fill(Me.DataSet1.tax)
 
     End Sub

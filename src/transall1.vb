@@ -31,10 +31,31 @@ Public Class transall1
 
     End Sub
 
+    ''' <summary>
+    ''' Adds a transaction row to the grid, dated today on the first account, for the user to fill
+    ''' in and save with Update. tr1 requires an account and a unique fitid.
+    ''' </summary>
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If Me.DataSet1.tbalances11.Rows.Count < 1 Then
+            MsgBox("Please add accounts", MsgBoxStyle.Information, "Information")
+            Exit Sub
+        End If
+        Dim r1 As DataRow = Me.DataSet1.tr1.NewRow()
+        r1("accounts1") = Me.DataSet1.tbalances11.Rows(0)("name1")
+        r1("date") = Now.Date
+        r1("amount") = 0
+        r1("credit1") = 0
+        r1("fitid") = Guid.NewGuid().ToString()
+        Me.DataSet1.tr1.Rows.Add(r1)
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Try
             Me.Tr1TableAdapter.Update(Me.DataSet1.tr1)
+            ' Added rows keep their temporary negative id until refilled, and a later Update of
+            ' them would match no row.
+            Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
 
         Catch ex As Exception
             MsgBox("error connecting to database. " & ex.Message.ToString(), 64, "Information")
