@@ -642,6 +642,204 @@ Partial Public Class MDIParent1
         affordall1.MdiParent = Me
         affordall1.Show()
     End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        MsgBox(Me.Text & vbNewLine & "Version " & My.Application.Info.Version.ToString, MsgBoxStyle.Information, "About")
+    End Sub
+
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click, HelpToolStripButton.Click
+        Dim f3 As New contexthelp1
+        Dim he1 As New helpall1
+        Dim n1 As String = vbNewLine & vbNewLine & vbNewLine
+        f3.RichTextBox1.Text = he1.getprofile1() & n1 & he1.importprofile() & n1 & he1.getbackup() & n1 & he1.newaccounts() & n1 & he1.editaccounts() & n1 & he1.addtransactions() & n1 & he1.edittransactions() & n1 & he1.mergesplittransall1() & n1 & he1.goalsall1() & n1 & he1.getbuddysplitall1() & n1 & he1.getjustmimic1()
+        f3.ShowDialog()
+    End Sub
+
+    Private Sub ConfigurationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfigurationToolStripMenuItem.Click
+        Dim dir1 As String = InputBox("Folder where your bank statements are downloaded", "Configuration", My.Settings.importdir1)
+        If dir1 = "" Then Exit Sub
+        If Not Directory.Exists(dir1) Then
+            MsgBox("The folder " & dir1 & " does not exist.", MsgBoxStyle.Information, "Information")
+            Exit Sub
+        End If
+        My.Settings.importdir1 = dir1
+        My.Settings.Save()
+        MsgBox("Download folder set to " & dir1, MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+        Dim key1 As String = InputBox("Enter your licence key", "Activate Software")
+        If key1 = "" Then Exit Sub
+        If activate1(key1) Then
+            MsgBox("Thank you. The software is activated.", MsgBoxStyle.Information, "Information")
+        Else
+            MsgBox("The licence key is not valid. The software is not activated.", MsgBoxStyle.Information, "Information")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the key in license1 only when cedition1.checkedition passes it. A key that it cannot
+    ''' decrypt fails too.
+    ''' </summary>
+    Public Function activate1(ByVal key1 As String) As Boolean
+        Dim ce1 As New cedition1
+        Dim ok1 As Boolean = False
+        Try
+            ok1 = ce1.checkedition(key1)
+        Catch ex As Exception
+
+        End Try
+        If ok1 Then
+            My.Settings.license1 = key1
+            My.Settings.Save()
+        End If
+        Return ok1
+    End Function
+
+    ''' <summary>
+    ''' Asks for the start and end of the period; False, after a message, unless both are dates.
+    ''' </summary>
+    Private Function askperiod1(ByVal title1 As String, ByRef dt1 As Date, ByRef dt2 As Date) As Boolean
+        Dim a1 As String = InputBox("Start date of the period", title1, New Date(Now.Year, 1, 1).ToShortDateString)
+        Dim a2 As String = InputBox("End date of the period", title1, New Date(Now.Year, 12, 31).ToShortDateString)
+        If Not (IsDate(a1) And IsDate(a2)) Then
+            MsgBox("Please enter the start and end dates of the period.", MsgBoxStyle.Information, "Information")
+            Return False
+        End If
+        dt1 = CDate(a1)
+        dt2 = CDate(a2)
+        Return True
+    End Function
+
+    Private Sub EstimatedVsActualsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EstimatedVsActualsToolStripMenuItem.Click
+        Dim dt1, dt2 As Date
+        If Not askperiod1("Saving Goal - Estimated vs Actuals", dt1, dt2) Then Exit Sub
+        Dim sg1 As New savinggoal1
+        MsgBox(sg1.estimated1(dt1, dt2), MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub ProjectedSavingsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProjectedSavingsToolStripMenuItem.Click
+        Dim dt1, dt2 As Date
+        If Not askperiod1("Saving Goal - Projected Savings", dt1, dt2) Then Exit Sub
+        Dim sg1 As New savinggoal1
+        MsgBox(sg1.projected1(dt1, dt2, Now.Date), MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub ReviewMyPlanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReviewMyPlanToolStripMenuItem.Click
+        Dim dt1, dt2 As Date
+        If Not askperiod1("Review My Plan", dt1, dt2) Then Exit Sub
+        Dim sg1 As New savinggoal1
+        MsgBox(sg1.reviewplan1(dt1, dt2), MsgBoxStyle.Information, "Information")
+    End Sub
+
+    ''' <summary>
+    ''' Asks for each figure in turn. An answer that is empty or not a number stops with a message
+    ''' and gives Nothing.
+    ''' </summary>
+    Private Function askfigures1(ByVal title1 As String, ByVal ParamArray prompts() As String) As Double()
+        Dim figures1(prompts.Length - 1) As Double
+        For i As Integer = 0 To prompts.Length - 1
+            Dim a1 As String = InputBox(prompts(i), title1)
+            If Not IsNumeric(a1) Then
+                MsgBox(prompts(i) & ": please enter a number.", MsgBoxStyle.Information, "Information")
+                Return Nothing
+            End If
+            figures1(i) = CDbl(a1)
+        Next
+        Return figures1
+    End Function
+
+    Private Sub MySavingsCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MySavingsCalculatorToolStripMenuItem.Click
+        Dim f1() As Double = askfigures1("My Savings Calculator", "Monthly saving", "Yearly interest rate (%)", "Years")
+        If f1 Is Nothing Then Exit Sub
+        Dim c1 As New calculators1
+        MsgBox("Your savings after " & f1(2) & " years: " & Format(c1.savings1(f1(0), f1(1), f1(2)), "0.00"), MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub MyTargetInvestmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyTargetInvestmentToolStripMenuItem.Click
+        Dim f1() As Double = askfigures1("My Target Investment", "Target amount", "Yearly return (%)", "Years")
+        If f1 Is Nothing Then Exit Sub
+        Dim c1 As New calculators1
+        MsgBox("Invest " & Format(c1.target1(f1(0), f1(1), f1(2)), "0.00") & " every month to reach " & Format(f1(0), "0.00") & " in " & f1(2) & " years.", MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub MyRetirementPlanningToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyRetirementPlanningToolStripMenuItem.Click
+        Dim f1() As Double = askfigures1("My Retirement Planning", "Your age", "Retirement age", "Life expectancy (age)", "Monthly expenses today", "Yearly inflation (%)", "Yearly return on your savings (%)")
+        If f1 Is Nothing Then Exit Sub
+        Dim c1 As New calculators1
+        Dim corpus1 As Double = c1.retirement1(f1(0), f1(1), f1(2), f1(3), f1(4))
+        MsgBox("You need " & Format(corpus1, "0.00") & " at retirement. Save " & Format(c1.target1(corpus1, f1(5), f1(1) - f1(0)), "0.00") & " every month until then.", MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+        Dim f1() As Double = askfigures1("EMI Calculator", "Loan amount", "Yearly interest rate (%)", "Months")
+        If f1 Is Nothing Then Exit Sub
+        Dim c1 As New calculators1
+        MsgBox("Your EMI: " & Format(c1.emi1(f1(0), f1(1), f1(2)), "0.00"), MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub DebtFreeCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DebtFreeCalculatorToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub AmountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountToolStripMenuItem.Click
+        Dim f1() As Double = askfigures1("Debt Free Calculator", "Debt", "Yearly interest rate (%)", "Months to be debt free")
+        If f1 Is Nothing Then Exit Sub
+        Dim c1 As New calculators1
+        MsgBox("Pay " & Format(c1.emi1(f1(0), f1(1), f1(2)), "0.00") & " every month to be debt free in " & f1(2) & " months.", MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub MonthsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MonthsToolStripMenuItem.Click
+        Dim f1() As Double = askfigures1("Debt Free Calculator", "Debt", "Yearly interest rate (%)", "Monthly payment")
+        If f1 Is Nothing Then Exit Sub
+        Dim c1 As New calculators1
+        Dim m1 As Double = c1.months1(f1(0), f1(1), f1(2))
+        If Double.IsInfinity(m1) Then
+            MsgBox("Your monthly payment does not cover the interest: you will not be debt free.", MsgBoxStyle.Information, "Information")
+        Else
+            MsgBox("You will be debt free in " & m1 & " months.", MsgBoxStyle.Information, "Information")
+        End If
+    End Sub
+
+    Private Sub EstimateNetWorthToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EstimateNetWorthToolStripMenuItem.Click
+        Dim dw1 As New DatabaseWriter
+        dw1.loadtbl1()
+        Dim c1 As New calculators1
+        MsgBox("Your estimated net worth (account balances and present value of your stocks): " & Format(c1.networth1(), "0.00"), MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub PrintPreviewToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripButton.Click
+        Dim f1 As Form = Me.ActiveMdiChild
+        If f1 Is Nothing Then
+            MsgBox("Open a screen to preview it.", MsgBoxStyle.Information, "Information")
+            Exit Sub
+        End If
+        Dim bmp1 As New Bitmap(f1.Width, f1.Height)
+        f1.DrawToBitmap(bmp1, New Rectangle(0, 0, f1.Width, f1.Height))
+        Dim pd1 As New Printing.PrintDocument
+        ' The screen is drawn at the top left margin, shrunk to fit the page when it is larger.
+        AddHandler pd1.PrintPage, Sub(s As Object, ev As Printing.PrintPageEventArgs)
+                                      Dim k1 As Double = Math.Min(1, Math.Min(ev.MarginBounds.Width / bmp1.Width, ev.MarginBounds.Height / bmp1.Height))
+                                      ev.Graphics.DrawImage(bmp1, ev.MarginBounds.X, ev.MarginBounds.Y, CInt(bmp1.Width * k1), CInt(bmp1.Height * k1))
+                                  End Sub
+        Dim pp1 As New PrintPreviewDialog
+        pp1.Document = pd1
+        pp1.ShowDialog()
+    End Sub
+
+    Private Sub AddFixedDepositsAndInvestmentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFixedDepositsAndInvestmentsToolStripMenuItem.Click, ViewFixedDepositsAndInvestmentsToolStripMenuItem.Click
+        Dim st22 As String
+        st22 = "Fixed Deposits and Investments is not available in this edition."
+        st22 = st22 + vbNewLine + "You can keep your stocks under My Stocks and your other assets under Capital Assets."
+        MsgBox(st22, MsgBoxStyle.Information, "Information")
+    End Sub
+
+    Private Sub FamilyFinancePlanningToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FamilyFinancePlanningToolStripMenuItem.Click
+        Dim st22 As String
+        st22 = "Family Finance Planning is not available in this edition."
+        st22 = st22 + vbNewLine + "You can keep your family's details under Planning > My Family and plan incomes and expenses under Planning > Future Transactions."
+        MsgBox(st22, MsgBoxStyle.Information, "Information")
+    End Sub
 End Class
 Public Class qifall1
     ''' <summary>
