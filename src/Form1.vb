@@ -814,6 +814,10 @@ Partial Public Class MDIParent1
             MsgBox("Open a screen to preview it.", MsgBoxStyle.Information, "Information")
             Exit Sub
         End If
+        If Printing.PrinterSettings.InstalledPrinters.Count = 0 Then
+            MsgBox("No printer is installed. Install a printer to preview and print this screen.", MsgBoxStyle.Information, "Information")
+            Exit Sub
+        End If
         Dim bmp1 As New Bitmap(f1.Width, f1.Height)
         f1.DrawToBitmap(bmp1, New Rectangle(0, 0, f1.Width, f1.Height))
         Dim pd1 As New Printing.PrintDocument
