@@ -11,4 +11,6 @@ if [ -z "$DISPLAY" ]; then
   Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   export DISPLAY=:99
   sleep 1
+  # A window manager, so that the main window opens maximized as on a desktop.
+  if command -v openbox >/dev/null; then openbox >/dev/null 2>&1 & fi
 fi
