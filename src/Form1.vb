@@ -642,6 +642,104 @@ Partial Public Class MDIParent1
         affordall1.MdiParent = Me
         affordall1.Show()
     End Sub
+
+    Private Sub DeleteAllTransactionsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteAllTransactionsToolStripMenuItem1.Click
+        If MsgBox("Delete all transactions?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Information") = MsgBoxResult.Yes Then
+            Dim obj As New TransactionManager
+            obj.insertdata1("Delete from tr1")
+            MsgBox("All Transactions Deleted", MsgBoxStyle.Information, "Information")
+        End If
+    End Sub
+
+    Private Sub FutureTransactionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FutureTransactionsToolStripMenuItem.Click, ShortTermPlanningToolStripMenuItem.Click
+        Try
+            futuretr1.Close()
+        Catch ex As Exception
+
+        End Try
+        futuretr1.MdiParent = Me
+        futuretr1.Show()
+    End Sub
+
+    Private Sub OneTimePaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OneTimePaymentToolStripMenuItem.Click
+        Try
+            bills1.Close()
+        Catch ex As Exception
+
+        End Try
+        bills1.MdiParent = Me
+        bills1.Show()
+    End Sub
+
+    Private Sub RecurringPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecurringPaymentToolStripMenuItem.Click
+        Try
+            billsr11.Close()
+        Catch ex As Exception
+
+        End Try
+        billsr11.MdiParent = Me
+        billsr11.Show()
+    End Sub
+
+    Private Sub NewExpenseReportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewExpenseReportToolStripMenuItem.Click
+        Try
+            newexrep1.Close()
+        Catch ex As Exception
+
+        End Try
+        newexrep1.MdiParent = Me
+        newexrep1.Show()
+    End Sub
+
+    Private Sub ImportTransactionsToExpenseReportToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportTransactionsToExpenseReportToolStripMenuItem1.Click
+        Try
+            importexrep1.Close()
+        Catch ex As Exception
+
+        End Try
+        importexrep1.MdiParent = Me
+        importexrep1.Show()
+    End Sub
+
+    Private Sub MergeOrSplitTransactionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MergeOrSplitTransactionsToolStripMenuItem.Click
+        Try
+            mergesplit1.Close()
+        Catch ex As Exception
+
+        End Try
+        mergesplit1.MdiParent = Me
+        mergesplit1.Show()
+    End Sub
+
+    Private Sub OFXFormatToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OFXFormatToolStripMenuItem.Click
+        Try
+            ofximport1.Close()
+        Catch ex As Exception
+
+        End Try
+        ofximport1.MdiParent = Me
+        ofximport1.Show()
+    End Sub
+
+    Private Sub ViewAndManageMyStatementsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewAndManageMyStatementsToolStripMenuItem.Click
+        Try
+            statements1.Close()
+        Catch ex As Exception
+
+        End Try
+        statements1.MdiParent = Me
+        statements1.Show()
+    End Sub
+
+    Private Sub AddRulesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddRulesToolStripMenuItem.Click
+        Try
+            essentialsadd1.Close()
+        Catch ex As Exception
+
+        End Try
+        essentialsadd1.MdiParent = Me
+        essentialsadd1.Show()
+    End Sub
 End Class
 Public Class qifall1
     ''' <summary>
