@@ -1,12 +1,23 @@
 Public Class billsr11
-    Private Sub billsr11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Fills billsr1 with the grid unbound: under Mono a bound grid whose list is cleared and
+    ''' filled again keeps only its new row (the list's position change adds a row before the
+    ''' grid has rebuilt its rows).
+    ''' </summary>
+    Private Sub fill1()
+        Me.DataGridView1.DataSource = Nothing
         Me.Billsr1TableAdapter.Fill(Me.DataSet1.billsr1)
+        Me.DataGridView1.DataSource = Me.Billsr1BindingSource
+    End Sub
+
+    Private Sub billsr11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Me.Billsr1TableAdapter.Update(Me.DataSet1.billsr1)
-            Me.Billsr1TableAdapter.Fill(Me.DataSet1.billsr1)
+            fill1()
             MsgBox("Recurring Payments Updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("error connecting to database. " & ex.Message, MsgBoxStyle.Information, "Information")

@@ -1,6 +1,17 @@
 Public Class futuretr1
-    Private Sub futuretr1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Fills tr11 with the grid unbound: under Mono a bound grid whose list is cleared and
+    ''' filled again keeps only its new row (the list's position change adds a row before the
+    ''' grid has rebuilt its rows).
+    ''' </summary>
+    Private Sub fill1()
+        Me.DataGridView1.DataSource = Nothing
         Me.Tr11TableAdapter.Fill(Me.DataSet1.tr11)
+        Me.DataGridView1.DataSource = Me.Tr11BindingSource
+    End Sub
+
+    Private Sub futuretr1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -9,7 +20,7 @@ Public Class futuretr1
             ' The rules give the planned rows their category, tax description and essentials.
             Dim obj As New TransactionManager
             obj.update1()
-            Me.Tr11TableAdapter.Fill(Me.DataSet1.tr11)
+            fill1()
             MsgBox("Future Transactions Updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("error connecting to database. " & ex.Message, MsgBoxStyle.Information, "Information")
@@ -21,7 +32,7 @@ Public Class futuretr1
         If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
             Dim obj As New TransactionManager
             obj.deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(5).Value))
-            Me.Tr11TableAdapter.Fill(Me.DataSet1.tr11)
+            fill1()
         End If
     End Sub
 

@@ -1,12 +1,23 @@
 Public Class newexrep1
-    Private Sub newexrep1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    ''' <summary>
+    ''' Fills tbletr1 with the grid unbound: under Mono a bound grid whose list is cleared and
+    ''' filled again keeps only its new row (the list's position change adds a row before the
+    ''' grid has rebuilt its rows).
+    ''' </summary>
+    Private Sub fill1()
+        Me.DataGridView1.DataSource = Nothing
         Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
+        Me.DataGridView1.DataSource = Me.Tbletr1BindingSource
+    End Sub
+
+    Private Sub newexrep1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             Me.Tbletr1TableAdapter.Update(Me.DataSet1.tbletr1)
-            Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
+            fill1()
             MsgBox("Expense Reports Updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("error connecting to database. " & ex.Message, MsgBoxStyle.Information, "Information")

@@ -36,7 +36,7 @@ Public Class ofximport1
         Catch ex As Exception
 
         End Try
-        transall1.MdiParent = MDIParent1
+        transall1.MdiParent = Me.MdiParent
         transall1.Show()
     End Sub
 
