@@ -1,8 +1,8 @@
 Public Class bills1
     ''' <summary>
-    ''' Fills billesotf1 with the grid unbound: under Mono a bound grid whose list is cleared and
-    ''' filled again keeps only its new row (the list's position change adds a row before the
-    ''' grid has rebuilt its rows).
+    ''' Fills billesotf1 with the grid unbound. Under Mono a bound grid mishandles rows added to its
+    ''' list while it is bound: the list's position change reaches the grid before the row does,
+    ''' so the grid adds blank rows of its own and loses the real ones.
     ''' </summary>
     Private Sub fill1()
         Me.DataGridView1.DataSource = Nothing
@@ -16,6 +16,7 @@ Public Class bills1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            Me.Billesotf1BindingSource.EndEdit()
             Me.Billesotf1TableAdapter.Update(Me.DataSet1.billesotf1)
             fill1()
             MsgBox("One Time Payments Updated", MsgBoxStyle.Information, "Information")
@@ -24,12 +25,20 @@ Public Class bills1
         End Try
     End Sub
 
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        ' A blank row to fill in, added with the grid unbound for the reason given at fill1.
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataSet1.billesotf1.Rows.Add(Me.DataSet1.billesotf1.NewRow())
+        Me.DataGridView1.DataSource = Me.Billesotf1BindingSource
+    End Sub
+
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' Column 4 is the Delete button. The row goes through the TableAdapter's DeleteCommand.
-        If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
+        If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 Then
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Billesotf1TableAdapter.Update(row1)
+            fill1()
         End If
     End Sub
 

@@ -28,6 +28,7 @@ Partial Class futuretr1
         Me.DataSet1 = New calnevel.DataSet1()
         Me.Tr11TableAdapter = New calnevel.DataSet1TableAdapters.tr11TableAdapter()
         Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel()
         Me.PayeeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -43,6 +44,7 @@ Partial Class futuretr1
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AllowUserToDeleteRows = False
         Me.DataGridView1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or (System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right)), System.Windows.Forms.AnchorStyles)
@@ -81,6 +83,16 @@ Partial Class futuretr1
         Me.Button1.TabIndex = 1
         Me.Button1.Text = "Update"
         Me.Button1.UseVisualStyleBackColor = True
+        '
+        'Button2
+        '
+        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Button2.Location = New System.Drawing.Point(361, 326)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(122, 21)
+        Me.Button2.TabIndex = 3
+        Me.Button2.Text = "Add"
+        Me.Button2.UseVisualStyleBackColor = True
         '
         'LinkLabel1
         '
@@ -146,6 +158,7 @@ Partial Class futuretr1
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(627, 356)
         Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DataGridView1)
         Me.Font = New System.Drawing.Font("Calibri", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -163,6 +176,7 @@ Partial Class futuretr1
     Friend WithEvents Tr11BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Tr11TableAdapter As calnevel.DataSet1TableAdapters.tr11TableAdapter
     Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents PayeeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

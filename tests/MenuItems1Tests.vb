@@ -44,6 +44,15 @@ Public Class MenuItems1Tests
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
+    ''' <summary>Add, then the new row's cells as the user types them.</summary>
+    Private Shared Sub AddRow(ByVal add As Button, ByVal grid As DataGridView, ByVal ParamArray values() As Object)
+        add.PerformClick()
+        Dim r As DataGridViewRow = grid.Rows(grid.Rows.Count - 1)
+        For i As Integer = 0 To values.Length - 1
+            r.Cells(i).Value = values(i)
+        Next
+    End Sub
+
     Private Shared Sub SelectRows(ByVal grid As DataGridView, ByVal ParamArray payees() As String)
         grid.ClearSelection()
         For Each r As DataGridViewRow In grid.Rows
@@ -72,11 +81,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.ShortTermPlanningToolStripMenuItem.PerformClick()
         Dim ft As calnevel.futuretr1 = Child(Of calnevel.futuretr1)(f)
-        Dim r As DataRow = ft.DataSet1.tr11.NewRow()
-        r("payee") = "Rent"
-        r("date") = #3/1/2030#
-        r("amount") = 900
-        ft.DataSet1.tr11.Rows.Add(r)
+        AddRow(ft.Button2, ft.DataGridView1, "Rent", #3/1/2030#, 900)
         ft.Button1.PerformClick()
         Dim dt As DataTable = Rows("select payee, category, amount from tr11")
         Harness.Same(1, dt.Rows.Count, "planned row saved")
@@ -89,11 +94,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.OneTimePaymentToolStripMenuItem.PerformClick()
         Dim b1 As calnevel.bills1 = Child(Of calnevel.bills1)(f)
-        Dim r As DataRow = b1.DataSet1.billesotf1.NewRow()
-        r("payee") = "Power"
-        r("billdate") = #2/10/2030#
-        r("amount") = 80
-        b1.DataSet1.billesotf1.Rows.Add(r)
+        AddRow(b1.Button2, b1.DataGridView1, "Power", #2/10/2030#, 80)
         b1.Button1.PerformClick()
         Harness.Same("Power", Rows("select payee from billesotf1").Rows(0)(0), "one time payment saved")
         ClickCell(b1.DataGridView1, 4, 0)
@@ -101,10 +102,7 @@ Public Class MenuItems1Tests
 
         f.RecurringPaymentToolStripMenuItem.PerformClick()
         Dim b2 As calnevel.billsr11 = Child(Of calnevel.billsr11)(f)
-        r = b2.DataSet1.billsr1.NewRow()
-        r("payee") = "Phone"
-        r("day") = 5
-        b2.DataSet1.billsr1.Rows.Add(r)
+        AddRow(b2.Button2, b2.DataGridView1, "Phone", 5)
         b2.Button1.PerformClick()
         Harness.Same(5, Rows("select day from billsr1 where payee='Phone'").Rows(0)(0), "recurring payment saved")
         ClickCell(b2.DataGridView1, 3, 0)
@@ -117,9 +115,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.NewExpenseReportToolStripMenuItem.PerformClick()
         Dim n1 As calnevel.newexrep1 = Child(Of calnevel.newexrep1)(f)
-        Dim r As DataRow = n1.DataSet1.tbletr1.NewRow()
-        r("name1") = "Trip"
-        n1.DataSet1.tbletr1.Rows.Add(r)
+        AddRow(n1.Button2, n1.DataGridView1, "Trip")
         n1.Button1.PerformClick()
         Harness.Same("Trip", Rows("select name1 from tbletr1").Rows(0)(0), "report name saved")
 
