@@ -61,7 +61,8 @@ Partial Class essentialsadd1
         'Button1
         '
         Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button1.UseVisualStyleBackColor = False
         Me.Button1.Text = "Update"
         Me.Button1.Location = New System.Drawing.Point(345, 380)
         Me.Button1.Name = "Button1"
@@ -71,7 +72,8 @@ Partial Class essentialsadd1
         'Button2
         '
         Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button2.UseVisualStyleBackColor = False
         Me.Button2.Text = "Select All"
         Me.Button2.Location = New System.Drawing.Point(13, 380)
         Me.Button2.Name = "Button2"
@@ -81,7 +83,8 @@ Partial Class essentialsadd1
         'Button3
         '
         Me.Button3.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Button3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button3.UseVisualStyleBackColor = False
         Me.Button3.Text = "Clear All"
         Me.Button3.Location = New System.Drawing.Point(120, 380)
         Me.Button3.Name = "Button3"

@@ -9,7 +9,9 @@ Public Class importexrep1
         End If
         Dim obj1 As New TransactionManager
         obj1.LoadDataGridView(DataGridView1, "Select id, date, payee, category, amount, credit1, accounts1 from tr1 order by date")
-        DataGridView1.ClearSelection()
+        For Each c As DataGridViewColumn In DataGridView1.Columns
+            c.ReadOnly = c IsNot Column1
+        Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -17,7 +19,9 @@ Public Class importexrep1
             MsgBox("Please select an Expense Report", MsgBoxStyle.Information, "Information")
             Exit Sub
         End If
-        If DataGridView1.SelectedRows.Count = 0 Then
+        DataGridView1.EndEdit()
+        Dim rows1 As List(Of DataGridViewRow) = DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) x.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(x.Cells(Column1.Index).Value)).ToList()
+        If rows1.Count = 0 Then
             MsgBox("Please select the transactions to add", MsgBoxStyle.Information, "Information")
             Exit Sub
         End If
@@ -26,7 +30,7 @@ Public Class importexrep1
             c1.Open()
             Dim sc1 As New SqlServerCe.SqlCeCommand
             sc1.Connection = c1
-            For Each row1 As DataGridViewRow In DataGridView1.SelectedRows
+            For Each row1 As DataGridViewRow In rows1
                 sc1.Parameters.Clear()
                 sc1.Parameters.AddWithValue("@etr1", ComboBox1.Text)
                 sc1.Parameters.AddWithValue("@trid1", CInt(row1.Cells("id").Value))
@@ -38,7 +42,9 @@ Public Class importexrep1
             Next
             c1.Close()
         End Using
-        MsgBox(DataGridView1.SelectedRows.Count & " Transactions added to " & ComboBox1.Text, MsgBoxStyle.Information, "Information")
-        DataGridView1.ClearSelection()
+        MsgBox(rows1.Count & " Transactions added to " & ComboBox1.Text, MsgBoxStyle.Information, "Information")
+        For Each row1 As DataGridViewRow In rows1
+            row1.Cells(Column1.Index).Value = False
+        Next
     End Sub
 End Class

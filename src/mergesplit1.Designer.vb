@@ -28,6 +28,7 @@ Partial Class mergesplit1
         Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
+        Me.Column1 = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.ComboBox1 = New System.Windows.Forms.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -81,7 +82,8 @@ Partial Class mergesplit1
         Me.Button1.Size = New System.Drawing.Size(122, 23)
         Me.Button1.TabIndex = 4
         Me.Button1.Text = "Show Transactions"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button1.UseVisualStyleBackColor = False
         '
         'DataGridView1
         '
@@ -93,9 +95,8 @@ Partial Class mergesplit1
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(13, 45)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.ReadOnly = True
+        Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Column1})
         Me.DataGridView1.RowHeadersVisible = False
-        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView1.Size = New System.Drawing.Size(652, 280)
         Me.DataGridView1.TabIndex = 5
         '
@@ -162,7 +163,8 @@ Partial Class mergesplit1
         Me.Button2.Size = New System.Drawing.Size(122, 23)
         Me.Button2.TabIndex = 12
         Me.Button2.Text = "Confirm Split"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button2.UseVisualStyleBackColor = False
         '
         'Button3
         '
@@ -172,7 +174,8 @@ Partial Class mergesplit1
         Me.Button3.Size = New System.Drawing.Size(122, 23)
         Me.Button3.TabIndex = 13
         Me.Button3.Text = "Confirm Merge"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Button3.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button3.UseVisualStyleBackColor = False
         '
         'LinkLabel1
         '
@@ -184,6 +187,11 @@ Partial Class mergesplit1
         Me.LinkLabel1.TabIndex = 14
         Me.LinkLabel1.TabStop = True
         Me.LinkLabel1.Text = "How do I?"
+        '
+        'Column1
+        '
+        Me.Column1.HeaderText = "Select"
+        Me.Column1.Name = "Column1"
         '
         'mergesplit1
         '
@@ -220,6 +228,7 @@ Partial Class mergesplit1
     Friend WithEvents DateTimePicker2 As System.Windows.Forms.DateTimePicker
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Column1 As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label4 As System.Windows.Forms.Label

@@ -23,8 +23,18 @@ Public Class mergesplit1
         ' LoadDataGridView takes no parameters, so the date range filters the loaded rows.
         CType(DataGridView1.DataSource, DataTable).DefaultView.RowFilter = String.Format(System.Globalization.CultureInfo.InvariantCulture, _
             "date >= #{0:MM/dd/yyyy}# and date < #{1:MM/dd/yyyy}#", DateTimePicker1.Value.Date, DateTimePicker2.Value.Date.AddDays(1))
-        DataGridView1.ClearSelection()
+        For Each c As DataGridViewColumn In DataGridView1.Columns
+            c.ReadOnly = c IsNot Column1
+        Next
     End Sub
+
+    ''' <summary>
+    ''' The rows whose Select box is checked.
+    ''' </summary>
+    Private Function chosen1() As List(Of DataGridViewRow)
+        DataGridView1.EndEdit()
+        Return DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) x.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(x.Cells(Column1.Index).Value)).ToList()
+    End Function
 
     Private Function value1(ByVal row1 As DataGridViewRow, ByVal column1 As String) As Double
         If IsDBNull(row1.Cells(column1).Value) Then Return 0
@@ -49,8 +59,8 @@ Public Class mergesplit1
     ''' <summary>
     ''' Only expenses can be merged or split: a row with a credit, or without an expense, stops it.
     ''' </summary>
-    Private Function checkrows1() As Boolean
-        For Each row1 As DataGridViewRow In DataGridView1.SelectedRows
+    Private Function checkrows1(ByVal rows1 As List(Of DataGridViewRow)) As Boolean
+        For Each row1 As DataGridViewRow In rows1
             If value1(row1, "credit1") <> 0 Or value1(row1, "amount") <= 0 Then
                 MsgBox("Merge or split does not work for credit amounts", MsgBoxStyle.Information, "Information")
                 Return False
@@ -68,12 +78,13 @@ Public Class mergesplit1
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        If DataGridView1.SelectedRows.Count <> 1 Then
+        Dim rows1 As List(Of DataGridViewRow) = chosen1()
+        If rows1.Count <> 1 Then
             MsgBox("Please select one transaction to split", MsgBoxStyle.Information, "Information")
             Exit Sub
         End If
-        If Not checkrows1() Then Exit Sub
-        Dim row1 As DataGridViewRow = DataGridView1.SelectedRows(0)
+        If Not checkrows1(rows1) Then Exit Sub
+        Dim row1 As DataGridViewRow = rows1(0)
         Dim amount1 As Double = value1(row1, "amount")
         If Not IsNumeric(TextBox1.Text) OrElse CDbl(TextBox1.Text) <= 0 OrElse CDbl(TextBox1.Text) >= amount1 Then
             MsgBox("Split amount must be more than 0 and less than the transaction amount", MsgBoxStyle.Information, "Information")
@@ -90,21 +101,22 @@ Public Class mergesplit1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        If DataGridView1.SelectedRows.Count < 2 Then
+        Dim rows1 As List(Of DataGridViewRow) = chosen1()
+        If rows1.Count < 2 Then
             MsgBox("Please select two or more transactions to merge", MsgBoxStyle.Information, "Information")
             Exit Sub
         End If
-        If Not checkrows1() Then Exit Sub
+        If Not checkrows1(rows1) Then Exit Sub
         ' One expense of the chosen vendor and date replaces the selected ones, in the account of
         ' the first of them.
         Dim total1 As Double = 0
-        For Each row1 As DataGridViewRow In DataGridView1.SelectedRows
+        For Each row1 As DataGridViewRow In rows1
             total1 = total1 + value1(row1, "amount")
         Next
         runsql1("Insert into tr1 (payee,date,amount,credit1,accounts1) values(@p0,@p1,@p2,@p3,@p4)", _
-                Trim(ComboBox1.Text), DateTimePicker3.Value.Date, total1, 0, DataGridView1.SelectedRows(0).Cells("accounts1").Value.ToString())
+                Trim(ComboBox1.Text), DateTimePicker3.Value.Date, total1, 0, rows1(0).Cells("accounts1").Value.ToString())
         Dim obj As New TransactionManager
-        For Each row1 As DataGridViewRow In DataGridView1.SelectedRows
+        For Each row1 As DataGridViewRow In rows1
             obj.deletecol(CInt(row1.Cells("id").Value))
         Next
         obj.updateall()

@@ -79,7 +79,8 @@ Partial Class newexrep1
         Me.Button1.Size = New System.Drawing.Size(122, 21)
         Me.Button1.TabIndex = 1
         Me.Button1.Text = "Update"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button1.UseVisualStyleBackColor = False
         '
         'Button2
         '
@@ -89,7 +90,8 @@ Partial Class newexrep1
         Me.Button2.Size = New System.Drawing.Size(122, 21)
         Me.Button2.TabIndex = 3
         Me.Button2.Text = "Add"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button2.UseVisualStyleBackColor = False
         '
         'Name1DataGridViewTextBoxColumn
         '

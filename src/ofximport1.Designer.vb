@@ -48,7 +48,8 @@ Partial Class ofximport1
         '
         'Button1
         '
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button1.UseVisualStyleBackColor = False
         Me.Button1.Text = "Browse"
         Me.Button1.Location = New System.Drawing.Point(370, 12)
         Me.Button1.Name = "Button1"
@@ -75,7 +76,8 @@ Partial Class ofximport1
         '
         'Button2
         '
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Button2.UseVisualStyleBackColor = False
         Me.Button2.Text = "Import"
         Me.Button2.Location = New System.Drawing.Point(370, 90)
         Me.Button2.Name = "Button2"

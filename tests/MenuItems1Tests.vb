@@ -53,10 +53,10 @@ Public Class MenuItems1Tests
         Next
     End Sub
 
+    ''' <summary>Checks the Select box (the first column) of the rows of these payees only.</summary>
     Private Shared Sub SelectRows(ByVal grid As DataGridView, ByVal ParamArray payees() As String)
-        grid.ClearSelection()
         For Each r As DataGridViewRow In grid.Rows
-            If payees.Contains(r.Cells("payee").Value.ToString()) Then r.Selected = True
+            r.Cells(0).Value = payees.Contains(r.Cells("payee").Value.ToString())
         Next
     End Sub
 
