@@ -36,9 +36,9 @@ Public Class mergesplit1
         Return DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) x.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(x.Cells(Column1.Index).Value)).ToList()
     End Function
 
-    Private Function value1(ByVal row1 As DataGridViewRow, ByVal column1 As String) As Double
-        If IsDBNull(row1.Cells(column1).Value) Then Return 0
-        Return CDbl(row1.Cells(column1).Value)
+    Private Function value1(ByVal row1 As DataGridViewRow, ByVal name1 As String) As Double
+        If IsDBNull(row1.Cells(name1).Value) Then Return 0
+        Return CDbl(row1.Cells(name1).Value)
     End Function
 
     Private Sub runsql1(ByVal str1 As String, ByVal ParamArray values() As Object)

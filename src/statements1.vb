@@ -12,7 +12,6 @@ Public Class statements1
         obj.LoadDataGridView(DataGridView1, "Select id, date, payee, category, amount, credit1, accounts1 from tr1 order by date")
         ' LoadDataGridView takes no parameters, so the chosen account filters the loaded rows.
         CType(DataGridView1.DataSource, DataTable).DefaultView.RowFilter = "accounts1 = '" & Replace(ComboBox1.Text, "'", "''") & "'"
-        Column1.DisplayIndex = DataGridView1.Columns.Count - 1
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
