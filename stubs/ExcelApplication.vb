@@ -4,9 +4,6 @@
 ' here: Workbooks.Open(path), Worksheets(index), Cells(row, column).Value (read and set) and Quit.
 ' Workbooks (.xls and .xlsx) are read through ExcelDataReader; cells set by the program change only
 ' the copy in memory, as the program never saves the workbook.
-Imports System.IO
-Imports System.Runtime.InteropServices
-Imports ExcelDataReader
 
 Namespace Excel
 

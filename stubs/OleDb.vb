@@ -5,8 +5,6 @@
 ' program calls are here, and only the query "Select * from [Sheet1$]": the rows of the named sheet's
 ' used range, the first of them taken as column names when HDR is YES (Jet's default). The workbook
 ' (.xls or .xlsx) is read through ExcelDataReader; an empty cell reads as DBNull.
-Imports System.Data.Common
-Imports System.Text.RegularExpressions
 
 Namespace OleDb
 

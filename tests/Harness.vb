@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Runs every Public Sub whose name starts with "Test" in the public classes of this assembly,
 ''' each on an emptied database, and prints "N passed, N failed". Modal dialogs (MsgBox and

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' J1, J6, J11 and the menu wiring of MDIParent1 (src/Form1.vb).
 ''' </summary>

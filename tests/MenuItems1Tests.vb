@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' R5, R6, R8, R9, R12, R13, R14 and R17: the menu items of MDIParent1 that had no screen.
 ''' </summary>

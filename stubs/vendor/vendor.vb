@@ -34,11 +34,6 @@
 '               is deleted first)
 ' A and C are not reset between records, so give both in every record (A0 or C0 for the unused one).
 ' Example record:   D1/5/2014  /  A25.50  /  C0  /  MCoffee shop  /  ^   (one per line)
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
-Imports System.Threading
 
 Module VendorServer
     Private dataDir As String
