@@ -1097,7 +1097,7 @@ Public Class qifall1
     ''' record is written as it ends.
     ''' </summary>
     Public Sub readfile1(ByVal str1 As String, ByVal bank1 As String, ByVal accounts1 As String)
-        Dim accountname1 As String
+        Dim accountname1 As String = accounts1
         Dim emailaddress As String = ""
         Dim category1 As String
         Dim billpayee As String = ""

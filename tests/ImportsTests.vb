@@ -257,4 +257,15 @@ Public Class ImportsTests
         Harness.Same("ShopRent|250.00|0.00|3;Salary|0.00|300.00|4", String.Join(";", Rows("select payee, amount, credit1, fitid from tr1 order by id")), "tr1")
         Harness.Same("1000.00", String.Join(";", Rows("select balance from tbalances1")), "balance")
     End Sub
+
+    Public Sub TestQifWithoutOpeningBalanceUsesTheChosenAccount()
+        Sql("insert into tbalances1 (name1, type1, balance) values ('Wallet', 'Cash', 0)")
+        Main1().QIFFormatToolStripMenuItem.PerformClick()
+        Harness.Pump(50)
+        Dim f As calnevel.qifimport1 = calnevel.My.MyProject.Forms.qifimport1
+        f.ComboBox1.SelectedItem = "Wallet"
+        f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "imports", "cash.qif")
+        f.Button2.PerformClick()
+        Harness.Same("Tea|Wallet", String.Join(";", Rows("select payee, accounts1 from tr1")), "tr1")
+    End Sub
 End Class
