@@ -287,8 +287,8 @@ Partial Public Class MDIParent1
         sp1.loadtr11(My.Settings.profile)
         sp1.loadcategory1(My.Settings.profile)
         sp1.loadrules1(My.Settings.profile)
-        sp1.loadessentials1()
         sp1.loadtax1(My.Settings.profile)
+        sp1.ReloadTaxRecords(My.Settings.profile)
         MsgBox("Profile saved", MsgBoxStyle.Information, "Information")
     End Sub
 

@@ -88,6 +88,14 @@ Public Class deleteprofilesall1
             cmd1.ExecuteNonQuery()
             cmd1.CommandText = "Delete from sec1 where profile=@profile"
             cmd1.ExecuteNonQuery()
+            cmd1.CommandText = "Delete from tax where profile=@profile"
+            cmd1.ExecuteNonQuery()
+            cmd1.CommandText = "Delete from tax1 where profile=@profile"
+            cmd1.ExecuteNonQuery()
+            cmd1.CommandText = "Delete from tblassets1 where profiles1=@profile"
+            cmd1.ExecuteNonQuery()
+            cmd1.CommandText = "Delete from tblassetstr1 where profiles1=@profile"
+            cmd1.ExecuteNonQuery()
 
         End Using
     End Sub
@@ -104,9 +112,12 @@ Public Class deleteprofilesall1
             Exit Sub
         End If
         Dim s1 As New profilesall11
+        ' checkprofile sets My.Settings.profile to the name it checks; the profile in use is kept.
+        Dim profile0 As String = My.Settings.profile
         ' Rows are deleted only when checkprofile returns True for the selected name and the typed
         ' password.
         If s1.checkprofile(ComboBox1.SelectedItem.ToString, TextBox1.Text) Then
+            My.Settings.profile = profile0
             deleteprofiles1()
             MsgBox("Profile deleted", MsgBoxStyle.Information, "Information")
             ' Reloading drops the deleted profile from the list, and the same two-profile rule
@@ -121,6 +132,7 @@ Public Class deleteprofilesall1
                 Button1.Enabled = False
             End If
         Else
+            My.Settings.profile = profile0
             MsgBox("Invalid profile name and password", MsgBoxStyle.Information, "Information")
         End If
     End Sub
