@@ -87,7 +87,7 @@ Partial Class mergeprofile1
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(114, 118)
+        Me.TextBox3.Location = New System.Drawing.Point(145, 118)
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(100, 23)
         Me.TextBox3.TabIndex = 6
