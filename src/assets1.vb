@@ -1,24 +1,17 @@
 Public Class assets1
 
     Private Sub fill1()
-        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new row
-        ' takes them), so the grid is unbound while the table fills.
-        Me.DataGridView1.DataSource = Nothing
         Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
-        Me.DataGridView1.DataSource = Me.Tblassets1BindingSource
     End Sub
 
     Private Sub assets1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's DataGridView commits its new row as soon as it is clicked, before anything is
-        ' typed, so the table must take that empty row; the database still wants a name.
-        Me.DataSet1.tblassets1.name1Column.AllowDBNull = True
-        Me.DataSet1.tblassets1.descriptionColumn.AllowDBNull = True
-        Me.DataSet1.tblassets1.type1Column.AllowDBNull = True
+        grid1.newrow1(Me.DataGridView1)
         fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Tblassets1TableAdapter.Update(Me.DataSet1.tblassets1)
             fill1()
             MsgBox("Capital assets updated", MsgBoxStyle.Information, "Information")

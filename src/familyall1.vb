@@ -2,16 +2,14 @@ Public Class familyall1
     Private Sub familyall1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim obj As New sharesclass1
         obj.loadfamily1()
+        grid1.newrow1(Me.DataGridView1)
         
-        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new
-        ' row takes them), so the grid is unbound while the table fills.
-        Me.DataGridView1.DataSource = Nothing
         Me.Tblfam1TableAdapter.Fill(Me.DataSet1.tblfam1)
-        Me.DataGridView1.DataSource = Me.Tblfam1BindingSource
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Tblfam1TableAdapter.Update(Me.DataSet1.tblfam1)
             MsgBox("Family Members Added", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
@@ -22,17 +20,15 @@ Public Class familyall1
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         ' Column 4 is the Delete button, by the order of Columns.AddRange; cells 0 to 2 below are
-        ' name, relationship and birth date. Header clicks (row -1) and the blank new row are
+        ' name, relationship and birth date. Header clicks (row -1) and the blank row (grid1) are
         ' skipped.
-        If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
+        If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 AndAlso Not IsDBNull(DataGridView1.Rows(e.RowIndex).Cells(2).Value) Then
             Dim obj As New TransactionManager
             obj.deletefam1(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString(), _
                            DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString(), _
                            Convert.ToDateTime(DataGridView1.Rows(e.RowIndex).Cells(2).Value))
             ' ClearBeforeFill is set, so this reload also throws away any unsaved grid edits.
-            Me.DataGridView1.DataSource = Nothing
             Me.Tblfam1TableAdapter.Fill(Me.DataSet1.tblfam1)
-            Me.DataGridView1.DataSource = Me.Tblfam1BindingSource
         End If
     End Sub
 

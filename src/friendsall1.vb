@@ -3,21 +3,17 @@ Imports System.Data.SqlServerCe
 Public Class friendsall1
 
     Private Sub friendsall1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new
-        ' row takes them), so the grid is unbound while the table fills.
-        Me.DataGridView1.DataSource = Nothing
+        grid1.newrow1(Me.DataGridView1)
         Me.Friendsall1TableAdapter.Fill(Me.DataSet1.friendsall1)
-        Me.DataGridView1.DataSource = Me.Friendsall1BindingSource
 
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Friendsall1TableAdapter.Update(Me.DataSet1.friendsall1)
             ' Refill so the grid shows the rows as the database now holds them.
-            Me.DataGridView1.DataSource = Nothing
             Me.Friendsall1TableAdapter.Fill(Me.DataSet1.friendsall1)
-            Me.DataGridView1.DataSource = Me.Friendsall1BindingSource
             MsgBox("Buddy list updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Error updating buddy list.", MsgBoxStyle.Information, "Information")
@@ -47,9 +43,7 @@ Public Class friendsall1
                 ' click gives RowIndex -1, so Rows(-1) throws and the empty Catch ignores it.
                 deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
                 ' The refill clears the table first, so unsaved edits in the grid are lost.
-                Me.DataGridView1.DataSource = Nothing
                 Me.Friendsall1TableAdapter.Fill(Me.DataSet1.friendsall1)
-                Me.DataGridView1.DataSource = Me.Friendsall1BindingSource
             End If
 
 

@@ -1,19 +1,17 @@
 Public Class friendstradd1
 
     Private Sub fill1()
-        ' Mono's DataGridView loses rows added to an empty table it is bound to (its new row
-        ' takes them), so the grid is unbound while the table fills.
-        Me.DataGridView1.DataSource = Nothing
         Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
-        Me.DataGridView1.DataSource = Me.Friendstr1BindingSource
     End Sub
 
     Private Sub friendstradd1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        grid1.newrow1(Me.DataGridView1)
         fill1()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Friendstr1TableAdapter.Update(Me.DataSet1.friendstr1)
             fill1()
             MsgBox("Buddy transactions updated", MsgBoxStyle.Information, "Information")

@@ -27,6 +27,7 @@ Public Class shares1
         Catch ex As Exception
         End Try
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Securities1TableAdapter.Update(Me.DataSet1.securities1)
             ' The refill reloads the rows from the database; with ClearBeforeFill set, it replaces
             ' the table.
@@ -40,13 +41,10 @@ Public Class shares1
         ' Exchange names are loaded before securities so the Exchange combo column has its list
         ' when the rows bind.
         Me.Exchange1TableAdapter.Fill(Me.DataSet1.exchange1)
+        grid1.newrow1(Me.DataGridView1)
         Dim sharescls1 As New sharesclass1
         sharescls1.loadsec1()
-        ' Under Mono the grid takes the first row a fill adds for a row added on its new row,
-        ' and the rows then show wrongly; the new row is left out while the table fills.
-        DataGridView1.AllowUserToAddRows = False
         Me.Securities1TableAdapter.Fill(Me.DataSet1.securities1)
-        DataGridView1.AllowUserToAddRows = True
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -67,6 +65,7 @@ Public Class shares1
 
         End Try
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Securities1TableAdapter.Update(Me.DataSet1.securities1)
             Me.Securities1TableAdapter.Fill(Me.DataSet1.securities1)
         Catch ex As Exception
@@ -82,9 +81,7 @@ Public Class shares1
                 ' any unsaved grid edits. A header click gives row -1, which throws and is ignored
                 ' by the Catch.
                 spvcls1.deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString))
-                DataGridView1.AllowUserToAddRows = False
                 Me.Securities1TableAdapter.Fill(Me.DataSet1.securities1)
-                DataGridView1.AllowUserToAddRows = True
             End If
         Catch ex As Exception
 

@@ -1,14 +1,13 @@
 Public Class tax1
 
     Private Sub tax1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid drops rows filled while it shows its new row and fails when that row is
-        ' edited, so the grid has none.
-        Me.DataGridView1.AllowUserToAddRows = False
+        grid1.newrow1(Me.DataGridView1)
         Me.TaxTableAdapter.Fill(Me.DataSet1.tax)
 
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        grid1.end1(Me.DataGridView1)
         Me.TaxTableAdapter.Update(Me.DataSet1.tax)
         MsgBox("Tax details updated", MsgBoxStyle.Information, "Information")
 

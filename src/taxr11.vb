@@ -3,9 +3,7 @@ Imports System.Data.Sql
 Public Class taxr11
 
     Private Sub taxr11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono's grid drops rows filled while it shows its new row and fails when that row is
-        ' edited, so the grid has none.
-        Me.DataGridView1.AllowUserToAddRows = False
+        grid1.newrow1(Me.DataGridView1)
         Me.Tax1TableAdapter.Fill(Me.DataSet1.tax1)
 
     End Sub

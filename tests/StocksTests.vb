@@ -37,6 +37,7 @@ Public Class StocksTests
         AddLot(f, "INFY", 100, 1, 5, #1/2/2014#, 120.0F, 2.0F, #3/1/2014#)
         f.Button1.PerformClick()
         Harness.Same(2, Sql("select * from securities1").Rows.Count, "lots saved")
+        Harness.Pump(50)
         Harness.Same(3, f.DataGridView1.RowCount, "the two lots and the new row shown")
         m.ViewStocksToolStripMenuItem.PerformClick()
         Dim g As DataGridView = calnevel.My.MyProject.Forms.sharesall1.DataGridView1
@@ -47,6 +48,7 @@ Public Class StocksTests
         Dim row As Integer = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(8).Value = 5).Index
         Click(f.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(10, row))
         Harness.Same(10, Sql("select qty from securities1").Rows.Cast(Of DataRow).Single()(0), "sold lot deleted")
+        Harness.Pump(50)
         Harness.Same(2, f.DataGridView1.RowCount, "the lot left and the new row shown")
     End Sub
 

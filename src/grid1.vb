@@ -1,0 +1,41 @@
+''' <summary>
+''' Editable grids bound to a DataSet1 table through a BindingSource. Mono's DataGridView mishandles
+''' its own blank new row on a bound grid: a fill loses rows while it shows, a click on it commits an
+''' empty row and typing goes to grid rows that hold no data. So such a grid shows no new row of its
+''' own; its table keeps one blank row last for the user to type into (constraints are left to the
+''' database), and end1 drops the blank rows before an Update.
+''' </summary>
+Public Module grid1
+    ''' <summary>Called once in the form's Load, before its fill.</summary>
+    Public Sub newrow1(ByVal g As DataGridView)
+        Dim bs As BindingSource = g.DataSource
+        Dim t As DataTable = CType(bs.List, DataView).Table
+        g.AllowUserToAddRows = False
+        t.DataSet.EnforceConstraints = False
+        ' After each change of the list, once the code that made it has finished (a fill, an edit).
+        AddHandler bs.ListChanged, Sub(s, e) g.BeginInvoke(New MethodInvoker(Sub() last1(t)))
+    End Sub
+
+    Private Function blank1(ByVal r As DataRow) As Boolean
+        If r.RowState <> DataRowState.Added Then Return False
+        For Each c As DataColumn In r.Table.Columns
+            If Not c.AutoIncrement AndAlso Not r.IsNull(c) Then Return False
+        Next
+        Return True
+    End Function
+
+    Private Sub last1(ByVal t As DataTable)
+        If t.Rows.Count > 0 AndAlso blank1(t.Rows(t.Rows.Count - 1)) Then Exit Sub
+        t.Rows.Add(t.NewRow())
+    End Sub
+
+    ''' <summary>Before the form's Update: ends the edit in the grid and drops the blank rows.</summary>
+    Public Sub end1(ByVal g As DataGridView)
+        Dim bs As BindingSource = g.DataSource
+        g.EndEdit()
+        bs.EndEdit()
+        For Each r As DataRow In CType(bs.List, DataView).Table.Select("", "", DataViewRowState.Added)
+            If blank1(r) Then r.Delete()
+        Next
+    End Sub
+End Module
