@@ -1,35 +1,18 @@
 Public Class newexrep1
-    ''' <summary>
-    ''' Fills tbletr1 with the grid unbound. Under Mono a bound grid mishandles rows added to its
-    ''' list while it is bound: the list's position change reaches the grid before the row does,
-    ''' so the grid adds blank rows of its own and loses the real ones.
-    ''' </summary>
-    Private Sub fill1()
-        Me.DataGridView1.DataSource = Nothing
-        Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
-        Me.DataGridView1.DataSource = Me.Tbletr1BindingSource
-    End Sub
-
     Private Sub newexrep1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        fill1()
+        grid1.newrow1(Me.DataGridView1)
+        Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            Me.Tbletr1BindingSource.EndEdit()
+            grid1.end1(Me.DataGridView1)
             Me.Tbletr1TableAdapter.Update(Me.DataSet1.tbletr1)
-            fill1()
+            Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
             MsgBox("Expense Reports Updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("error connecting to database. " & ex.Message, MsgBoxStyle.Information, "Information")
         End Try
-    End Sub
-
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        ' A blank row to fill in, added with the grid unbound for the reason given at fill1.
-        Me.DataGridView1.DataSource = Nothing
-        Me.DataSet1.tbletr1.Rows.Add(Me.DataSet1.tbletr1.NewRow())
-        Me.DataGridView1.DataSource = Me.Tbletr1BindingSource
     End Sub
 
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
@@ -38,7 +21,7 @@ Public Class newexrep1
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Tbletr1TableAdapter.Update(row1)
-            fill1()
+            Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
         End If
     End Sub
 

@@ -42,12 +42,13 @@ Public Class MenuItems1Tests
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
-    ''' <summary>Add, then the new row's cells as the user types them.</summary>
-    Private Shared Sub AddRow(ByVal add As Button, ByVal grid As DataGridView, ByVal ParamArray values() As Object)
-        add.PerformClick()
-        Dim r As DataGridViewRow = grid.Rows(grid.Rows.Count - 1)
+    ''' <summary>Types the values into the cells of the blank last row (grid1), as GridTests does.</summary>
+    Private Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values() As String)
         For i As Integer = 0 To values.Length - 1
-            r.Cells(i).Value = values(i)
+            grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(i)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(i)
+            grid.NotifyCurrentCellDirty(True)
         Next
     End Sub
 
@@ -79,7 +80,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.ShortTermPlanningToolStripMenuItem.PerformClick()
         Dim ft As calnevel.futuretr1 = Child(Of calnevel.futuretr1)(f)
-        AddRow(ft.Button2, ft.DataGridView1, "Rent", #3/1/2030#, 900)
+        TypeRow(ft.DataGridView1, "Rent", "03/01/2030", "900")
         ft.Button1.PerformClick()
         Dim dt As DataTable = Rows("select payee, category, amount from tr11")
         Harness.Same(1, dt.Rows.Count, "planned row saved")
@@ -92,7 +93,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.OneTimePaymentToolStripMenuItem.PerformClick()
         Dim b1 As calnevel.bills1 = Child(Of calnevel.bills1)(f)
-        AddRow(b1.Button2, b1.DataGridView1, "Power", #2/10/2030#, 80)
+        TypeRow(b1.DataGridView1, "Power", "02/10/2030", "80")
         b1.Button1.PerformClick()
         Harness.Same("Power", Rows("select payee from billesotf1").Rows(0)(0), "one time payment saved")
         ClickCell(b1.DataGridView1, 4, 0)
@@ -100,7 +101,7 @@ Public Class MenuItems1Tests
 
         f.RecurringPaymentToolStripMenuItem.PerformClick()
         Dim b2 As calnevel.billsr11 = Child(Of calnevel.billsr11)(f)
-        AddRow(b2.Button2, b2.DataGridView1, "Phone", 5)
+        TypeRow(b2.DataGridView1, "Phone", "5")
         b2.Button1.PerformClick()
         Harness.Same(5, Rows("select day from billsr1 where payee='Phone'").Rows(0)(0), "recurring payment saved")
         ClickCell(b2.DataGridView1, 3, 0)
@@ -113,7 +114,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.NewExpenseReportToolStripMenuItem.PerformClick()
         Dim n1 As calnevel.newexrep1 = Child(Of calnevel.newexrep1)(f)
-        AddRow(n1.Button2, n1.DataGridView1, "Trip")
+        TypeRow(n1.DataGridView1, "Trip")
         n1.Button1.PerformClick()
         Harness.Same("Trip", Rows("select name1 from tbletr1").Rows(0)(0), "report name saved")
 
