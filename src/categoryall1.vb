@@ -1,27 +1,17 @@
 Public Class categoryall1
 
     Private Sub categoryall1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        grid1.newrow1(Me.DataGridView1)
         Me.Category1TableAdapter.Fill(Me.DataSet1.category1)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
+            grid1.end1(Me.DataGridView1)
             Me.Category1TableAdapter.Update(Me.DataSet1.category1)
             MsgBox("Categories updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Category must be given and unique", MsgBoxStyle.Information, "Information")
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Adds a category row for the user to fill in and save with Update (Mono's grid fails on its
-    ''' own new row).
-    ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Try
-            Me.DataSet1.category1.Addcategory1Row("", 0)
-        Catch ex As Exception
-            MsgBox("Please name the new category first", MsgBoxStyle.Information, "Information")
         End Try
     End Sub
 

@@ -132,7 +132,7 @@ Public Class TransactionsTests
     Public Sub TestCategoryAddedAndDeleted()
         MainWindow().CategoriesAndBudgetToolStripMenuItem.PerformClick()
         Dim f As calnevel.categoryall1 = calnevel.My.MyProject.Forms.categoryall1
-        f.Button2.PerformClick()
+        Harness.Pump(50)
         f.DataSet1.category1.Rows(0)("category") = "Travel"
         f.DataSet1.category1.Rows(0)("budget") = 200
         f.Button1.PerformClick()
