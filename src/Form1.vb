@@ -800,10 +800,6 @@ Partial Public Class MDIParent1
         MsgBox("Your EMI: " & Format(c1.emi1(f1(0), f1(1), f1(2)), "0.00"), MsgBoxStyle.Information, "Information")
     End Sub
 
-    Private Sub DebtFreeCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DebtFreeCalculatorToolStripMenuItem.Click
-
-    End Sub
-
     Private Sub AmountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AmountToolStripMenuItem.Click
         Dim f1() As Double = askfigures1("Debt Free Calculator", "Debt", "Yearly interest rate (%)", "Months to be debt free")
         If f1 Is Nothing Then Exit Sub
