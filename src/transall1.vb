@@ -33,7 +33,8 @@ Public Class transall1
 
     ''' <summary>
     ''' Adds a transaction row to the grid, dated today on the first account, for the user to fill
-    ''' in and save with Update. tr1 requires an account and a unique fitid.
+    ''' in and save with Update. tr1 requires an account and a unique fitid; date1 is set as the
+    ''' database default would (the adapter inserts every column), since Save Profile reads it.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Me.DataSet1.tbalances11.Rows.Count < 1 Then
@@ -43,6 +44,7 @@ Public Class transall1
         Dim r1 As DataRow = Me.DataSet1.tr1.NewRow()
         r1("accounts1") = Me.DataSet1.tbalances11.Rows(0)("name1")
         r1("date") = Now.Date
+        r1("date1") = Now
         r1("amount") = 0
         r1("credit1") = 0
         r1("fitid") = Guid.NewGuid().ToString()

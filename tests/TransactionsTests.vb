@@ -59,6 +59,7 @@ Public Class TransactionsTests
         f.DataSet1.tr1.Rows(0)("amount") = 13
         f.Button1.PerformClick()
         Harness.Same("Safeway|Checking|13", Rows("select payee,accounts1,amount from tr1"), "saved, then edited")
+        Harness.Same("0", Rows("select count(*) from tr1 where date1 is null"), "date1 set, which Save Profile reads")
         f.Close()
         Exec("insert into rules1 (payee,category) values('Safeway','Grocery')")
         MainWindow().EditTransactionsToolStripMenuItem.PerformClick()
