@@ -38,4 +38,17 @@ Public Class histrical1
         g1 = New dashboard1
         g1.draw1(PictureBox1)
     End Sub
+
+    ''' <summary>
+    ''' draw1 draws through CreateGraphics, which the picture box's own painting covers, so the
+    ''' chart is drawn again once each repaint of the picture box is done.
+    ''' </summary>
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
+        Me.BeginInvoke(New MethodInvoker(AddressOf drawchart1))
+    End Sub
+
+    Private Sub drawchart1()
+        Dim g1 As New dashboard1
+        g1.draw1(PictureBox1)
+    End Sub
 End Class

@@ -33,7 +33,8 @@ Public Class transall1
 
     ''' <summary>
     ''' Adds a transaction row to the grid, dated today on the first account, for the user to fill
-    ''' in and save with Update. tr1 requires an account and a unique fitid.
+    ''' in and save with Update. tr1 requires an account and a unique fitid; date1 is the time
+    ''' the row was entered, as the other inserts get by default, and the profile copies read it.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If Me.DataSet1.tbalances11.Rows.Count < 1 Then
@@ -46,6 +47,7 @@ Public Class transall1
         r1("amount") = 0
         r1("credit1") = 0
         r1("fitid") = Guid.NewGuid().ToString()
+        r1("date1") = Now
         Me.DataSet1.tr1.Rows.Add(r1)
     End Sub
 

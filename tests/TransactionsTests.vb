@@ -68,6 +68,23 @@ Public Class TransactionsTests
         Harness.Same("", Rows("select id from tr1"), "deleted")
     End Sub
 
+    ''' <summary>A transaction entered with the Add button goes into the profile on File > Save Profile.</summary>
+    Public Sub TestTransactionAddedInGridIsSavedToProfile()
+        Exec("insert into tbalances1 (name1,balance) values('Checking',0)")
+        calnevel.My.MySettings.Default.profile = "anna"
+        MainWindow().AddTransactionsToolStripMenuItem.PerformClick()
+        Dim f As calnevel.transall1 = calnevel.My.MyProject.Forms.transall1
+        f.Button2.PerformClick()
+        f.DataSet1.tr1.Rows(0)("payee") = "Safeway"
+        f.Button1.PerformClick()
+        MainWindow().SaveToolStripMenuItem.PerformClick()
+        f.Close()
+        Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test12ConnectionString)
+            c1.Open()
+            Harness.Same("Safeway", New SqlCeCommand("select payee from tr1 where profile='anna'", c1).ExecuteScalar(), "saved in the profile")
+        End Using
+    End Sub
+
     Public Sub TestAttachmentAndCategoryDialogsAnswerTransall1()
         Exec("insert into tbalances1 (name1,balance) values('Checking',0),('Savings',0)")
         Exec("insert into category1 (category) values('Grocery'),('Misc')")
