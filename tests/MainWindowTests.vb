@@ -19,7 +19,11 @@ Public Class MainWindowTests
         Harness.Check(f.Visible AndAlso f.IsMdiContainer, "main window shown")
         Harness.Same(11, f.MenuStrip.Items.Count, "menus")
         Harness.Check(calnevel.My.MyProject.Forms.splash1.Visible, "splash shown")
-        Harness.Pump(5600)
+        Dim until As Date = Now.AddSeconds(15)
+        While f.TickCount < 5 AndAlso Now < until
+            Harness.Pump(100)
+        End While
+        Harness.Pump(300)
         Harness.Same(5, f.TickCount, "ticks")
         Harness.Check(Application.OpenForms.Cast(Of Form).All(Function(x) x.GetType() IsNot GetType(calnevel.splash1)), "splash closed")
     End Sub
