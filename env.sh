@@ -5,9 +5,13 @@ export MONO_IOMAP=all
 if ! pg_isready -q -h "$PGHOST" -p "$PGPORT"; then
   pg_ctlcluster "$(ls /usr/lib/postgresql | sort -n | tail -1)" main start
   for i in $(seq 30); do pg_isready -q -h "$PGHOST" -p "$PGPORT" && break; sleep 1; done
-  su postgres -c "psql -q -c \"alter user $PGUSER password '$PGPASSWORD'\""
+fi
+if ! psql -q -c "select 1" postgres >/dev/null 2>&1; then
+  su postgres -c "env -u PGHOST -u PGUSER -u PGPASSWORD psql -q -p $PGPORT -c \"alter user $PGUSER password '$PGPASSWORD'\""
 fi
 if [ -z "$DISPLAY" ]; then
+  # A lock left by an Xvfb that was killed would stop a new one.
+  pgrep -f "Xvfb :99" >/dev/null || rm -f /tmp/.X99-lock /tmp/.X11-unix/X99
   Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   export DISPLAY=:99
   sleep 1
