@@ -394,11 +394,11 @@ Partial Class MDIParent1
         'MyStocksToolStripMenuItem
         '
         Me.MyStocksToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddStocksToolStripMenuItem, Me.ViewStocksToolStripMenuItem, Me.ToolStripMenuItem13, Me.ToolStripMenuItem16, Me.ToolStripMenuItem14, Me.PresentValueToolStripMenuItem, Me.NetPresentGainOrLossAnalysisToolStripMenuItem})
-        Me.MyStocksToolStripMenuItem.Enabled = False
+        Me.MyStocksToolStripMenuItem.Enabled = True
         Me.MyStocksToolStripMenuItem.Name = "MyStocksToolStripMenuItem"
         Me.MyStocksToolStripMenuItem.Size = New System.Drawing.Size(250, 22)
         Me.MyStocksToolStripMenuItem.Text = "My Stocks"
-        Me.MyStocksToolStripMenuItem.Visible = False
+        Me.MyStocksToolStripMenuItem.Visible = True
         '
         'AddStocksToolStripMenuItem
         '
@@ -815,7 +815,7 @@ Partial Class MDIParent1
         '
         'UnzipToolStripMenuItem
         '
-        Me.UnzipToolStripMenuItem.Enabled = False
+        Me.UnzipToolStripMenuItem.Enabled = True
         Me.UnzipToolStripMenuItem.Name = "UnzipToolStripMenuItem"
         Me.UnzipToolStripMenuItem.Size = New System.Drawing.Size(202, 22)
         Me.UnzipToolStripMenuItem.Text = "Unzip"

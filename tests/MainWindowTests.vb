@@ -60,8 +60,8 @@ Public Class MainWindowTests
             {f.OptionsToolStripMenuItem, "affordall1"}, {f.UnzipToolStripMenuItem, "zip1"},
             {f.ExportForMobileEditionToolStripMenuItem, "backupsync1"}, {f.ImportForMobileEditionToolStripMenuItem, "backupsync2"},
             {f.ToolStripMenuItem11, "sample1"}, {f.ToolStripMenuItem12, "sample2"}, {f.ToolStripMenuItem8, "checkupdate1"}}
-        ' Tools > Unzip is disabled in the designer; its handler is still walked.
-        f.UnzipToolStripMenuItem.Enabled = True
+        ' Transactions > My Stocks holds items of its own (Net Present Gain or Loss Analysis).
+        Harness.Check(f.MyStocksToolStripMenuItem.Available AndAlso f.MyStocksToolStripMenuItem.Enabled, "My Stocks menu shown")
         Dim missing As New List(Of String)
         For Each kv In items
             For Each c As Form In f.MdiChildren

@@ -173,7 +173,6 @@ Public Class ReportsToolsTests
             z.Save(IO.Path.Combine(dir1, "a.zip"))
         End Using
         Dim f As calnevel.MDIParent1 = Main()
-        f.UnzipToolStripMenuItem.Enabled = True
         f.UnzipToolStripMenuItem.PerformClick()
         Dim u As calnevel.zip1 = calnevel.My.MyProject.Forms.zip1
         u.TextBox1.Text = IO.Path.Combine(dir1, "a.zip")
