@@ -115,7 +115,7 @@ Public Class AssetsBuddyFamilyTests
         fr.Button1.PerformClick()
         Harness.Same("Ann", Scalar("select name from friendsall1"), "friend saved")
         ClickLink(fr.LinkLabel3)
-        Harness.Check(Harness.Messages.Any(Function(m) m.StartsWith("SolteVik Help")), "How do I? help shown")
+        Harness.Check(Harness.Messages.Any(Function(m) m.StartsWith(calnevel.My.MyProject.Forms.contexthelp1.Text)), "How do I? help shown")
 
         ClickLink(fr.LinkLabel1)
         Dim t As calnevel.friendstradd1 = Child(Of calnevel.friendstradd1)(f)
