@@ -2,13 +2,6 @@
 ''' J15 (capital assets), J21 (buddy split) and J26 (family), opened from MDIParent1's menus.
 ''' </summary>
 Public Class AssetsBuddyFamilyTests
-    Private Shared Function MainForm() As calnevel.MDIParent1
-        Dim f As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
-        f.Show()
-        Harness.Pump(50)
-        Return f
-    End Function
-
     Private Shared Function Child(Of T As Form)(ByVal f As calnevel.MDIParent1) As T
         Harness.Pump(50)
         Return f.MdiChildren.OfType(Of T)().Single(Function(x) x.Visible)
@@ -23,17 +16,6 @@ Public Class AssetsBuddyFamilyTests
         GetType(LinkLabel).GetMethod("OnLinkClicked", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
 
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCeCommand(sql, c)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function Scalar(ByVal sql As String) As String
         Using c As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
             c.Open()
@@ -42,7 +24,7 @@ Public Class AssetsBuddyFamilyTests
     End Function
 
     Private Shared Sub AddTransaction(ByVal payee As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double)
-        Exec("insert into tr1 (payee,date,amount,credit1) values(@p0,@p1,@p2,@p3)", payee, d, amount, credit)
+        Harness.Exec("insert into tr1 (payee,date,amount,credit1) values(@p0,@p1,@p2,@p3)", payee, d, amount, credit)
     End Sub
 
     ''' <summary>Checks the grid rows whose Payee is one of the given ones.</summary>
@@ -57,7 +39,7 @@ Public Class AssetsBuddyFamilyTests
     End Function
 
     Public Sub TestCapitalAssetsAddDeleteLinkAndReport()
-        Dim f As calnevel.MDIParent1 = MainForm()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         AddTransaction("Garage", #3/1/2014#, 200, 0)
         AddTransaction("Insurer", #3/2/2014#, 0, 30)
         AddTransaction("Grocer", #3/3/2014#, 15, 0)
@@ -86,8 +68,8 @@ Public Class AssetsBuddyFamilyTests
     End Sub
 
     Public Sub TestLinkedTransactionCountedOnceInAssetReport()
-        Dim f As calnevel.MDIParent1 = MainForm()
-        Exec("insert into tblassets1 (name1,description,type1) values('House','Home','Property')")
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
+        Harness.Exec("insert into tblassets1 (name1,description,type1) values('House','Home','Property')")
         AddTransaction("Builder", #4/1/2014#, 500, 0)
         AddTransaction("Painter", #4/2/2014#, 80, 0)
         f.LinkTransactionsToolStripMenuItem.PerformClick()
@@ -106,7 +88,7 @@ Public Class AssetsBuddyFamilyTests
     End Sub
 
     Public Sub TestBuddySplitFriendsAddImportAndReport()
-        Dim f As calnevel.MDIParent1 = MainForm()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         AddTransaction("Restaurant", #5/1/2014#, 100, 0)
         AddTransaction("Taxi", #5/2/2014#, 40, 0)
         f.MyFriendsToolStripMenuItem.PerformClick()
@@ -141,12 +123,12 @@ Public Class AssetsBuddyFamilyTests
     End Sub
 
     Public Sub TestBuddyReportTotalsPerFriend()
-        Dim f As calnevel.MDIParent1 = MainForm()
-        Exec("insert into friendstr1 (payee,date,amount,credit1) values('Ann','2014-05-01',100,0)")
-        Exec("insert into friendstr1 (payee,date,amount,credit1) values('Ann','2014-05-02',0,40)")
-        Exec("insert into friendstr1 (payee,date,amount,credit1) values('Bob','2014-05-03',0,70)")
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
+        Harness.Exec("insert into friendstr1 (payee,date,amount,credit1) values('Ann','2014-05-01',100,0)")
+        Harness.Exec("insert into friendstr1 (payee,date,amount,credit1) values('Ann','2014-05-02',0,40)")
+        Harness.Exec("insert into friendstr1 (payee,date,amount,credit1) values('Bob','2014-05-03',0,70)")
         ' A row added in the grid with no credit.
-        Exec("insert into friendstr1 (payee,date,amount) values('Cid','2014-05-04',20)")
+        Harness.Exec("insert into friendstr1 (payee,date,amount) values('Cid','2014-05-04',20)")
         f.BuddyReportToolStripMenuItem.PerformClick()
         Dim g As DataGridView = Child(Of calnevel.buddyr1)(f).DataGridView1
         Harness.Same(3, g.Rows.Count, "one row per friend")
@@ -156,7 +138,7 @@ Public Class AssetsBuddyFamilyTests
     End Sub
 
     Public Sub TestFamilyAddDeleteAndDataError()
-        Dim f As calnevel.MDIParent1 = MainForm()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         f.MyFamilyToolStripMenuItem.PerformClick()
         Dim fa As calnevel.familyall1 = Child(Of calnevel.familyall1)(f)
         fa.DataSet1.tblfam1.Addtblfam1Row("Maya", "Daughter", #6/15/2010#)
@@ -180,10 +162,10 @@ Public Class AssetsBuddyFamilyTests
     End Sub
 
     Public Sub TestDeletefam1MatchesNameRelationshipAndDate()
-        Exec("insert into tblfam1 (name,relationship,bdate1) values('Ann','Daughter','2010-01-05')")
-        Exec("insert into tblfam1 (name,relationship,bdate1) values('Ann','Sister','2010-01-05')")
-        Exec("insert into tblfam1 (name,relationship,bdate1) values('Ann','Daughter','2011-01-05')")
-        Exec("insert into tblfam1 (name,relationship,bdate1) values('Bea','Daughter','2010-01-05')")
+        Harness.Exec("insert into tblfam1 (name,relationship,bdate1) values('Ann','Daughter','2010-01-05')")
+        Harness.Exec("insert into tblfam1 (name,relationship,bdate1) values('Ann','Sister','2010-01-05')")
+        Harness.Exec("insert into tblfam1 (name,relationship,bdate1) values('Ann','Daughter','2011-01-05')")
+        Harness.Exec("insert into tblfam1 (name,relationship,bdate1) values('Bea','Daughter','2010-01-05')")
         Dim tm As New calnevel.TransactionManager
         tm.deletefam1("Ann", "Daughter", #1/5/2010#)
         Harness.Same("Ann|Daughter|2011,Ann|Sister|2010,Bea|Daughter|2010", Scalar("select string_agg(name||'|'||relationship||'|'||extract(year from bdate1), ',' order by name, relationship, bdate1) from tblfam1"), "only the matching member deleted")

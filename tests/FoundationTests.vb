@@ -3,22 +3,11 @@
 ''' by date range, typed TableAdapters on the database, and counts read with GetInt32.
 ''' </summary>
 Public Class FoundationTests
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
-            c1.Open()
-            Dim sc1 As New SqlCeCommand(sql, c1)
-            For i As Integer = 0 To values.Length - 1
-                sc1.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            sc1.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Public Sub TestTrialCounterAndEdition()
         Dim cu As New calnevel.checkuse1
         Harness.Check(Not cu.checkuse(), "no tblv1 row: refused")
         Dim sc As New cs4.StringCipher
-        Exec("insert into tblv1(nuse) values(@p0)", sc.EncryptString128Bit("20", "PASSPHRASE_PLACEHOLDER"))
+        Harness.Exec("insert into tblv1(nuse) values(@p0)", sc.EncryptString128Bit("20", "PASSPHRASE_PLACEHOLDER"))
         Harness.Check(cu.checkuse(), "uses left: allowed")
         Harness.Check(Harness.Messages.Last().Contains("15 use(s) left"), "uses shown")
         Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
@@ -26,7 +15,7 @@ Public Class FoundationTests
             Dim stored As String = CStr(New SqlCeCommand("select nuse from tblv1", c1).ExecuteScalar())
             Harness.Same("19", sc.DecryptString128Bit(stored, "PASSPHRASE_PLACEHOLDER"), "one use less stored")
         End Using
-        Exec("update tblv1 set nuse=@p0", sc.EncryptString128Bit("4", "PASSPHRASE_PLACEHOLDER"))
+        Harness.Exec("update tblv1 set nuse=@p0", sc.EncryptString128Bit("4", "PASSPHRASE_PLACEHOLDER"))
         Harness.Check(Not cu.checkuse11(), "too few uses: refused")
         Dim ce As New calnevel.cedition1
         Harness.Check(ce.checkedition(sc.EncryptString128Bit("Platinum 2010", "YOUR_LICENSE_PASSPHRASE")), "Platinum key")
@@ -43,7 +32,7 @@ Public Class FoundationTests
     Public Sub TestDashboardSumsCultureStringsInTheDateRange()
         ' Dates and numbers go in as current-culture strings, as the program sends them.
         For Each d In {New Date(2014, 1, 5), New Date(2014, 2, 10), New Date(2014, 3, 1)}
-            Exec("insert into tr1(payee,date,amount,credit1) values('x',@p0,@p1,@p2)", CStr(d), CStr(10.25), CStr(100))
+            Harness.Exec("insert into tr1(payee,date,amount,credit1) values('x',@p0,@p1,@p2)", CStr(d), CStr(10.25), CStr(100))
         Next
         Dim db As New calnevel.dashboard1
         db.calc1(New Date(2014, 1, 1), New Date(2014, 2, 28))
@@ -73,9 +62,9 @@ Public Class FoundationTests
     End Sub
 
     Public Sub TestGetcountReadsEitherTable()
-        Exec("insert into tr1(payee,date,amount,credit1) values('x','1/5/2014','1','0')")
-        Exec("insert into rules1(payee,category) values('a','b')")
-        Exec("insert into rules1(payee,category) values('c','d')")
+        Harness.Exec("insert into tr1(payee,date,amount,credit1) values('x','1/5/2014','1','0')")
+        Harness.Exec("insert into rules1(payee,category) values('a','b')")
+        Harness.Exec("insert into rules1(payee,category) values('c','d')")
         Dim tm As New calnevel.TransactionManager
         tm.rules1 = "csv1"
         Harness.Same(1, tm.getcount1(), "tr1")

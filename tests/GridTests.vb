@@ -4,19 +4,11 @@
 ''' </summary>
 Public Class GridTests
     Public Sub TestRowTypedIntoBlankRowIsSavedByUpdate()
-        Dim m As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
-        m.Show()
-        m.MyFamilyToolStripMenuItem.PerformClick()
+        Harness.MainWindow().MyFamilyToolStripMenuItem.PerformClick()
         Harness.Pump(50)
         Dim f As calnevel.familyall1 = calnevel.My.MyProject.Forms.familyall1
         Dim g As DataGridView = f.DataGridView1
-        Dim values() As String = {"Alice", "Wife", "01/02/1980"}
-        For col As Integer = 0 To 2
-            g.CurrentCell = g.Rows(g.RowCount - 1).Cells(col)
-            g.BeginEdit(True)
-            g.EditingControl.Text = values(col)
-            g.NotifyCurrentCellDirty(True)
-        Next
+        Harness.TypeRow(g, "Alice", "Wife", "01/02/1980")
         f.Button1.PerformClick()
         Using c As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
             c.Open()

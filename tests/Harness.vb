@@ -88,6 +88,36 @@ Public Class Harness
         Next
     End Sub
 
+    ''' <summary>Runs SQL on Test11, with @p0, @p1... taken from values.</summary>
+    Public Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
+            c1.Open()
+            Dim sc1 As New SqlCeCommand(sql, c1)
+            For i As Integer = 0 To values.Length - 1
+                sc1.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            sc1.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The program's main window (My.Forms' MDIParent1), shown.</summary>
+    Public Shared Function MainWindow() As calnevel.MDIParent1
+        Dim f As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
+        f.Show()
+        Pump(100)
+        Return f
+    End Function
+
+    ''' <summary>Types the values into the cells of a grid's last (blank) row, as a user would.</summary>
+    Public Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values() As String)
+        For i As Integer = 0 To values.Length - 1
+            grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(i)
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = values(i)
+            grid.NotifyCurrentCellDirty(True)
+        Next
+    End Sub
+
     Public Shared Sub Check(ByVal condition As Boolean, ByVal what As String)
         If Not condition Then Throw New Exception("Check failed: " & what)
     End Sub

@@ -6,17 +6,6 @@
 Public Class ImportsTests
     Private Shared ReadOnly Inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
 
-    Private Shared Sub Sql(ByVal text As String, ByVal ParamArray values() As String)
-        Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
-            c1.Open()
-            Dim sc1 As New SqlCeCommand(text, c1)
-            For i As Integer = 0 To values.Length - 1
-                sc1.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            sc1.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>tr1 as "payee|date|debit|credit|account|category" lines, in id order.</summary>
     Private Shared Function Rows(Optional ByVal query As String = "select payee, date, amount, credit1, accounts1, category from tr1 order by id") As List(Of String)
         Dim list As New List(Of String)
@@ -73,16 +62,10 @@ Public Class ImportsTests
 
     ''' <summary>Adds the account, clicks the Import menu item and returns the upload1 it opened.</summary>
     Private Shared Function OpenUpload(ByVal item As ToolStripMenuItem, ByVal account As String) As calnevel.upload1
-        If account <> "" Then Sql("insert into tbalances1 (name1, balance) values (@p0, '0')", account)
+        If account <> "" Then Harness.Exec("insert into tbalances1 (name1, balance) values (@p0, '0')", account)
         item.PerformClick()
         Harness.Pump(50)
         Return calnevel.My.MyProject.Forms.upload1
-    End Function
-
-    Private Shared Function Main1() As calnevel.MDIParent1
-        Dim f As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
-        f.Show()
-        Return f
     End Function
 
     ''' <summary>Upload with the Excel radio, as Browse for an .xls file leaves the form.</summary>
@@ -131,14 +114,14 @@ Public Class ImportsTests
     End Function
 
     Public Sub TestUploadWithoutAccountSaysSoAndDisablesUpload()
-        Dim f As calnevel.upload1 = OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "")
+        Dim f As calnevel.upload1 = OpenUpload(Harness.MainWindow().ExcelOrCSVFormatToolStripMenuItem, "")
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("Please add accounts")), "asks for accounts")
         Harness.Check(Not f.Button2.Enabled, "Upload disabled")
     End Sub
 
     Public Sub TestCsvImportAddsRowsWithCategoriesAndDropsBadLines()
-        Sql("insert into rules1 (payee, category) values ('Grocer Mart', 'Food')")
-        Dim f As calnevel.upload1 = OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "Savings")
+        Harness.Exec("insert into rules1 (payee, category) values ('Grocer Mart', 'Food')")
+        Dim f As calnevel.upload1 = OpenUpload(Harness.MainWindow().ExcelOrCSVFormatToolStripMenuItem, "Savings")
         f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "imports", "statement.csv")
         f.RadioButton1.Checked = True
         f.Button2.PerformClick()
@@ -150,7 +133,7 @@ Public Class ImportsTests
     End Sub
 
     Public Sub TestSampleLinkShowsEcv1()
-        Dim f As calnevel.upload1 = OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "Savings")
+        Dim f As calnevel.upload1 = OpenUpload(Harness.MainWindow().ExcelOrCSVFormatToolStripMenuItem, "Savings")
         Harness.Check(f.LinkLabel1.Visible, "link shown for Excel or CSV")
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.LinkLabel1, {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
         Harness.Pump(50)
@@ -160,12 +143,12 @@ Public Class ImportsTests
 
     Public Sub TestExcelImportThroughJet()
         calnevel.My.MySettings.Default.excel1 = "mdac1"
-        Sql("insert into rules1 (payee, category) values ('Grocer Mart', 'Food')")
+        Harness.Exec("insert into rules1 (payee, category) values ('Grocer Mart', 'Food')")
         Dim path As String = WriteXls("jet1.xls", {
             New Object() {"Date", "Payee", "Debit", "Credit"},
             New Object() {#1/5/2014#, "Grocer Mart", 12.5, 0.0},
             New Object() {#1/6/2014#, "Salary", 0.0, 1000.0}})
-        UploadExcel(OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "Savings"), path)
+        UploadExcel(OpenUpload(Harness.MainWindow().ExcelOrCSVFormatToolStripMenuItem, "Savings"), path)
         ' The header row is not a transaction; fitid runs on from getidcnt1 + 1.
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|Savings|Food|1;Salary|2014-01-06|0.00|1000.00|Savings|Misc|2",
                      String.Join(";", Rows("select payee, date, amount, credit1, accounts1, category, fitid from tr1 order by id")), "tr1")
@@ -177,13 +160,13 @@ Public Class ImportsTests
         Dim path As String = WriteXls("excel1.xls", {
             New Object() {#1/5/2014#, "Grocer Mart", 12.5, Nothing},
             New Object() {#1/6/2014#, "Salary", Nothing, 1000.0}})
-        UploadExcel(OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "Savings"), path)
+        UploadExcel(OpenUpload(Harness.MainWindow().ExcelOrCSVFormatToolStripMenuItem, "Savings"), path)
         ' No header: the first row is a transaction, and blank cells read 0.
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|Savings|Misc;Salary|2014-01-06|0.00|1000.00|Savings|Misc", String.Join(";", Rows()), "tr1")
     End Sub
 
     Public Sub TestSbiImportReportsAndSkipsFailingRows()
-        UploadExcel(OpenUpload(Main1().StateBankOfIndiaFormatToolStripMenuItem, "SBI"), SbiFile())
+        UploadExcel(OpenUpload(Harness.MainWindow().StateBankOfIndiaFormatToolStripMenuItem, "SBI"), SbiFile())
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("error in row 4")), "failing row reported")
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|SBI|Misc;Salary|2014-01-13|0.00|1000.00|SBI|Misc", String.Join(";", Rows()), "tr1")
         Harness.Check(TransactionsShown(), "transall1 shown")
@@ -191,7 +174,7 @@ Public Class ImportsTests
 
     Public Sub TestIciciTextImportSwapsDayAndMonth()
         calnevel.My.MySettings.Default.icici1 = "text1"
-        Dim f As calnevel.upload1 = OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, "ICICI")
+        Dim f As calnevel.upload1 = OpenUpload(Harness.MainWindow().ICICIBankFormatToolStripMenuItem, "ICICI")
         ' The ICICI export is tab-separated text in an .xls file; its dates are day/month/year.
         UploadExcel(f, IO.Path.Combine(Harness.DataDir, "imports", "icici.xls"))
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|ICICI|Misc;Salary|2014-01-13|0.00|1000.00|ICICI|Misc", String.Join(";", Rows()), "tr1")
@@ -200,12 +183,12 @@ Public Class ImportsTests
 
     Public Sub TestIciciExcelImport()
         calnevel.My.MySettings.Default.icici1 = "excel1"
-        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, "ICICI"), IciciFile())
+        UploadExcel(OpenUpload(Harness.MainWindow().ICICIBankFormatToolStripMenuItem, "ICICI"), IciciFile())
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|ICICI|Misc;Salary|2014-01-13|0.00|1000.00|ICICI|Misc", String.Join(";", Rows()), "tr1")
     End Sub
 
     Public Sub TestCitiImportUpdatesAccountBalance()
-        UploadExcel(OpenUpload(Main1().CitibankIndiaFormatToolStripMenuItem, "Citi"), CitiFile())
+        UploadExcel(OpenUpload(Harness.MainWindow().CitibankIndiaFormatToolStripMenuItem, "Citi"), CitiFile())
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|Citi|Misc;Salary|2014-01-13|0.00|1000.00|Citi|Misc", String.Join(";", Rows()), "tr1")
         Harness.Same("1987.50|2014-01-13|Account Number : 12345", String.Join(";", Rows("select balance, date1, acctid from tbalances1")), "account")
         Harness.Check(TransactionsShown(), "transall1 shown")
@@ -214,15 +197,15 @@ Public Class ImportsTests
     Public Sub TestImportsAfterEarlierRowsTakeUnusedFitids()
         ' fitid is unique and a row added by hand takes its id as fitid: each importer must start
         ' above the highest id, or its rows are refused.
-        Sql("insert into tbalances1 (name1, balance) values ('Savings', '0')")
-        Sql("insert into tr1 (payee, date, amount, credit1) values ('Rent', '1/1/2014', '500', '0')")
-        UploadExcel(OpenUpload(Main1().StateBankOfIndiaFormatToolStripMenuItem, ""), SbiFile())
-        UploadExcel(OpenUpload(Main1().CitibankIndiaFormatToolStripMenuItem, ""), CitiFile())
+        Harness.Exec("insert into tbalances1 (name1, balance) values ('Savings', '0')")
+        Harness.Exec("insert into tr1 (payee, date, amount, credit1) values ('Rent', '1/1/2014', '500', '0')")
+        UploadExcel(OpenUpload(Harness.MainWindow().StateBankOfIndiaFormatToolStripMenuItem, ""), SbiFile())
+        UploadExcel(OpenUpload(Harness.MainWindow().CitibankIndiaFormatToolStripMenuItem, ""), CitiFile())
         calnevel.My.MySettings.Default.icici1 = "excel1"
-        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, ""), IciciFile())
+        UploadExcel(OpenUpload(Harness.MainWindow().ICICIBankFormatToolStripMenuItem, ""), IciciFile())
         calnevel.My.MySettings.Default.icici1 = "text1"
-        UploadExcel(OpenUpload(Main1().ICICIBankFormatToolStripMenuItem, ""), IO.Path.Combine(Harness.DataDir, "imports", "icici.xls"))
-        Dim f As calnevel.upload1 = OpenUpload(Main1().ExcelOrCSVFormatToolStripMenuItem, "")
+        UploadExcel(OpenUpload(Harness.MainWindow().ICICIBankFormatToolStripMenuItem, ""), IO.Path.Combine(Harness.DataDir, "imports", "icici.xls"))
+        Dim f As calnevel.upload1 = OpenUpload(Harness.MainWindow().ExcelOrCSVFormatToolStripMenuItem, "")
         f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "imports", "statement.csv")
         f.RadioButton1.Checked = True
         f.Button2.PerformClick()
@@ -231,7 +214,7 @@ Public Class ImportsTests
     End Sub
 
     Private Shared Sub ImportQif()
-        Main1().QIFFormatToolStripMenuItem.PerformClick()
+        Harness.MainWindow().QIFFormatToolStripMenuItem.PerformClick()
         Harness.Pump(50)
         Dim f As calnevel.qifimport1 = calnevel.My.MyProject.Forms.qifimport1
         f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "imports", "money.qif")
@@ -240,7 +223,7 @@ Public Class ImportsTests
     End Sub
 
     Public Sub TestQifImportCreatesAccountAndTransactions()
-        Sql("insert into rules1 (payee, category) values ('ShopRent', 'Housing')")
+        Harness.Exec("insert into rules1 (payee, category) values ('ShopRent', 'Housing')")
         ImportQif()
         ' The opening balance makes the account; P and M make the payee; a negative amount is a
         ' debit, a positive one a credit; updateall sets categories from rules1.
@@ -259,8 +242,8 @@ Public Class ImportsTests
     End Sub
 
     Public Sub TestQifWithoutOpeningBalanceUsesTheChosenAccount()
-        Sql("insert into tbalances1 (name1, type1, balance) values ('Wallet', 'Cash', 0)")
-        Main1().QIFFormatToolStripMenuItem.PerformClick()
+        Harness.Exec("insert into tbalances1 (name1, type1, balance) values ('Wallet', 'Cash', 0)")
+        Harness.MainWindow().QIFFormatToolStripMenuItem.PerformClick()
         Harness.Pump(50)
         Dim f As calnevel.qifimport1 = calnevel.My.MyProject.Forms.qifimport1
         f.ComboBox1.SelectedItem = "Wallet"

@@ -14,17 +14,6 @@ Public Class MenuItems1Tests
         Return f.MdiChildren.OfType(Of T)().First()
     End Function
 
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
-            c1.Open()
-            Dim sc1 As New SqlCeCommand(sql, c1)
-            For i As Integer = 0 To values.Length - 1
-                sc1.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            sc1.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Function Rows(ByVal sql As String) As DataTable
         Dim dt As New DataTable
         Using a1 As New SqlCeDataAdapter(sql, calnevel.My.MySettings.Default.Test11ConnectionString)
@@ -34,7 +23,7 @@ Public Class MenuItems1Tests
     End Function
 
     Private Shared Sub AddTr1(ByVal payee As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double, ByVal account As String)
-        Exec("insert into tr1 (payee,category,date,amount,credit1,accounts1) values(@p0,'Misc',@p1,@p2,@p3,@p4)", payee, d, amount, credit, account)
+        Harness.Exec("insert into tr1 (payee,category,date,amount,credit1,accounts1) values(@p0,'Misc',@p1,@p2,@p3,@p4)", payee, d, amount, credit, account)
     End Sub
 
     ''' <summary>A click on a grid cell, as the user's click raises it.</summary>
@@ -43,15 +32,6 @@ Public Class MenuItems1Tests
     End Sub
 
     ''' <summary>Types the values into the cells of the blank last row (grid1), as GridTests does.</summary>
-    Private Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values() As String)
-        For i As Integer = 0 To values.Length - 1
-            grid.CurrentCell = grid.Rows(grid.RowCount - 1).Cells(i)
-            grid.BeginEdit(True)
-            grid.EditingControl.Text = values(i)
-            grid.NotifyCurrentCellDirty(True)
-        Next
-    End Sub
-
     ''' <summary>Checks the Select box (the first column) of the rows of these payees only.</summary>
     Private Shared Sub SelectRows(ByVal grid As DataGridView, ByVal ParamArray payees() As String)
         For Each r As DataGridViewRow In grid.Rows
@@ -76,11 +56,11 @@ Public Class MenuItems1Tests
     End Sub
 
     Public Sub TestFutureTransactionsSavedWithRulesAndDeleted()
-        Exec("insert into rules1 (payee,category) values('Rent','Housing')")
+        Harness.Exec("insert into rules1 (payee,category) values('Rent','Housing')")
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.ShortTermPlanningToolStripMenuItem.PerformClick()
         Dim ft As calnevel.futuretr1 = Child(Of calnevel.futuretr1)(f)
-        TypeRow(ft.DataGridView1, "Rent", "03/01/2030", "900")
+        Harness.TypeRow(ft.DataGridView1, "Rent", "03/01/2030", "900")
         ft.Button1.PerformClick()
         Dim dt As DataTable = Rows("select payee, category, amount from tr11")
         Harness.Same(1, dt.Rows.Count, "planned row saved")
@@ -93,7 +73,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.OneTimePaymentToolStripMenuItem.PerformClick()
         Dim b1 As calnevel.bills1 = Child(Of calnevel.bills1)(f)
-        TypeRow(b1.DataGridView1, "Power", "02/10/2030", "80")
+        Harness.TypeRow(b1.DataGridView1, "Power", "02/10/2030", "80")
         b1.Button1.PerformClick()
         Harness.Same("Power", Rows("select payee from billesotf1").Rows(0)(0), "one time payment saved")
         ClickCell(b1.DataGridView1, 4, 0)
@@ -101,7 +81,7 @@ Public Class MenuItems1Tests
 
         f.RecurringPaymentToolStripMenuItem.PerformClick()
         Dim b2 As calnevel.billsr11 = Child(Of calnevel.billsr11)(f)
-        TypeRow(b2.DataGridView1, "Phone", "5")
+        Harness.TypeRow(b2.DataGridView1, "Phone", "5")
         b2.Button1.PerformClick()
         Harness.Same(5, Rows("select day from billsr1 where payee='Phone'").Rows(0)(0), "recurring payment saved")
         ClickCell(b2.DataGridView1, 3, 0)
@@ -114,7 +94,7 @@ Public Class MenuItems1Tests
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.NewExpenseReportToolStripMenuItem.PerformClick()
         Dim n1 As calnevel.newexrep1 = Child(Of calnevel.newexrep1)(f)
-        TypeRow(n1.DataGridView1, "Trip")
+        Harness.TypeRow(n1.DataGridView1, "Trip")
         n1.Button1.PerformClick()
         Harness.Same("Trip", Rows("select name1 from tbletr1").Rows(0)(0), "report name saved")
 
@@ -187,7 +167,7 @@ Public Class MenuItems1Tests
     End Sub
 
     Public Sub TestOfxImportIntoChosenAccount()
-        Exec("insert into tbalances1 (name1,type1,balance,date1) values('Checking','Bank',0,@p0)", #1/1/2024#)
+        Harness.Exec("insert into tbalances1 (name1,type1,balance,date1) values('Checking','Bank',0,@p0)", #1/1/2024#)
         Dim f As calnevel.MDIParent1 = StartMainForm()
         f.OFXFormatToolStripMenuItem.PerformClick()
         Dim o1 As calnevel.ofximport1 = Child(Of calnevel.ofximport1)(f)
@@ -212,7 +192,7 @@ Public Class MenuItems1Tests
     End Sub
 
     Public Sub TestOfxImportSkipsKnownFitidsInXmlFile()
-        Exec("insert into tbalances1 (name1,type1,balance,date1) values('Checking','Bank',0,@p0)", #1/1/2024#)
+        Harness.Exec("insert into tbalances1 (name1,type1,balance,date1) values('Checking','Bank',0,@p0)", #1/1/2024#)
         Dim o1 As New calnevel.ofximport1
         o1.readofx1(IO.Path.Combine(Harness.DataDir, "menuitems1", "statement1.ofx"), "Checking")
         Harness.Same(1, o1.readofx1(IO.Path.Combine(Harness.DataDir, "menuitems1", "statement2.ofx"), "Checking"), "only the new FITID added")
@@ -224,8 +204,8 @@ Public Class MenuItems1Tests
     End Sub
 
     Public Sub TestStatementsShowAccountAndDeleteFromTr1Only()
-        Exec("insert into tbalances1 (name1,type1,balance,date1) values('Bank','Bank',500,@p0)", #1/1/2024#)
-        Exec("insert into tbalances1 (name1,type1,balance,date1) values('Card','Card',-50,@p0)", #1/1/2024#)
+        Harness.Exec("insert into tbalances1 (name1,type1,balance,date1) values('Bank','Bank',500,@p0)", #1/1/2024#)
+        Harness.Exec("insert into tbalances1 (name1,type1,balance,date1) values('Card','Card',-50,@p0)", #1/1/2024#)
         AddTr1("Rent", #1/5/2024#, 900, 0, "Bank")
         AddTr1("Gas", #1/6/2024#, 60, 0, "Bank")
         AddTr1("Books", #1/7/2024#, 30, 0, "Card")

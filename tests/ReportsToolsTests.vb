@@ -2,27 +2,9 @@
 ''' J13, J14, J27 (with R10), J28, J29, J30, J32 and J35: the report and tool screens.
 ''' </summary>
 Public Class ReportsToolsTests
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
-            c.Open()
-            Dim cmd As New SqlCeCommand(sql, c)
-            For i As Integer = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
     Private Shared Sub AddTr(ByVal payee As String, ByVal category As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double, Optional ByVal tax As String = "", Optional ByVal essentials As String = "")
-        Exec("Insert into tr1(payee,category,description,date,amount,credit1,essentials1) values(@p0,@p1,@p2,@p3,@p4,@p5,@p6)", payee, category, tax, d, amount, credit, essentials)
+        Harness.Exec("Insert into tr1(payee,category,description,date,amount,credit1,essentials1) values(@p0,@p1,@p2,@p3,@p4,@p5,@p6)", payee, category, tax, d, amount, credit, essentials)
     End Sub
-
-    Private Shared Function Main() As calnevel.MDIParent1
-        Dim f As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
-        f.Show()
-        Harness.Pump(50)
-        Return f
-    End Function
 
     Private Shared Function Cells(ByVal g As DataGridView) As String
         Return String.Join(";", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) Convert.ToString(c.Value)))))
@@ -43,7 +25,7 @@ Public Class ReportsToolsTests
         AddTr("Grocer", "Food", #3/10/2024#, 30, 0)
         AddTr("Employer", "Salary", #3/10/2024#, 0, 1000)
         AddTr("Cafe", "Food", #3/11/2024#, 5, 0)
-        Main().TransactionCalendarByMonthToolStripMenuItem.PerformClick()
+        Harness.MainWindow().TransactionCalendarByMonthToolStripMenuItem.PerformClick()
         Dim c As calnevel.calendarall1 = calnevel.My.MyProject.Forms.calendarall1
         c.MonthCalendar1.SetDate(#3/10/2024#)
         Dim nl As String = Environment.NewLine
@@ -59,12 +41,12 @@ Public Class ReportsToolsTests
         AddTr("Hotel", "Travel", #3/1/2024#, 300, 0)
         AddTr("Taxi", "Travel", #3/2/2024#, 20, 0)
         AddTr("Stationer", "Office", #3/3/2024#, 12, 0)
-        Exec("Insert into tbletr1(name1) values(@p0)", "Trip")
-        Exec("Insert into tbletr1(name1) values(@p0)", "Office")
-        Exec("Insert into tblexrep1(etr1,trid1) values(@p0,@p1)", "Trip", 1)
-        Exec("Insert into tblexrep1(etr1,trid1) values(@p0,@p1)", "Trip", 2)
-        Exec("Insert into tblexrep1(etr1,trid1) values(@p0,@p1)", "Office", 3)
-        Main().ViewExpenseReportsToolStripMenuItem.PerformClick()
+        Harness.Exec("Insert into tbletr1(name1) values(@p0)", "Trip")
+        Harness.Exec("Insert into tbletr1(name1) values(@p0)", "Office")
+        Harness.Exec("Insert into tblexrep1(etr1,trid1) values(@p0,@p1)", "Trip", 1)
+        Harness.Exec("Insert into tblexrep1(etr1,trid1) values(@p0,@p1)", "Trip", 2)
+        Harness.Exec("Insert into tblexrep1(etr1,trid1) values(@p0,@p1)", "Office", 3)
+        Harness.MainWindow().ViewExpenseReportsToolStripMenuItem.PerformClick()
         Dim e As calnevel.expensereports1 = calnevel.My.MyProject.Forms.expensereports1
         Harness.Same("Office,Trip", String.Join(",", e.ComboBox1.Items.Cast(Of Object).OrderBy(Function(x) x.ToString())), "report names")
         e.ComboBox1.SelectedItem = "Trip"
@@ -77,7 +59,7 @@ Public Class ReportsToolsTests
         AddTr("Cinema", "Fun", #3/7/2024#, 25, 0)
         AddTr("Employer", "Salary", #3/8/2024#, 0, 1000)
         AddTr("Theatre", "Fun", #2/20/2024#, 100, 0)
-        Dim f As calnevel.MDIParent1 = Main()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         IO.File.Delete(Application.StartupPath & "\g1.gif")
         Dim r As calnevel.reportsall1 = RunReport(f.SpendingAnalyzerToolStripMenuItem)
         Harness.Same("Food,75,2,75.00;Fun,25,1,25.00", Cells(r.DataGridView1), "top spending with shares")
@@ -87,9 +69,9 @@ Public Class ReportsToolsTests
         Harness.Check(f.MdiChildren.Any(Function(x) TypeOf x Is calnevel.ReportViewer), "report viewer opened")
         ' Budgets: expense in the range against each category's budget; categories with neither
         ' are left out.
-        Exec("Insert into category1(category,budget) values(@p0,@p1)", "Food", 100)
-        Exec("Insert into category1(category,budget) values(@p0,@p1)", "Fun", 20)
-        Exec("Insert into category1(category,budget) values(@p0,@p1)", "Rent", 0)
+        Harness.Exec("Insert into category1(category,budget) values(@p0,@p1)", "Food", 100)
+        Harness.Exec("Insert into category1(category,budget) values(@p0,@p1)", "Fun", 20)
+        Harness.Exec("Insert into category1(category,budget) values(@p0,@p1)", "Rent", 0)
         IO.File.Delete(Application.StartupPath & "\g12.gif")
         r = RunReport(f.BudgetVsActualToolStripMenuItem)
         Harness.Same("Food,75,100;Fun,25,20", Cells(r.DataGridView1), "expense against budget")
@@ -105,7 +87,7 @@ Public Class ReportsToolsTests
         AddTr("Cafe", "Food", #3/6/2024#, 15, 0, "", "Non Essential")
         AddTr("Cafe", "Food", #3/9/2024#, 5, 0, "", "Non Essential")
         AddTr("Grocer", "Food", #3/7/2024#, 60, 0, "", "Essential")
-        Dim f As calnevel.MDIParent1 = Main()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         Dim r As calnevel.reportsall1 = RunReport(f.TaxAnalysisToolStripMenuItem)
         Harness.Same("80C,250,0;80TTA,0,40", Cells(r.DataGridView1), "totals per tax provision")
         Harness.Check(Not IO.File.ReadAllText(Application.StartupPath & "\report1.html").Contains("<img"), "tax report without chart")
@@ -115,11 +97,11 @@ Public Class ReportsToolsTests
     End Sub
 
     Public Sub TestDashboardSumsPositiveNegativeAndAllBalances()
-        Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Savings", 100.5)
-        Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Cash", 50)
-        Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Card", -30.25)
-        Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Empty", 0)
-        Main().MyDashboardToolStripMenuItem.PerformClick()
+        Harness.Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Savings", 100.5)
+        Harness.Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Cash", 50)
+        Harness.Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Card", -30.25)
+        Harness.Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Empty", 0)
+        Harness.MainWindow().MyDashboardToolStripMenuItem.PerformClick()
         Dim d As calnevel.dashboardall1 = calnevel.My.MyProject.Forms.dashboardall1
         Harness.Same("150.5", d.Label5.Text, "positive")
         Harness.Same("-30.25", d.Label7.Text, "negative")
@@ -130,7 +112,7 @@ Public Class ReportsToolsTests
         AddTr("Grocer", "Food", Date.Today, 40, 0)
         AddTr("Employer", "Salary", Date.Today, 0, 100)
         AddTr("Cinema", "Fun", Date.Today.AddMonths(-2), 70, 0)
-        Main().HistoricalExpenseAndCreditToolStripMenuItem.PerformClick()
+        Harness.MainWindow().HistoricalExpenseAndCreditToolStripMenuItem.PerformClick()
         Harness.Pump(100)
         Dim g1 As New calnevel.dashboard1
         g1.draw1(calnevel.My.MyProject.Forms.histrical1.PictureBox1)
@@ -139,8 +121,8 @@ Public Class ReportsToolsTests
     End Sub
 
     Public Sub TestAffordabilityAnswersAffordableAndUnaffordablePurchases()
-        Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Savings", 1000)
-        Main().OptionsToolStripMenuItem.PerformClick()
+        Harness.Exec("Insert into tbalances1(name1,balance) values(@p0,@p1)", "Savings", 1000)
+        Harness.MainWindow().OptionsToolStripMenuItem.PerformClick()
         Dim a As calnevel.affordall1 = calnevel.My.MyProject.Forms.affordall1
         Harness.Same("1000", a.TextBox1.Text, "current balance")
         a.TextBox2.Text = "50"
@@ -172,7 +154,7 @@ Public Class ReportsToolsTests
             z.AddEntry("notes/a.txt", "hello")
             z.Save(IO.Path.Combine(dir1, "a.zip"))
         End Using
-        Dim f As calnevel.MDIParent1 = Main()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         f.UnzipToolStripMenuItem.PerformClick()
         Dim u As calnevel.zip1 = calnevel.My.MyProject.Forms.zip1
         u.TextBox1.Text = IO.Path.Combine(dir1, "a.zip")
@@ -183,7 +165,7 @@ Public Class ReportsToolsTests
     End Sub
 
     Public Sub TestSampleScreensShowTheirImages()
-        Dim f As calnevel.MDIParent1 = Main()
+        Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         f.ToolStripMenuItem11.PerformClick()
         Harness.Check(calnevel.My.MyProject.Forms.sample1.PictureBox1.Image IsNot Nothing, "sample CSV image")
         f.ToolStripMenuItem12.PerformClick()

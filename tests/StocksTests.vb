@@ -2,13 +2,6 @@
 ''' J16 to J20: stocks held, capital gain, present values, gain or loss, stock data import and search.
 ''' </summary>
 Public Class StocksTests
-    Private Shared Function MainWindow() As calnevel.MDIParent1
-        Dim f As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
-        f.Show()
-        Harness.Pump(100)
-        Return f
-    End Function
-
     Private Shared Function Sql(ByVal text As String) As DataTable
         Dim t As New DataTable
         Using a As New SqlCeDataAdapter(text, calnevel.My.MySettings.Default.Test11ConnectionString)
@@ -30,7 +23,7 @@ Public Class StocksTests
     End Sub
 
     Public Sub TestAddTwoLotsSellOneSeeCapitalGainAndDelete()
-        Dim m As calnevel.MDIParent1 = MainWindow()
+        Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.AddStocksToolStripMenuItem.PerformClick()
         Dim f As calnevel.shares1 = calnevel.My.MyProject.Forms.shares1
         AddLot(f, "INFY", 100, 1, 10, #1/2/2014#, DBNull.Value, DBNull.Value, DBNull.Value)
@@ -91,7 +84,7 @@ Public Class StocksTests
         dw.insertdata1("insert into securities1(sec1,buy1,bcom1,qty,buydate1) values('INFY',100,1,10,'2014-01-02')")
         dw.insertdata1("insert into securities1(sec1,buy1,bcom1,qty,buydate1,sale1,saledate1) values('INFY',100,1,5,'2014-01-02',120,'2014-03-01')")
         dw.insertdata1("insert into securities1(sec1,buy1,bcom1,qty,buydate1,sale1,saledate1) values('TCS',2000,0,1,'2014-01-02',2100,'2014-03-01')")
-        Dim m As calnevel.MDIParent1 = MainWindow()
+        Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.PresentValueToolStripMenuItem.PerformClick()
         Dim f As calnevel.PresentValueForm = calnevel.My.MyProject.Forms.PresentValueForm
         Harness.Same("INFY", String.Join(",", f.ComboBox1.Items.Cast(Of String)), "only stocks held")
@@ -122,7 +115,7 @@ Public Class StocksTests
         Dim dw As New calnevel.DatabaseWriter
         dw.insertdata1("insert into securities1(sec1,buy1,bcom1,qty) values('INFY',100,1,10)")
         dw.insertdata1("insert into secdata1(sec1,eod1,date1) values('INFY',150,'2014-04-01')")
-        MainWindow().NetPresentGainOrLossAnalysisToolStripMenuItem.PerformClick()
+        Harness.MainWindow().NetPresentGainOrLossAnalysisToolStripMenuItem.PerformClick()
         Dim r As DataGridViewRow = calnevel.My.MyProject.Forms.sharesnetgla1.DataGridView1.Rows(0)
         Harness.Same("INFY", r.Cells("Security").Value, "stock")
         Harness.Same(1010D, r.Cells("Cost").Value, "cost (100 + 1) * 10")
@@ -147,7 +140,7 @@ Public Class StocksTests
     End Sub
 
     Public Sub TestSeciImportsPriceCsv()
-        MainWindow().ToolStripMenuItem13.PerformClick()
+        Harness.MainWindow().ToolStripMenuItem13.PerformClick()
         Dim f As calnevel.seci1 = calnevel.My.MyProject.Forms.seci1
         f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "stocks", "prices.csv")
         f.Button2.PerformClick()
@@ -160,7 +153,7 @@ Public Class StocksTests
         dw.insertdata1("insert into secdata1(code1,sec1,eod1,date1) values('500209','INFOSYS LTD',3290,'2014-03-31')")
         dw.insertdata1("insert into secdata1(code1,sec1,eod1,date1) values('INFY','INFY',3310,'2014-04-01')")
         dw.insertdata1("insert into secdata1(code1,sec1,eod1,date1) values('TCS','TCS',2145,'2014-04-01')")
-        Dim m As calnevel.MDIParent1 = MainWindow()
+        Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.SearchByCodeToolStripMenuItem.PerformClick()
         Dim f1 As calnevel.stockr1 = calnevel.My.MyProject.Forms.stockr1
         f1.TextBox1.Text = "inf"

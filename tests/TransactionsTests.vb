@@ -3,17 +3,6 @@
 ''' J31 Reset Categories, then the rule and balance code these rest on.
 ''' </summary>
 Public Class TransactionsTests
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        Using c1 As New SqlCeConnection(calnevel.My.MySettings.Default.Test11ConnectionString)
-            c1.Open()
-            Dim sc1 As New SqlCeCommand(sql, c1)
-            For i As Integer = 0 To values.Length - 1
-                sc1.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            sc1.ExecuteNonQuery()
-        End Using
-    End Sub
-
     ''' <summary>The rows of a query, each as its columns' texts joined by "|", in query order.</summary>
     Private Shared Function Rows(ByVal sql As String) As String
         Dim all As New List(Of String)
@@ -33,7 +22,7 @@ Public Class TransactionsTests
     End Function
 
     Private Shared Sub AddTr(ByVal payee As String, ByVal account As String, ByVal day As Date, ByVal amount As Double, ByVal credit As Double)
-        Exec("insert into tr1 (payee,accounts1,date,amount,credit1,category) values(@p0,@p1,@p2,@p3,@p4,'')", payee, account, day, amount, credit)
+        Harness.Exec("insert into tr1 (payee,accounts1,date,amount,credit1,category) values(@p0,@p1,@p2,@p3,@p4,'')", payee, account, day, amount, credit)
     End Sub
 
     ''' <summary>Clicks (or double-clicks) a grid cell as the user would.</summary>
@@ -41,16 +30,10 @@ Public Class TransactionsTests
         GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
-    Private Shared Function MainWindow() As calnevel.MDIParent1
-        Dim m As calnevel.MDIParent1 = calnevel.My.MyProject.Forms.MDIParent1
-        m.Show()
-        Return m
-    End Function
-
     Public Sub TestTransactionAddedInGridIsSavedRecategorisedAndDeleted()
-        Exec("insert into tbalances1 (name1,balance) values('Checking',0)")
-        Exec("insert into category1 (category) values('Grocery'),('Misc')")
-        MainWindow().AddTransactionsToolStripMenuItem.PerformClick()
+        Harness.Exec("insert into tbalances1 (name1,balance) values('Checking',0)")
+        Harness.Exec("insert into category1 (category) values('Grocery'),('Misc')")
+        Harness.MainWindow().AddTransactionsToolStripMenuItem.PerformClick()
         Dim f As calnevel.transall1 = calnevel.My.MyProject.Forms.transall1
         f.Button2.PerformClick()
         Dim row As DataRow = f.DataSet1.tr1.Rows(0)
@@ -61,8 +44,8 @@ Public Class TransactionsTests
         Harness.Same("Safeway|Checking|13", Rows("select payee,accounts1,amount from tr1"), "saved, then edited")
         Harness.Same("0", Rows("select count(*) from tr1 where date1 is null"), "date1 set, which Save Profile reads")
         f.Close()
-        Exec("insert into rules1 (payee,category) values('Safeway','Grocery')")
-        MainWindow().EditTransactionsToolStripMenuItem.PerformClick()
+        Harness.Exec("insert into rules1 (payee,category) values('Safeway','Grocery')")
+        Harness.MainWindow().EditTransactionsToolStripMenuItem.PerformClick()
         f = calnevel.My.MyProject.Forms.transall1
         Harness.Same("Grocery", f.DataGridView1.Rows(0).Cells(3).Value, "category by rule")
         ClickCell(f.DataGridView1, 12, 0)
@@ -70,8 +53,8 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestAttachmentAndCategoryDialogsAnswerTransall1()
-        Exec("insert into tbalances1 (name1,balance) values('Checking',0),('Savings',0)")
-        Exec("insert into category1 (category) values('Grocery'),('Misc')")
+        Harness.Exec("insert into tbalances1 (name1,balance) values('Checking',0),('Savings',0)")
+        Harness.Exec("insert into category1 (category) values('Grocery'),('Misc')")
         AddTr("Safeway", "Checking", #3/1/2014#, 12, 0)
         Dim f As calnevel.transall1 = calnevel.My.MyProject.Forms.transall1
         f.Show()
@@ -101,7 +84,7 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestAccountAddedAndBalanceRecomputedOnView()
-        Dim m As calnevel.MDIParent1 = MainWindow()
+        Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.AddAccountsToolStripMenuItem.PerformClick()
         Dim f As calnevel.accounts1 = calnevel.My.MyProject.Forms.accounts1
         f.Button2.PerformClick()
@@ -116,12 +99,12 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestUpdateacctsCountsOnlyLaterTransactionsOfEachAccountOnce()
-        Exec("insert into tbalances1 (name1,balance,date1) values('A',100,'2014-01-01'),('B',100,'2014-01-01')")
+        Harness.Exec("insert into tbalances1 (name1,balance,date1) values('A',100,'2014-01-01'),('B',100,'2014-01-01')")
         AddTr("Old", "A", #1/1/2014#, 5, 0)
         AddTr("Salary", "A", #2/1/2014#, 0, 50)
         AddTr("Safeway", "A", #2/2/2014#, 20, 0)
         ' A credit with no expense amount, as entered in the grid.
-        Exec("insert into tr1 (payee,accounts1,date,credit1) values('Salary','B','2014-02-01',30)")
+        Harness.Exec("insert into tr1 (payee,accounts1,date,credit1) values('Salary','B','2014-02-01',30)")
         Dim cb1 As New calcallbal1
         cb1.updateaccts()
         Harness.Same("130|130", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "stored plus later credits minus later spending")
@@ -131,7 +114,7 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestCategoryAddedAndDeleted()
-        MainWindow().CategoriesAndBudgetToolStripMenuItem.PerformClick()
+        Harness.MainWindow().CategoriesAndBudgetToolStripMenuItem.PerformClick()
         Dim f As calnevel.categoryall1 = calnevel.My.MyProject.Forms.categoryall1
         Harness.Pump(50)
         f.DataSet1.category1.Rows(0)("category") = "Travel"
@@ -143,11 +126,11 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestCategoryRulesListedDeletedAndAssigned()
-        Exec("insert into category1 (category) values('Grocery'),('Gas')")
+        Harness.Exec("insert into category1 (category) values('Grocery'),('Gas')")
         AddTr("Safeway", "A", #3/1/2014#, 10, 0)
         AddTr("Shell", "A", #3/2/2014#, 30, 0)
-        Exec("insert into rules1 (payee,category) values('Shell','Gas'),('Safeway','Gas')")
-        MainWindow().ViewCategoryRulesToolStripMenuItem.PerformClick()
+        Harness.Exec("insert into rules1 (payee,category) values('Shell','Gas'),('Safeway','Gas')")
+        Harness.MainWindow().ViewCategoryRulesToolStripMenuItem.PerformClick()
         Dim f As calnevel.rules1 = calnevel.My.MyProject.Forms.rules1
         Harness.Same(2, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow), "rules listed")
         ClickCell(f.DataGridView1, 4, 1)
@@ -165,10 +148,10 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestSpendingCategoryRulesUploadedFromCsv()
-        Exec("insert into tbalances1 (name1,balance) values('Checking',0)")
+        Harness.Exec("insert into tbalances1 (name1,balance) values('Checking',0)")
         AddTr("Safeway", "Checking", #3/1/2014#, 10, 0)
         AddTr("Shell", "Checking", #3/2/2014#, 30, 0)
-        MainWindow().SpendingCategoryRulesToolStripMenuItem.PerformClick()
+        Harness.MainWindow().SpendingCategoryRulesToolStripMenuItem.PerformClick()
         Dim f As calnevel.upload1 = calnevel.My.MyProject.Forms.upload1
         Harness.Same("Select and Upload Rules", f.Text, "rules mode")
         f.TextBox1.Text = IO.Path.Combine(Harness.DataDir, "transactions", "rules.csv")
@@ -180,8 +163,8 @@ Public Class TransactionsTests
 
     Public Sub TestTaxProvisionMappedToVendorListedAndDeleted()
         AddTr("LIC", "A", #3/1/2014#, 10, 0)
-        Exec("insert into tax (taxp1) values('80C')")
-        Dim m As calnevel.MDIParent1 = MainWindow()
+        Harness.Exec("insert into tax (taxp1) values('80C')")
+        Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.TaxProvisionsToolStripMenuItem.PerformClick()
         Dim t As calnevel.tax1 = calnevel.My.MyProject.Forms.tax1
         t.DataSet1.tax.Rows(0)("short1") = "Life insurance"
@@ -205,16 +188,16 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestEssentialsRuleListedAndDeleted()
-        Exec("insert into essentials1 (payee,category) values('Safeway','Essential'),('Macy','Non Essential')")
-        MainWindow().ViewRulesToolStripMenuItem.PerformClick()
+        Harness.Exec("insert into essentials1 (payee,category) values('Safeway','Essential'),('Macy','Non Essential')")
+        Harness.MainWindow().ViewRulesToolStripMenuItem.PerformClick()
         Dim f As calnevel.ViewEssentialsForm = calnevel.My.MyProject.Forms.ViewEssentialsForm
         ClickCell(f.DataGridView1, 2, 0)
         Harness.Same("Macy|Non Essential", Rows("select payee,category from essentials1"), "deleted")
     End Sub
 
     Public Sub TestResetCategoriesTwiceLeavesOneSetOfDefaults()
-        Exec("insert into category1 (category) values('Mine')")
-        Dim m As calnevel.MDIParent1 = MainWindow()
+        Harness.Exec("insert into category1 (category) values('Mine')")
+        Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.ResetCategoriesToolStripMenuItem.PerformClick()
         m.ResetCategoriesToolStripMenuItem.PerformClick()
         Dim categories As String = Rows("select category from category1 order by category")
@@ -226,7 +209,7 @@ Public Class TransactionsTests
     Public Sub TestUpdateallAppliesRulesByExactPayeeLaterRuleWinning()
         AddTr("Safeway", "A", #3/1/2014#, 10, 0)
         AddTr("Safeway Inc", "A", #3/1/2014#, 10, 0)
-        Exec("insert into rules1 (payee,category) values('Safeway','Grocery'),('Safeway','Shopping')")
+        Harness.Exec("insert into rules1 (payee,category) values('Safeway','Grocery'),('Safeway','Shopping')")
         Dim c1 As New TransactionManager
         c1.updateall()
         Harness.Same("Safeway|Shopping;Safeway Inc|", Rows("select payee,category from tr1 order by payee"), "categories")
@@ -235,7 +218,7 @@ Public Class TransactionsTests
     Public Sub TestUploadRulesMatchPayeeSubstringLaterRuleWinning()
         AddTr("Safeway 123", "A", #3/1/2014#, 10, 0)
         AddTr("Shell", "A", #3/1/2014#, 10, 0)
-        Exec("insert into rules1 (payee,category) values('Safe','Grocery'),('way','Gas')")
+        Harness.Exec("insert into rules1 (payee,category) values('Safe','Grocery'),('way','Gas')")
         Dim f As New calnevel.upload1
         f.updateall()
         Harness.Same("Safeway 123|Gas;Shell|", Rows("select payee,category from tr1 order by payee"), "categories")
@@ -244,9 +227,9 @@ Public Class TransactionsTests
     Public Sub TestRulesRebuiltFromTransactions()
         AddTr("Safeway", "A", #3/1/2014#, 10, 0)
         AddTr("Shell", "A", #3/1/2014#, 10, 0)
-        Exec("update tr1 set category='Grocery', description='80C' where payee='Safeway'")
-        Exec("insert into rules1 (payee,category) values('Old','Misc')")
-        Exec("insert into tax1 (payee,tax) values('Old','80D')")
+        Harness.Exec("update tr1 set category='Grocery', description='80C' where payee='Safeway'")
+        Harness.Exec("insert into rules1 (payee,category) values('Old','Misc')")
+        Harness.Exec("insert into tax1 (payee,tax) values('Old','80D')")
         Dim c1 As New calnevel.changetax1
         c1.loadtrrules1()
         c1.loadtrtax1()
