@@ -13,8 +13,8 @@ Public Class accounts1
     End Sub
 
     ''' <summary>
-    ''' Adds an account row for the user to fill in and save with Update (Mono's grid fails on its
-    ''' own new row). calcallbal1.updateaccts reads date1 of every account, so it starts today.
+    ''' Adds an account row for the user to fill in and save with Update. calcallbal1.updateaccts
+    ''' reads date1 of every account, so it starts today with balance 0.
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Try

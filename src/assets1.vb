@@ -1,19 +1,15 @@
 Public Class assets1
 
-    Private Sub fill1()
-        Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
-    End Sub
-
     Private Sub assets1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         grid1.newrow1(Me.DataGridView1)
-        fill1()
+        Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             grid1.end1(Me.DataGridView1)
             Me.Tblassets1TableAdapter.Update(Me.DataSet1.tblassets1)
-            fill1()
+            Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
             MsgBox("Capital assets updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Error updating capital assets.", MsgBoxStyle.Information, "Information")
@@ -37,7 +33,7 @@ Public Class assets1
         ' Column 4 is the Delete button and cell 0 the hidden id.
         If e.ColumnIndex = 4 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
             deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value))
-            fill1()
+            Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
         End If
     End Sub
 

@@ -1,19 +1,15 @@
 Public Class friendstradd1
 
-    Private Sub fill1()
-        Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
-    End Sub
-
     Private Sub friendstradd1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         grid1.newrow1(Me.DataGridView1)
-        fill1()
+        Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             grid1.end1(Me.DataGridView1)
             Me.Friendstr1TableAdapter.Update(Me.DataSet1.friendstr1)
-            fill1()
+            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
             MsgBox("Buddy transactions updated", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
             MsgBox("Error updating buddy transactions.", MsgBoxStyle.Information, "Information")
@@ -37,7 +33,7 @@ Public Class friendstradd1
         ' Column 6 is the Delete button and cell 0 the hidden id.
         If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
             deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value))
-            fill1()
+            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
         End If
     End Sub
 
