@@ -19,19 +19,9 @@ Namespace System.Data.SqlServerCe
         Public Sub New()
         End Sub
 
-        Public Sub New(commandText As String)
-            _text = If(commandText, "")
-        End Sub
-
         Public Sub New(commandText As String, connection As SqlCeConnection)
             _text = If(commandText, "")
             _conn = connection
-        End Sub
-
-        Public Sub New(commandText As String, connection As SqlCeConnection, transaction As SqlCeTransaction)
-            _text = If(commandText, "")
-            _conn = connection
-            _tx = transaction
         End Sub
 
         Public Overrides Property CommandText As String

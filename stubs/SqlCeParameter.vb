@@ -26,25 +26,13 @@ Namespace System.Data.SqlServerCe
             _value = value
         End Sub
 
-        Public Sub New(parameterName As String, dbType As SqlDbType)
-            _name = parameterName
-            SqlDbType = dbType
-        End Sub
-
-        Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer)
-            Me.New(parameterName, dbType)
-            _size = size
-        End Sub
-
-        Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer, sourceColumn As String)
-            Me.New(parameterName, dbType, size)
-            _sourceColumn = sourceColumn
-        End Sub
-
         Public Sub New(parameterName As String, dbType As SqlDbType, size As Integer, direction As ParameterDirection,
                        isNullable As Boolean, precision As Byte, scale As Byte, sourceColumn As String,
                        sourceVersion As DataRowVersion, value As Object)
-            Me.New(parameterName, dbType, size, sourceColumn)
+            _name = parameterName
+            SqlDbType = dbType
+            _size = size
+            _sourceColumn = sourceColumn
             _direction = direction
             _nullable = isNullable
             _precision = precision
