@@ -47,10 +47,8 @@ Public Class bsenseimport1
         Using sqlconn1 As New SqlServerCe.SqlCeConnection()
             sqlconn1.ConnectionString = My.Settings.Test11ConnectionString
             sqlconn1.Open()
-            Dim tx1 As SqlServerCe.SqlCeTransaction = sqlconn1.BeginTransaction()
             Dim sqlcmd1 As New SqlServerCe.SqlCeCommand()
             sqlcmd1.Connection = sqlconn1
-            sqlcmd1.Transaction = tx1
             sqlcmd1.CommandText = "Insert into secdata1(code1,sec1,eod1,high1,low1,date1) values(@code1,@sec1,@eod1,@high1,@low1,@date1)"
             For i As Integer = 1 To lines1.Length - 1
                 ' A line whose prices or date cannot be read is skipped.
@@ -77,7 +75,6 @@ Public Class bsenseimport1
                 Catch ex As Exception
                 End Try
             Next
-            tx1.Commit()
             sqlconn1.Close()
         End Using
         MsgBox(cnt1 & " records imported.", MsgBoxStyle.Information, "Information")

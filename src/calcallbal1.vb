@@ -16,8 +16,8 @@ Public Class calcallbal1
         Dim cmdd As System.Data.SqlServerCe.SqlCeCommand
         Dim drr As System.Data.SqlServerCe.SqlCeDataReader
         Dim ex As Exception
-        texpense1 = 0
-        tcredit1 = 0
+        texpense1 = 0.1
+        tcredit1 = 0.1
 
 
         cn.ConnectionString = My.Settings.Test11ConnectionString

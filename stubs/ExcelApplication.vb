@@ -30,18 +30,11 @@ Namespace Excel
     Public Class Workbook
         Friend ReadOnly Sheets As New List(Of Worksheet)
 
-        ' Index is 1-based, as in Excel, or the sheet's name.
-        Public ReadOnly Property Worksheets(ByVal Index As Object) As Worksheet
+        ' Index is 1-based, as in Excel.
+        Public ReadOnly Property Worksheets(ByVal Index As Integer) As Worksheet
             Get
-                If TypeOf Index Is String Then
-                    For Each sheet In Sheets
-                        If String.Equals(sheet.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return sheet
-                    Next
-                    Throw New COMException("Subscript out of range", &H8002000B)
-                End If
-                Dim i As Integer = CInt(Index)
-                If i < 1 OrElse i > Sheets.Count Then Throw New COMException("Subscript out of range", &H8002000B)
-                Return Sheets(i - 1)
+                If Index < 1 OrElse Index > Sheets.Count Then Throw New COMException("Subscript out of range", &H8002000B)
+                Return Sheets(Index - 1)
             End Get
         End Property
 

@@ -3,7 +3,7 @@
 ' appenda and appendaciti use it. This namespace OleDb is global, so Visual Basic finds it for the
 ' program's "OleDb.OleDbConnection" before the one under its System.Data import. Only the members the
 ' program calls are here, and only the query "Select * from [Sheet1$]": the rows of the named sheet's
-' used range, the first of them taken as column names when HDR is YES (Jet's default). The workbook
+' used range, the first of them taken as column names (HDR=YES). The workbook
 ' (.xls or .xlsx) is read through ExcelDataReader; an empty cell reads as DBNull.
 
 Namespace OleDb
@@ -11,18 +11,15 @@ Namespace OleDb
     Public Class OleDbConnection
         Public Property ConnectionString As String
         Friend Workbook As Excel.Workbook
-        Friend HeaderRow As Boolean
 
         Public Sub Open()
             If Workbook IsNot Nothing Then Throw New InvalidOperationException("The connection is already open.")
             Dim builder As New DbConnectionStringBuilder()
             builder.ConnectionString = ConnectionString
-            Dim source As Object = Nothing, extended As Object = Nothing
+            Dim source As Object = Nothing
             If Not builder.TryGetValue("Data Source", source) OrElse CStr(source).Trim() = "" Then
                 Throw New InvalidOperationException("The connection string names no Data Source.")
             End If
-            builder.TryGetValue("Extended Properties", extended)
-            HeaderRow = Not Regex.IsMatch(If(CStr(extended), ""), "(^|;)\s*HDR\s*=\s*NO\s*(;|$)", RegexOptions.IgnoreCase)
             Workbook = Excel.Workbook.Load(CStr(source).Trim())
         End Sub
 
@@ -47,7 +44,7 @@ Namespace OleDb
                 Throw New InvalidOperationException("The Microsoft Jet database engine could not find the object '" & name &
                     "$'. Make sure the object exists and that you spell its name and the path name correctly.")
             End If
-            Return New OleDbDataReader(sheet.Rows, Connection.HeaderRow)
+            Return New OleDbDataReader(sheet.Rows)
         End Function
     End Class
 
@@ -56,8 +53,9 @@ Namespace OleDb
         Private current As Integer = -1
         Private closed As Boolean
 
-        ' Keeps the sheet's used range: from its first to its last non-empty row and column.
-        Friend Sub New(ByVal sheet As List(Of Object()), ByVal headerRow As Boolean)
+        ' Keeps the sheet's used range below its header row: from the first to the last non-empty row
+        ' and column.
+        Friend Sub New(ByVal sheet As List(Of Object()))
             Dim firstRow = -1, lastRow = -1, firstCol = Integer.MaxValue, lastCol = -1
             For r = 0 To sheet.Count - 1
                 For c = 0 To sheet(r).Length - 1
@@ -70,7 +68,7 @@ Namespace OleDb
                 Next
             Next
             If firstRow < 0 Then Return
-            For r = If(headerRow, firstRow + 1, firstRow) To lastRow
+            For r = firstRow + 1 To lastRow
                 Dim row(lastCol - firstCol) As Object
                 For c = firstCol To lastCol
                     row(c - firstCol) = If(c < sheet(r).Length AndAlso sheet(r)(c) IsNot Nothing, sheet(r)(c), DBNull.Value)

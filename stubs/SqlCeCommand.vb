@@ -123,10 +123,6 @@ Namespace System.Data.SqlServerCe
         Public Overrides Sub Prepare()
         End Sub
 
-        Public Shadows Function CreateParameter() As SqlCeParameter
-            Return New SqlCeParameter()
-        End Function
-
         Protected Overrides Function CreateDbParameter() As Common.DbParameter
             Return New SqlCeParameter()
         End Function
@@ -169,8 +165,7 @@ Namespace System.Data.SqlServerCe
                 Using c As Global.Npgsql.NpgsqlCommand = MakeCommand(Nothing)
                     Return f(c)
                 End Using
-            Catch ex As Global.Npgsql.PostgresException When _conn.CurrentTransaction Is Nothing AndAlso
-                    (ex.SqlState = "22007" OrElse ex.SqlState = "22008" OrElse ex.SqlState = "22P02") AndAlso
+            Catch ex As Global.Npgsql.PostgresException When (ex.SqlState = "22007" OrElse ex.SqlState = "22008" OrElse ex.SqlState = "22P02") AndAlso
                     SqlCeSql.CountEmptyLiterals(_text) = 1
                 Using c As Global.Npgsql.NpgsqlCommand = MakeCommand(If(ex.SqlState = "22P02", "'0'", "'1900-01-01'"))
                     Return f(c)

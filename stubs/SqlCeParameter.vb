@@ -162,10 +162,6 @@ Namespace System.Data.SqlServerCe
                 _sourceVersion = value
             End Set
         End Property
-
-        Public Overrides Function ToString() As String
-            Return _name
-        End Function
     End Class
 
     Public NotInheritable Class SqlCeParameterCollection
@@ -181,10 +177,6 @@ Namespace System.Data.SqlServerCe
         Public Overloads Overrides Function Add(value As Object) As Integer
             _list.Add(CType(value, SqlCeParameter))
             Return _list.Count - 1
-        End Function
-
-        Public Overloads Function Add(parameterName As String, type As SqlDbType) As SqlCeParameter
-            Return Add(New SqlCeParameter(parameterName, type))
         End Function
 
         Public Function AddWithValue(parameterName As String, value As Object) As SqlCeParameter

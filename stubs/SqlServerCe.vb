@@ -11,7 +11,6 @@ Namespace System.Data.SqlServerCe
         Private Shared ReadOnly ready As New HashSet(Of String)
         Private _cs As String = ""
         Private _pg As Global.Npgsql.NpgsqlConnection
-        Friend CurrentTransaction As SqlCeTransaction
 
         Public Sub New()
         End Sub
@@ -90,7 +89,6 @@ Namespace System.Data.SqlServerCe
 
         Public Overrides Sub Close()
             If _pg Is Nothing Then Return
-            CurrentTransaction = Nothing
             _pg.Dispose()
             _pg = Nothing
             OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))
@@ -105,25 +103,13 @@ Namespace System.Data.SqlServerCe
             Throw New NotSupportedException()
         End Sub
 
-        Public Shadows Function BeginTransaction() As SqlCeTransaction
-            Return BeginTransaction(IsolationLevel.ReadCommitted)
-        End Function
-
-        Public Shadows Function BeginTransaction(isolationLevel As IsolationLevel) As SqlCeTransaction
-            CurrentTransaction = New SqlCeTransaction(Me, Pg.BeginTransaction(isolationLevel))
-            Return CurrentTransaction
-        End Function
-
+        ' The program starts no transaction.
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As Common.DbTransaction
-            Return BeginTransaction(isolationLevel)
-        End Function
-
-        Public Shadows Function CreateCommand() As SqlCeCommand
-            Return New SqlCeCommand("", Me)
+            Throw New NotSupportedException()
         End Function
 
         Protected Overrides Function CreateDbCommand() As Common.DbCommand
-            Return CreateCommand()
+            Return New SqlCeCommand("", Me)
         End Function
 
         Friend Shared Function PgConnectionString(db As String, pooled As Boolean) As String
@@ -200,57 +186,31 @@ Namespace System.Data.SqlServerCe
         End Sub
     End Class
 
+    ' Only the typed TableAdapters' Transaction property names this type; nothing makes one.
     Public NotInheritable Class SqlCeTransaction
         Inherits Common.DbTransaction
 
-        Private ReadOnly _conn As SqlCeConnection
-        Private ReadOnly _pg As Global.Npgsql.NpgsqlTransaction
-        Private ReadOnly _level As IsolationLevel
-
-        Friend Sub New(conn As SqlCeConnection, pg As Global.Npgsql.NpgsqlTransaction)
-            _conn = conn
-            _pg = pg
-            _level = pg.IsolationLevel
+        Private Sub New()
         End Sub
-
-        Public Shadows ReadOnly Property Connection As SqlCeConnection
-            Get
-                Return _conn
-            End Get
-        End Property
 
         Protected Overrides ReadOnly Property DbConnection As Common.DbConnection
             Get
-                Return _conn
+                Return Nothing
             End Get
         End Property
 
         Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
             Get
-                Return _level
+                Return IsolationLevel.Unspecified
             End Get
         End Property
 
         Public Overrides Sub Commit()
-            _pg.Commit()
-            Done()
+            Throw New NotSupportedException()
         End Sub
 
         Public Overrides Sub Rollback()
-            _pg.Rollback()
-            Done()
-        End Sub
-
-        Private Sub Done()
-            If _conn.CurrentTransaction Is Me Then _conn.CurrentTransaction = Nothing
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then
-                _pg.Dispose()
-                Done()
-            End If
-            MyBase.Dispose(disposing)
+            Throw New NotSupportedException()
         End Sub
     End Class
 

@@ -5,7 +5,6 @@
 '                                                               (Import Online Transactions, src/transimport.vb)
 ' The program reaches it through the standard http_proxy environment setting (Mono's WebClient honours
 ' it), so requests arrive in proxy form, "GET http://www.updates-vendor.example/version1.txt HTTP/1.1".
-' Plain "GET /path" requests with a Host header are accepted too.
 '
 ' Run:   mono vendor.exe [PORT] [DATAFOLDER]      (defaults: 8089 and ./vendor-data)
 '        then start the program with  http_proxy=http://127.0.0.1:PORT/
@@ -19,7 +18,7 @@
 '   DATAFOLDER/users/USER/transactions.txt      that user's transactions file, served as is
 ' csv12.aspx answers 200 with transactions.txt when the password matches, and 401 when it does not,
 ' when the user is unknown or has no transactions file, or when userid/password is missing.
-' Any other host or path answers 404, a method other than GET/HEAD 405.
+' Any other host or path answers 404.
 '
 ' transactions.txt format (what src/transimportc1.vb readfile1 reads; transimport saves the download
 ' under a .csv name but it is not CSV): QIF-like lines, one field per line, the first letter naming it:
@@ -65,27 +64,15 @@ Module VendorServer
             Dim reader As New StreamReader(stream, Encoding.GetEncoding("iso-8859-1"))
             Dim requestLine As String = reader.ReadLine()
             If requestLine Is Nothing Then Exit Sub
-            Dim host As String = ""
             Dim line As String = reader.ReadLine()
             While line IsNot Nothing AndAlso line <> ""
-                If line.StartsWith("Host:", StringComparison.OrdinalIgnoreCase) Then host = line.Substring(5).Trim()
                 line = reader.ReadLine()
             End While
             Dim status As Integer = 400, body As Byte() = Nothing
             Dim parts As String() = requestLine.Split(" "c)
             Dim uri As Uri = Nothing
-            If parts.Length >= 3 Then
-                Dim target As String = parts(1)
-                If target.StartsWith("/") Then target = "http://" & If(host = "", "localhost", host) & target
-                If Not Uri.TryCreate(target, UriKind.Absolute, uri) Then
-                    status = 400
-                ElseIf parts(0) <> "GET" AndAlso parts(0) <> "HEAD" Then
-                    status = 405
-                Else
-                    Answer(uri, status, body)
-                End If
-            End If
-            Respond(stream, status, body, parts(0) <> "HEAD")
+            If parts.Length >= 3 AndAlso Uri.TryCreate(parts(1), UriKind.Absolute, uri) Then Answer(uri, status, body)
+            Respond(stream, status, body)
             Console.WriteLine("vendor: " & Text.RegularExpressions.Regex.Replace(requestLine, "(password=)[^& ]*", "$1***") & " -> " & status)
         Catch ex As Exception
             Console.Error.WriteLine("vendor: " & ex.Message)
@@ -94,7 +81,7 @@ Module VendorServer
         End Try
     End Sub
 
-    ' Works out the answer for one GET: status 200 with the body, or an error status.
+    ' Works out the answer for one request: status 200 with the body, or an error status.
     Private Sub Answer(ByVal uri As Uri, ByRef status As Integer, ByRef body As Byte())
         status = 404 : body = Nothing
         Dim host As String = uri.Host.ToLowerInvariant()
@@ -130,13 +117,12 @@ Module VendorServer
         Return d
     End Function
 
-    Private Sub Respond(ByVal stream As Stream, ByVal status As Integer, ByVal body As Byte(), ByVal withBody As Boolean)
+    Private Sub Respond(ByVal stream As Stream, ByVal status As Integer, ByVal body As Byte())
         Dim reason As String
         Select Case status
             Case 200 : reason = "OK"
             Case 400 : reason = "Bad Request"
             Case 401 : reason = "Unauthorized"
-            Case 405 : reason = "Method Not Allowed"
             Case Else : reason = "Not Found"
         End Select
         If body Is Nothing Then body = Encoding.ASCII.GetBytes(status & " " & reason & vbCrLf)
@@ -146,7 +132,7 @@ Module VendorServer
             "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf
         Dim h As Byte() = Encoding.ASCII.GetBytes(head)
         stream.Write(h, 0, h.Length)
-        If withBody Then stream.Write(body, 0, body.Length)
+        stream.Write(body, 0, body.Length)
         stream.Flush()
     End Sub
 End Module
