@@ -16,23 +16,12 @@ Public Class friendstradd1
         End Try
     End Sub
 
-    Public Sub deletecol1(ByVal id As Integer)
-        Using con As New SqlServerCe.SqlCeConnection
-            con.ConnectionString = My.Settings.Test11ConnectionString
-            con.Open()
-            Dim cmd As New SqlServerCe.SqlCeCommand
-            cmd.Connection = con
-            cmd.CommandText = "delete from friendstr1 where id=@id"
-            cmd.Parameters.AddWithValue("@id", id)
-            cmd.ExecuteNonQuery()
-            con.Close()
-        End Using
-    End Sub
-
     Private Sub DataGridView1_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        ' Column 6 is the Delete button and cell 0 the hidden id.
-        If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
-            deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value))
+        ' Column 6 is the Delete button. The row goes through the TableAdapter's DeleteCommand.
+        If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 Then
+            Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+            row1.Delete()
+            Me.Friendstr1TableAdapter.Update(row1)
             Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
         End If
     End Sub

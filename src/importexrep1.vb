@@ -20,7 +20,10 @@ Public Class importexrep1
             Exit Sub
         End If
         DataGridView1.EndEdit()
-        Dim rows1 As List(Of DataGridViewRow) = DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) x.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(x.Cells(Column1.Index).Value)).ToList()
+        Dim rows1 As New List(Of DataGridViewRow)
+        For Each row1 As DataGridViewRow In DataGridView1.Rows
+            If row1.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(row1.Cells(Column1.Index).Value) Then rows1.Add(row1)
+        Next
         If rows1.Count = 0 Then
             MsgBox("Please select the transactions to add", MsgBoxStyle.Information, "Information")
             Exit Sub

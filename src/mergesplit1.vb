@@ -1,19 +1,8 @@
 Public Class mergesplit1
     Private Sub mergesplit1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DateTimePicker1.Value = Today.AddMonths(-1)
-        Using c1 As New SqlServerCe.SqlCeConnection
-            c1.ConnectionString = My.Settings.Test11ConnectionString
-            c1.Open()
-            Dim sc1 As New SqlServerCe.SqlCeCommand
-            sc1.Connection = c1
-            sc1.CommandText = "Select distinct payee from tr1"
-            Dim r1 As SqlServerCe.SqlCeDataReader = sc1.ExecuteReader
-            While r1.Read
-                ComboBox1.Items.Add(r1.GetValue(0).ToString())
-            End While
-            r1.Close()
-            c1.Close()
-        End Using
+        Dim vl1 As New VendorLoader
+        vl1.loadvendors(ComboBox1)
         loadtrans1()
     End Sub
 
@@ -33,7 +22,11 @@ Public Class mergesplit1
     ''' </summary>
     Private Function chosen1() As List(Of DataGridViewRow)
         DataGridView1.EndEdit()
-        Return DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(x) x.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(x.Cells(Column1.Index).Value)).ToList()
+        Dim rows1 As New List(Of DataGridViewRow)
+        For Each row1 As DataGridViewRow In DataGridView1.Rows
+            If row1.Cells(Column1.Index).Value IsNot Nothing AndAlso CBool(row1.Cells(Column1.Index).Value) Then rows1.Add(row1)
+        Next
+        Return rows1
     End Function
 
     Private Function value1(ByVal row1 As DataGridViewRow, ByVal name1 As String) As Double
@@ -92,9 +85,10 @@ Public Class mergesplit1
         End If
         ' The split part leaves the transaction and becomes a new expense of the chosen vendor and date.
         runsql1("Update tr1 set amount=@p0 where id=@p1", amount1 - CDbl(TextBox1.Text), CInt(row1.Cells("id").Value))
-        runsql1("Insert into tr1 (payee,date,amount,credit1,accounts1) values(@p0,@p1,@p2,@p3,@p4)", _
-                Trim(ComboBox1.Text), DateTimePicker3.Value.Date, CDbl(TextBox1.Text), 0, row1.Cells("accounts1").Value.ToString())
         Dim obj As New TransactionManager
+        Dim obq1 As New qifall1
+        runsql1("Insert into tr1 (payee,date,amount,credit1,accounts1,fitid) values(@p0,@p1,@p2,@p3,@p4,@p5)", _
+                Trim(ComboBox1.Text), DateTimePicker3.Value.Date, CDbl(TextBox1.Text), 0, row1.Cells("accounts1").Value.ToString(), CStr(obq1.getidcnt1 + 1))
         obj.updateall()
         loadtrans1()
         MsgBox("Transaction Split", MsgBoxStyle.Information, "Information")
@@ -113,9 +107,10 @@ Public Class mergesplit1
         For Each row1 As DataGridViewRow In rows1
             total1 = total1 + value1(row1, "amount")
         Next
-        runsql1("Insert into tr1 (payee,date,amount,credit1,accounts1) values(@p0,@p1,@p2,@p3,@p4)", _
-                Trim(ComboBox1.Text), DateTimePicker3.Value.Date, total1, 0, rows1(0).Cells("accounts1").Value.ToString())
         Dim obj As New TransactionManager
+        Dim obq1 As New qifall1
+        runsql1("Insert into tr1 (payee,date,amount,credit1,accounts1,fitid) values(@p0,@p1,@p2,@p3,@p4,@p5)", _
+                Trim(ComboBox1.Text), DateTimePicker3.Value.Date, total1, 0, rows1(0).Cells("accounts1").Value.ToString(), CStr(obq1.getidcnt1 + 1))
         For Each row1 As DataGridViewRow In rows1
             obj.deletecol(CInt(row1.Cells("id").Value))
         Next
