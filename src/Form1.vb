@@ -272,7 +272,7 @@ Partial Public Class MDIParent1
 
     End Sub
     Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        splash1.Show()
+        splash1.Show(Me)
         Timer1.Start()
     End Sub
 
@@ -836,17 +836,23 @@ Partial Public Class MDIParent1
             MsgBox("No printer is installed. Install a printer to preview and print this screen.", MsgBoxStyle.Information, "Information")
             Exit Sub
         End If
-        Dim bmp1 As New Bitmap(f1.Width, f1.Height)
-        f1.DrawToBitmap(bmp1, New Rectangle(0, 0, f1.Width, f1.Height))
+        ' The screen is copied as it shows (Mono's DrawToBitmap draws only a form's background).
+        Dim r1 As Rectangle = f1.Parent.RectangleToScreen(f1.Bounds)
+        printbmp1 = New Bitmap(r1.Width, r1.Height)
+        Graphics.FromImage(printbmp1).CopyFromScreen(r1.Location, Point.Empty, r1.Size)
         Dim pd1 As New Printing.PrintDocument
-        ' The screen is drawn at the top left margin, shrunk to fit the page when it is larger.
-        AddHandler pd1.PrintPage, Sub(s As Object, ev As Printing.PrintPageEventArgs)
-                                      Dim k1 As Double = Math.Min(1, Math.Min(ev.MarginBounds.Width / bmp1.Width, ev.MarginBounds.Height / bmp1.Height))
-                                      ev.Graphics.DrawImage(bmp1, ev.MarginBounds.X, ev.MarginBounds.Y, CInt(bmp1.Width * k1), CInt(bmp1.Height * k1))
-                                  End Sub
+        AddHandler pd1.PrintPage, AddressOf printpage1
         Dim pp1 As New PrintPreviewDialog
         pp1.Document = pd1
         pp1.ShowDialog()
+    End Sub
+
+    Private printbmp1 As Bitmap
+
+    ''' <summary>The screen is drawn at the top left margin, shrunk to fit the page when it is larger.</summary>
+    Private Sub printpage1(ByVal sender As Object, ByVal ev As Printing.PrintPageEventArgs)
+        Dim k1 As Double = Math.Min(1, Math.Min(ev.MarginBounds.Width / printbmp1.Width, ev.MarginBounds.Height / printbmp1.Height))
+        ev.Graphics.DrawImage(printbmp1, ev.MarginBounds.X, ev.MarginBounds.Y, CInt(printbmp1.Width * k1), CInt(printbmp1.Height * k1))
     End Sub
 
     Private Sub AddFixedDepositsAndInvestmentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddFixedDepositsAndInvestmentsToolStripMenuItem.Click, ViewFixedDepositsAndInvestmentsToolStripMenuItem.Click

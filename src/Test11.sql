@@ -36,7 +36,7 @@ CREATE TABLE category1 (
 );
 
 CREATE TABLE tbalances1 (
-    name1 text PRIMARY KEY,
+    name1 text PRIMARY KEY CHECK (name1 <> ''),
     acctid text,
     type1 text,
     balance numeric DEFAULT 0,

@@ -12,8 +12,23 @@ Public Module grid1
         Dim t As DataTable = CType(bs.List, DataView).Table
         g.AllowUserToAddRows = False
         t.DataSet.EnforceConstraints = False
-        ' After each change of the list, once the code that made it has finished (a fill, an edit).
-        AddHandler bs.ListChanged, Sub(s, e) g.BeginInvoke(New MethodInvoker(Sub() last1(t)))
+        AddHandler bs.ListChanged, AddressOf changed1
+        AddHandler g.DataError, AddressOf error1
+    End Sub
+
+    ''' <summary>
+    ''' After each change of the list, once the code that made it has finished (a fill, an edit).
+    ''' </summary>
+    Private Sub changed1(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        Threading.SynchronizationContext.Current.Post(AddressOf last1, CType(CType(sender, BindingSource).List, DataView).Table)
+    End Sub
+
+    ''' <summary>
+    ''' After the form's own DataError message: Mono's grid would commit the failed edit again as the
+    ''' message closes, and show the message again for ever, so the edit is given up.
+    ''' </summary>
+    Public Sub error1(ByVal sender As Object, ByVal e As DataGridViewDataErrorEventArgs)
+        CType(sender, DataGridView).CancelEdit()
     End Sub
 
     Private Function blank1(ByVal r As DataRow) As Boolean
@@ -24,7 +39,8 @@ Public Module grid1
         Return True
     End Function
 
-    Private Sub last1(ByVal t As DataTable)
+    Private Sub last1(ByVal state As Object)
+        Dim t As DataTable = CType(state, DataTable)
         If t.Rows.Count > 0 AndAlso blank1(t.Rows(t.Rows.Count - 1)) Then Exit Sub
         t.Rows.Add(t.NewRow())
     End Sub

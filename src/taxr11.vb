@@ -3,7 +3,6 @@ Imports System.Data.Sql
 Public Class taxr11
 
     Private Sub taxr11_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        grid1.newrow1(Me.DataGridView1)
         Me.Tax1TableAdapter.Fill(Me.DataSet1.tax1)
 
     End Sub

@@ -95,6 +95,9 @@ Public Class transall1
         Try
 
             If e.ColumnIndex = 5 Then
+                ' The double-click leaves the cell in edit mode, and its edit box would overwrite
+                ' the path chosen below when the edit ends.
+                DataGridView1.EndEdit()
                 Dim m1 As New frmmessage1
                 m1.title1 = "Attachment Link Options"
                 m1.FirstButtonText = "View"
@@ -124,6 +127,7 @@ Public Class transall1
                             ' Only the grid is changed here. The path is saved by Update or on
                             ' closing.
                             Me.DataGridView1.Rows(e.RowIndex).Cells(5).Value = fi.FileName
+                            Me.Tr1BindingSource.EndEdit()
                         End If
 
                 End Select
