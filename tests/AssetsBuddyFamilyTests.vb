@@ -7,11 +7,6 @@ Public Class AssetsBuddyFamilyTests
         Return f.MdiChildren.OfType(Of T)().Single(Function(x) x.Visible)
     End Function
 
-    ''' <summary>A click on a grid cell, as the user's mouse gives it.</summary>
-    Private Shared Sub ClickCell(ByVal g As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
     Private Shared Sub ClickLink(ByVal l As LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
@@ -24,7 +19,7 @@ Public Class AssetsBuddyFamilyTests
     End Function
 
     Private Shared Sub AddTransaction(ByVal payee As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double)
-        Harness.Exec("insert into tr1 (payee,date,amount,credit1) values(@p0,@p1,@p2,@p3)", payee, d, amount, credit)
+        Harness.Exec("insert into tr1 (payee,date,amount,credit1,fitid) values(@p0,@p1,@p2,@p3,@p4)", payee, d, amount, credit, Guid.NewGuid().ToString())
     End Sub
 
     ''' <summary>Checks the grid rows whose Payee is one of the given ones.</summary>
@@ -50,7 +45,7 @@ Public Class AssetsBuddyFamilyTests
         a.Button1.PerformClick()
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("Capital assets updated")), "update message")
         Harness.Same("2", Scalar("select count(*) from tblassets1"), "assets saved")
-        ClickCell(a.DataGridView1, 4, a.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Boat").Index)
+        Harness.ClickCell(a.DataGridView1, 4, a.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Boat").Index)
         Harness.Same("Car", Scalar("select string_agg(name1, ',') from tblassets1"), "Boat deleted")
 
         f.LinkTransactionsToolStripMenuItem.PerformClick()
@@ -114,7 +109,7 @@ Public Class AssetsBuddyFamilyTests
 
         f.ViewTransactionsToolStripMenuItem.PerformClick()
         t = Child(Of calnevel.friendstradd1)(f)
-        ClickCell(t.DataGridView1, 6, t.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(5).Value) = "Movie").Index)
+        Harness.ClickCell(t.DataGridView1, 6, t.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(5).Value) = "Movie").Index)
         Harness.Same("1", Scalar("select count(*) from friendstr1"), "Movie deleted")
 
         f.BuddyReportToolStripMenuItem.PerformClick()
@@ -141,10 +136,10 @@ Public Class AssetsBuddyFamilyTests
         Dim f As calnevel.MDIParent1 = Harness.MainWindow()
         f.MyFamilyToolStripMenuItem.PerformClick()
         Dim fa As calnevel.familyall1 = Child(Of calnevel.familyall1)(f)
-        fa.DataSet1.tblfam1.Addtblfam1Row("Maya", "Daughter", #6/15/2010#)
+        Harness.TypeRow(fa.DataGridView1, "Maya", "Daughter", "06/15/2010")
         fa.Button1.PerformClick()
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("Family Members Added")), "update message")
-        Harness.Same("Maya", Scalar("select name from tblfam1"), "member saved")
+        Harness.Same("Maya|Daughter|2010-06-15", Scalar("select string_agg(name||'|'||relationship||'|'||to_char(bdate1,'YYYY-MM-DD'), ',') from tblfam1"), "typed row saved alone")
         f.MyFamilyToolStripMenuItem.PerformClick()
         fa = Child(Of calnevel.familyall1)(f)
         Harness.Same("Maya", fa.DataGridView1.Rows(0).Cells(0).Value, "saved member shown")
@@ -156,7 +151,7 @@ Public Class AssetsBuddyFamilyTests
         fa.DataGridView1.EndEdit()
         fa.DataGridView1.CancelEdit()
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("mm/dd/yyyy")), "data error message")
-        ClickCell(fa.DataGridView1, 4, 0)
+        Harness.ClickCell(fa.DataGridView1, 4, 0)
         Harness.Same("0", Scalar("select count(*) from tblfam1"), "member deleted")
         Harness.Same(0, fa.DataSet1.tblfam1.Count, "grid refilled")
     End Sub

@@ -1,12 +1,14 @@
 ''' <summary>
 ''' Runs every Public Sub whose name starts with "Test" in the public classes of this assembly,
-''' each on an emptied database, and prints "N passed, N failed". Modal dialogs (MsgBox and
-''' ShowDialog) are answered by a timer: their texts are kept in Messages, and the answer is the
-''' next one in Answers (OK when none is queued).
+''' each on an emptied database, and prints "N passed, N failed". Modal dialogs (MsgBox, InputBox
+''' and ShowDialog) are answered by a timer: their texts, with those of their text boxes, are kept
+''' in Messages, and the answer is the next one in Answers (OK when none is queued). An InputBox
+''' (under Mono a Form with a TextBox) is first given the next text of Typed, when one is queued.
 ''' </summary>
 Public Class Harness
     Public Shared Messages As New List(Of String)
     Public Shared Answers As New Queue(Of DialogResult)
+    Public Shared Typed As New Queue(Of String)
     Public Shared DataDir As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
     Private Shared WithEvents timer1 As Timer
 
@@ -25,6 +27,7 @@ Public Class Harness
                     ResetDatabases()
                     Messages.Clear()
                     Answers.Clear()
+                    Typed.Clear()
                     m.Invoke(Activator.CreateInstance(t), Nothing)
                     passed += 1
                     Console.WriteLine("PASS " & name)
@@ -52,6 +55,10 @@ Public Class Harness
                 Dim text As String = f.Text
                 For Each fi As FieldInfo In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String))
                     text &= "|" & CStr(fi.GetValue(f))
+                Next
+                For Each c As Control In f.Controls
+                    If TypeOf c Is TextBox AndAlso Typed.Count > 0 Then c.Text = Typed.Dequeue()
+                    If TypeOf c Is TextBoxBase Then text &= "|" & c.Text
                 Next
                 Messages.Add(text)
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
@@ -107,6 +114,11 @@ Public Class Harness
         Pump(100)
         Return f
     End Function
+
+    ''' <summary>Clicks (or double-clicks) a grid cell as the user would.</summary>
+    Public Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer, Optional ByVal twice As Boolean = False)
+        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
+    End Sub
 
     ''' <summary>Types the values into the cells of a grid's last (blank) row, as a user would.</summary>
     Public Shared Sub TypeRow(ByVal grid As DataGridView, ByVal ParamArray values() As String)

@@ -195,10 +195,10 @@ Public Class ImportsTests
     End Sub
 
     Public Sub TestImportsAfterEarlierRowsTakeUnusedFitids()
-        ' fitid is unique and a row added by hand takes its id as fitid: each importer must start
-        ' above the highest id, or its rows are refused.
+        ' fitid is unique and savep1.checkfitid1 gives a row its id as fitid: each importer must
+        ' start above the highest id, or its rows are refused.
         Harness.Exec("insert into tbalances1 (name1, balance) values ('Savings', '0')")
-        Harness.Exec("insert into tr1 (payee, date, amount, credit1) values ('Rent', '1/1/2014', '500', '0')")
+        Harness.Exec("insert into tr1 (payee, date, amount, credit1, fitid) values ('Rent', '1/1/2014', '500', '0', '1')")
         UploadExcel(OpenUpload(Harness.MainWindow().StateBankOfIndiaFormatToolStripMenuItem, ""), SbiFile())
         UploadExcel(OpenUpload(Harness.MainWindow().CitibankIndiaFormatToolStripMenuItem, ""), CitiFile())
         calnevel.My.MySettings.Default.icici1 = "excel1"

@@ -23,15 +23,9 @@ Public Class MenuItems1Tests
     End Function
 
     Private Shared Sub AddTr1(ByVal payee As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double, ByVal account As String)
-        Harness.Exec("insert into tr1 (payee,category,date,amount,credit1,accounts1) values(@p0,'Misc',@p1,@p2,@p3,@p4)", payee, d, amount, credit, account)
+        Harness.Exec("insert into tr1 (payee,category,date,amount,credit1,accounts1,fitid) values(@p0,'Misc',@p1,@p2,@p3,@p4,@p5)", payee, d, amount, credit, account, Guid.NewGuid().ToString())
     End Sub
 
-    ''' <summary>A click on a grid cell, as the user's click raises it.</summary>
-    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
-    ''' <summary>Types the values into the cells of the blank last row (grid1), as GridTests does.</summary>
     ''' <summary>Checks the Select box (the first column) of the rows of these payees only.</summary>
     Private Shared Sub SelectRows(ByVal grid As DataGridView, ByVal ParamArray payees() As String)
         For Each r As DataGridViewRow In grid.Rows
@@ -65,7 +59,7 @@ Public Class MenuItems1Tests
         Dim dt As DataTable = Rows("select payee, category, amount from tr11")
         Harness.Same(1, dt.Rows.Count, "planned row saved")
         Harness.Same("Housing", dt.Rows(0)("category"), "rules re-applied")
-        ClickCell(ft.DataGridView1, 6, 0)
+        Harness.ClickCell(ft.DataGridView1, 6, 0)
         Harness.Same(0, Rows("select id from tr11").Rows.Count, "deleted through the Delete column")
     End Sub
 
@@ -76,7 +70,7 @@ Public Class MenuItems1Tests
         Harness.TypeRow(b1.DataGridView1, "Power", "02/10/2030", "80")
         b1.Button1.PerformClick()
         Harness.Same("Power", Rows("select payee from billesotf1").Rows(0)(0), "one time payment saved")
-        ClickCell(b1.DataGridView1, 4, 0)
+        Harness.ClickCell(b1.DataGridView1, 4, 0)
         Harness.Same(0, Rows("select id from billesotf1").Rows.Count, "one time payment deleted")
 
         f.RecurringPaymentToolStripMenuItem.PerformClick()
@@ -84,7 +78,7 @@ Public Class MenuItems1Tests
         Harness.TypeRow(b2.DataGridView1, "Phone", "5")
         b2.Button1.PerformClick()
         Harness.Same(5, Rows("select day from billsr1 where payee='Phone'").Rows(0)(0), "recurring payment saved")
-        ClickCell(b2.DataGridView1, 3, 0)
+        Harness.ClickCell(b2.DataGridView1, 3, 0)
         Harness.Same(0, Rows("select id from billsr1").Rows.Count, "recurring payment deleted")
     End Sub
 
@@ -215,7 +209,7 @@ Public Class MenuItems1Tests
         s1.ComboBox1.SelectedItem = "Bank"
         Harness.Same(2, s1.DataGridView1.Rows.Count, "the account's transactions")
         Dim row As Integer = s1.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(x) x.Cells("payee").Value.ToString() = "Rent").Index
-        ClickCell(s1.DataGridView1, s1.Column1.Index, row)
+        Harness.ClickCell(s1.DataGridView1, s1.Column1.Index, row)
         Harness.Same(1, s1.DataGridView1.Rows.Count, "row gone from the grid")
         Harness.Same("Books,Gas", String.Join(",", Rows("select payee from tr1 order by payee").Rows.Cast(Of DataRow)().Select(Function(x) x(0).ToString())), "only that row deleted")
         Harness.Same(500, CDbl(Rows("select balance from tbalances1 where name1='Bank'").Rows(0)(0)), "balance untouched")

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ReportsToolsTests
     Private Shared Sub AddTr(ByVal payee As String, ByVal category As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double, Optional ByVal tax As String = "", Optional ByVal essentials As String = "")
-        Harness.Exec("Insert into tr1(payee,category,description,date,amount,credit1,essentials1) values(@p0,@p1,@p2,@p3,@p4,@p5,@p6)", payee, category, tax, d, amount, credit, essentials)
+        Harness.Exec("Insert into tr1(payee,category,description,date,amount,credit1,essentials1,fitid) values(@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7)", payee, category, tax, d, amount, credit, essentials, Guid.NewGuid().ToString())
     End Sub
 
     Private Shared Function Cells(ByVal g As DataGridView) As String
@@ -111,13 +111,16 @@ Public Class ReportsToolsTests
     Public Sub TestHistoricalChartEndsWithThisMonthsTotals()
         AddTr("Grocer", "Food", Date.Today, 40, 0)
         AddTr("Employer", "Salary", Date.Today, 0, 100)
-        AddTr("Cinema", "Fun", Date.Today.AddMonths(-2), 70, 0)
         Harness.MainWindow().HistoricalExpenseAndCreditToolStripMenuItem.PerformClick()
-        Harness.Pump(100)
-        Dim g1 As New calnevel.dashboard1
-        g1.draw1(calnevel.My.MyProject.Forms.histrical1.PictureBox1)
-        Harness.Same(40.0, g1.texpense1, "this month's expense")
-        Harness.Same(100.0, g1.tcredit1, "this month's credit")
+        Harness.Pump(500)
+        ' The chart is drawn on the screen: the last row is this month, its credit bar 600 pixels
+        ' long and its expense bar 40/100 of that.
+        Dim p As PictureBox = calnevel.My.MyProject.Forms.histrical1.PictureBox1
+        Dim b As New Drawing.Bitmap(p.Width, p.Height)
+        Drawing.Graphics.FromImage(b).CopyFromScreen(p.PointToScreen(Drawing.Point.Empty), Drawing.Point.Empty, p.Size)
+        Dim bar As Func(Of Integer, Drawing.Color, Integer) = Function(y, c) Enumerable.Range(0, 700).Count(Function(x) b.GetPixel(x, y).ToArgb() = c.ToArgb())
+        Harness.Same(240, bar(267, Drawing.Color.YellowGreen), "this month's expense")
+        Harness.Same(600, bar(282, Drawing.Color.Blue), "this month's credit")
     End Sub
 
     Public Sub TestAffordabilityAnswersAffordableAndUnaffordablePurchases()

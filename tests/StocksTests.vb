@@ -39,7 +39,7 @@ Public Class StocksTests
         Harness.Same(15.0F, sold.Cells("TotalCommissionDataGridViewTextBoxColumn").Value, "commission (1 + 2) * 5")
         ' The Delete column removes the lot from the database.
         Dim row As Integer = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(8).Value = 5).Index
-        Click(f.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(10, row))
+        Harness.ClickCell(f.DataGridView1, 10, row)
         Harness.Same(10, Sql("select qty from securities1").Rows.Cast(Of DataRow).Single()(0), "sold lot deleted")
         Harness.Pump(50)
         Harness.Same(2, f.DataGridView1.RowCount, "the lot left and the new row shown")

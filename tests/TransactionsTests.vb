@@ -22,12 +22,7 @@ Public Class TransactionsTests
     End Function
 
     Private Shared Sub AddTr(ByVal payee As String, ByVal account As String, ByVal day As Date, ByVal amount As Double, ByVal credit As Double)
-        Harness.Exec("insert into tr1 (payee,accounts1,date,amount,credit1,category) values(@p0,@p1,@p2,@p3,@p4,'')", payee, account, day, amount, credit)
-    End Sub
-
-    ''' <summary>Clicks (or double-clicks) a grid cell as the user would.</summary>
-    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal col As Integer, ByVal row As Integer, Optional ByVal twice As Boolean = False)
-        GetType(DataGridView).GetMethod(If(twice, "OnCellDoubleClick", "OnCellClick"), System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(col, row)})
+        Harness.Exec("insert into tr1 (payee,accounts1,date,amount,credit1,category,fitid) values(@p0,@p1,@p2,@p3,@p4,'',@p5)", payee, account, day, amount, credit, Guid.NewGuid().ToString())
     End Sub
 
     Public Sub TestTransactionAddedInGridIsSavedRecategorisedAndDeleted()
@@ -48,7 +43,7 @@ Public Class TransactionsTests
         Harness.MainWindow().EditTransactionsToolStripMenuItem.PerformClick()
         f = calnevel.My.MyProject.Forms.transall1
         Harness.Same("Grocery", f.DataGridView1.Rows(0).Cells(3).Value, "category by rule")
-        ClickCell(f.DataGridView1, 12, 0)
+        Harness.ClickCell(f.DataGridView1, 12, 0)
         Harness.Same("", Rows("select id from tr1"), "deleted")
     End Sub
 
@@ -61,7 +56,7 @@ Public Class TransactionsTests
         ' View (Yes) of a missing attachment is refused.
         Harness.Answers.Enqueue(DialogResult.Yes)
         f.DataGridView1.Rows(0).Cells(5).Value = "/nonexistent/scan.png"
-        ClickCell(f.DataGridView1, 5, 0, True)
+        Harness.ClickCell(f.DataGridView1, 5, 0, True)
         Harness.Check(Harness.Messages.Any(Function(m) m.StartsWith("Attachment Link Options")), "attachment dialog")
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("Invalid file")), "view refused")
         ' The chooser passes its choice back through My.Settings.
@@ -104,7 +99,7 @@ Public Class TransactionsTests
         AddTr("Salary", "A", #2/1/2014#, 0, 50)
         AddTr("Safeway", "A", #2/2/2014#, 20, 0)
         ' A credit with no expense amount, as entered in the grid.
-        Harness.Exec("insert into tr1 (payee,accounts1,date,credit1) values('Salary','B','2014-02-01',30)")
+        Harness.Exec("insert into tr1 (payee,accounts1,date,credit1,fitid) values('Salary','B','2014-02-01',30,'B1')")
         Dim cb1 As New calcallbal1
         cb1.updateaccts()
         Harness.Same("130|130", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "stored plus later credits minus later spending")
@@ -121,7 +116,7 @@ Public Class TransactionsTests
         f.DataSet1.category1.Rows(0)("budget") = 200
         f.Button1.PerformClick()
         Harness.Same("Travel|200", Rows("select category,budget from category1"), "saved")
-        ClickCell(f.DataGridView1, 2, 0)
+        Harness.ClickCell(f.DataGridView1, 2, 0)
         Harness.Same("", Rows("select category from category1"), "deleted")
     End Sub
 
@@ -133,7 +128,7 @@ Public Class TransactionsTests
         Harness.MainWindow().ViewCategoryRulesToolStripMenuItem.PerformClick()
         Dim f As calnevel.rules1 = calnevel.My.MyProject.Forms.rules1
         Harness.Same(2, f.DataGridView1.Rows.Cast(Of DataGridViewRow).Count(Function(x) Not x.IsNewRow), "rules listed")
-        ClickCell(f.DataGridView1, 4, 1)
+        Harness.ClickCell(f.DataGridView1, 4, 1)
         Harness.Same("Shell|Gas", Rows("select payee,category from rules1"), "rule deleted")
         f.LinkLabel1.Links(0).Enabled = True
         GetType(LinkLabel).GetMethod("OnLinkClicked", System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.Instance).Invoke(f.LinkLabel1, New Object() {New LinkLabelLinkClickedEventArgs(f.LinkLabel1.Links(0))})
@@ -181,9 +176,9 @@ Public Class TransactionsTests
         Harness.Same("80C", Rows("select description from tr1"), "applied")
         m.ViewTaxRulesToolStripMenuItem.PerformClick()
         Dim tv As calnevel.taxr11 = calnevel.My.MyProject.Forms.taxr11
-        ClickCell(tv.DataGridView1, 2, 0)
+        Harness.ClickCell(tv.DataGridView1, 2, 0)
         Harness.Same("", Rows("select payee from tax1"), "mapping deleted")
-        ClickCell(t.DataGridView1, 2, 0)
+        Harness.ClickCell(t.DataGridView1, 2, 0)
         Harness.Same("", Rows("select taxp1 from tax"), "provision deleted")
     End Sub
 
@@ -191,7 +186,7 @@ Public Class TransactionsTests
         Harness.Exec("insert into essentials1 (payee,category) values('Safeway','Essential'),('Macy','Non Essential')")
         Harness.MainWindow().ViewRulesToolStripMenuItem.PerformClick()
         Dim f As calnevel.ViewEssentialsForm = calnevel.My.MyProject.Forms.ViewEssentialsForm
-        ClickCell(f.DataGridView1, 2, 0)
+        Harness.ClickCell(f.DataGridView1, 2, 0)
         Harness.Same("Macy|Non Essential", Rows("select payee,category from essentials1"), "deleted")
     End Sub
 
