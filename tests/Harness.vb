@@ -58,6 +58,11 @@ Public Class Harness
                 Next
                 For Each c As Control In f.Controls
                     If TypeOf c Is TextBox AndAlso Typed.Count > 0 Then c.Text = Typed.Dequeue()
+                    ' A file dialog's file name box: its Open button takes the name.
+                    If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown AndAlso Typed.Count > 0 Then
+                        c.Text = Typed.Dequeue()
+                        f.AcceptButton.PerformClick()
+                    End If
                     If TypeOf c Is TextBoxBase Then text &= "|" & c.Text
                 Next
                 Messages.Add(text)

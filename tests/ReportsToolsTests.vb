@@ -112,6 +112,8 @@ Public Class ReportsToolsTests
         AddTr("Grocer", "Food", Date.Today, 40, 0)
         AddTr("Employer", "Salary", Date.Today, 0, 100)
         Harness.MainWindow().HistoricalExpenseAndCreditToolStripMenuItem.PerformClick()
+        ' The splash, in front of the main window for its first five seconds, would hide the chart.
+        calnevel.My.MyProject.Forms.splash1.Close()
         Harness.Pump(500)
         ' The chart is drawn on the screen: the last row is this month, its credit bar 600 pixels
         ' long and its expense bar 40/100 of that.

@@ -59,6 +59,15 @@ Public Class TransactionsTests
         Harness.ClickCell(f.DataGridView1, 5, 0, True)
         Harness.Check(Harness.Messages.Any(Function(m) m.StartsWith("Attachment Link Options")), "attachment dialog")
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("Invalid file")), "view refused")
+        ' Attach (No) into the cell that the double-click leaves in edit mode: shown and saved.
+        Dim scan As String = IO.Path.Combine(Harness.DataDir, "stocks", "prices.csv")
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(0).Cells(5)
+        f.DataGridView1.BeginEdit(True)
+        Harness.Answers.Enqueue(DialogResult.No)
+        Harness.Typed.Enqueue(scan)
+        Harness.ClickCell(f.DataGridView1, 5, 0, True)
+        f.Button1.PerformClick()
+        Harness.Same(scan, Rows("select links from tr1"), "attachment saved")
         ' The chooser passes its choice back through My.Settings.
         Dim ac1 As New calnevel.addcategory1
         ac1.payee1 = "Safeway" : ac1.category1 = "Misc" : ac1.accounts1 = "Checking"
@@ -78,11 +87,31 @@ Public Class TransactionsTests
         Harness.Same("Savings", calnevel.My.MySettings.Default.account1, "account changed")
     End Sub
 
+    Public Sub TestDeleteAfterUpdateTakesTheRowClicked()
+        Harness.Exec("insert into tbalances1 (name1,balance) values('Checking',0)")
+        For Each p As String In {"A", "B", "C"}
+            AddTr(p, "Checking", #3/1/2014#, 1, 0)
+        Next
+        Harness.MainWindow().EditTransactionsToolStripMenuItem.PerformClick()
+        Dim f As calnevel.transall1 = calnevel.My.MyProject.Forms.transall1
+        f.DataSet1.tr1.Rows(0)("amount") = 2
+        f.DataSet1.tr1.Rows(1)("amount") = 3
+        f.Button1.PerformClick()
+        Dim c As Integer = -1
+        For Each r As DataGridViewRow In f.DataGridView1.Rows
+            If CStr(r.Cells(1).FormattedValue) = "C" Then c = r.Index
+        Next
+        Harness.ClickCell(f.DataGridView1, 12, c)
+        Harness.Same("A;B", Rows("select payee from tr1 order by payee"), "the row shown as C deleted")
+    End Sub
+
     Public Sub TestAccountAddedAndBalanceRecomputedOnView()
         Dim m As calnevel.MDIParent1 = Harness.MainWindow()
         m.AddAccountsToolStripMenuItem.PerformClick()
         Dim f As calnevel.accounts1 = calnevel.My.MyProject.Forms.accounts1
         f.Button2.PerformClick()
+        f.Button1.PerformClick()
+        Harness.Same("0", Rows("select count(*) from tbalances1"), "no account without a name")
         Dim row As DataRow = f.DataSet1.tbalances11.Rows(0)
         row("name1") = "Checking" : row("balance") = 100 : row("date1") = #1/1/2014#
         f.Button1.PerformClick()
