@@ -1,6 +1,7 @@
 Public Class accounts1
     Private Sub accounts1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         AddHandler DataGridView1.DataError, AddressOf grid1.error1
+        grid1.nosort1(DataGridView1)
         Me.Tbalances11TableAdapter.Fill(Me.DataSet1.tbalances11)
     End Sub
 

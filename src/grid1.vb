@@ -14,6 +14,17 @@ Public Module grid1
         t.DataSet.EnforceConstraints = False
         AddHandler bs.ListChanged, AddressOf changed1
         AddHandler g.DataError, AddressOf error1
+        nosort1(g)
+    End Sub
+
+    ''' <summary>
+    ''' Mono's grid cannot follow a row that a sort moves while its edit is committed, and a sort
+    ''' would move the blank row from the end, so the columns of an editable grid do not sort.
+    ''' </summary>
+    Public Sub nosort1(ByVal g As DataGridView)
+        For Each c As DataGridViewColumn In g.Columns
+            c.SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
     End Sub
 
     ''' <summary>

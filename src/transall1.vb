@@ -17,6 +17,7 @@ Public Class transall1
     End Sub
 
     Private Sub transall1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        grid1.nosort1(DataGridView1)
 
         ' The lookup tables are filled before tr1 so the combo columns have their value lists when
         ' rows bind. A value missing from a list raises a grid DataError.
