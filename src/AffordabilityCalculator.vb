@@ -193,9 +193,13 @@ Public Class AffordabilityCalculator
 
         calc11(startdt1, endddt2)
         ' DateDiff counts month boundaries crossed, so Jan 31 to Feb 1 gives 1. Dates in the same
-        ' month give 0, so they must differ by month.
+        ' month give 0, and then no monthly cash flow is counted.
         months1 = DateDiff(DateInterval.Month, startdt1, endddt2)
-        montlycashflow1 = (tcredit1 - texpense1) / months1
+        If months1 = 0 Then
+            montlycashflow1 = 0
+        Else
+            montlycashflow1 = (tcredit1 - texpense1) / months1
+        End If
 
         Dim startdt As Date = Date.Now.Date()
         Dim enddt As Date = startdt
@@ -259,13 +263,13 @@ Public Class AffordabilityCalculator
         montlycashflow1 = montlycashflow1 * (1 - srate1)
         For ijk = 0 To 36
             Dim newdate1 As Date = startdt.AddMonths(ijk)
+            ' enddt is assigned before the test, so it holds the passing month. A
+            ' pass at month 0 reports today.
+            enddt = newdate1
             If pprice1 < curbal1 + montlycashflow1 * ijk Then
                 flag1 = True
                 Exit For
             End If
-            ' enddt is assigned after the test, so it holds the month before the passing one. A
-            ' pass at month 0 reports today.
-            enddt = newdate1
         Next
 
         If flag1 = True Then

@@ -139,7 +139,7 @@ Public Class ReportsToolsTests
         a.Button1.PerformClick()
         Harness.Same("Your purchase is not recommended", a.Label7.Text, "beyond half the balance")
         ' From a past period: 600 saved over 60 days is 300 a month, half of it kept back, so
-        ' 1300 is passed in the third month and the answer is the month before.
+        ' 1300 is passed in the third month and the answer is that month.
         AddTr("Employer", "Salary", #1/1/2024#, 0, 3000)
         AddTr("Landlord", "Rent", #2/1/2024#, 2400, 0)
         a.RadioButton4.Checked = True
@@ -147,7 +147,7 @@ Public Class ReportsToolsTests
         a.DateTimePicker2.Value = #3/1/2024#
         a.TextBox3.Text = "1300"
         a.Button1.PerformClick()
-        t = Date.Today.AddMonths(2)
+        t = Date.Today.AddMonths(3)
         Harness.Same("You can afford it around " & t.Month & "/" & t.Day & "/" & t.Year, a.Label7.Text, "from past savings")
     End Sub
 
