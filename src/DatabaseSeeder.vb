@@ -14,6 +14,7 @@ Public Class DatabaseSeeder
         myconnection.Open()
         cmd = New SqlCeCommand
         cmd.Connection = myconnection
+        Try
         cmd.CommandText = "delete from category1"
         cmd.ExecuteNonQuery()
         cmd.CommandText = "delete from tax"
@@ -43,7 +44,11 @@ Public Class DatabaseSeeder
         cmd.ExecuteNonQuery()
         cmd.CommandText = "insert into tax(taxp1) values('80U')"
         cmd.ExecuteNonQuery()
+        Finally
+        cmd.Dispose()
         myconnection.Close()
+        myconnection.Dispose()
+        End Try
     End Sub
 
 
@@ -60,6 +65,7 @@ Public Class DatabaseSeeder
         myconnection.Open()
         cmd = New SqlCeCommand
         cmd.Connection = myconnection
+        Try
         cmd.CommandText = "insert into trules1(payee,category) values('Safeway','Grocery')"
         cmd.ExecuteNonQuery()
         cmd.CommandText = "insert into trules1(payee,category) values('Chevron','Gas')"
@@ -98,7 +104,11 @@ Public Class DatabaseSeeder
         cmd.ExecuteNonQuery()
         cmd.CommandText = "insert into trules1(payee,category) values('Mayuri','Grocery')"
         cmd.ExecuteNonQuery()
+        Finally
+        cmd.Dispose()
         myconnection.Close()
+        myconnection.Dispose()
+        End Try
     End Sub
 
 End Class
