@@ -1074,7 +1074,7 @@ Public Class qifall1
     Public Function getidcnt1() As Integer
         Dim sc1 As SqlCeCommand
         Dim sdr1 As SqlCeDataReader
-        Dim c1 As New SqlCeConnection
+        Using c1 As New SqlCeConnection
         c1.ConnectionString = My.Settings.Test11ConnectionString
         c1.Open()
         sc1 = New SqlCeCommand
@@ -1093,6 +1093,7 @@ Public Class qifall1
         sdr1.Close()
         c1.Close()
         Return cnt
+        End Using
     End Function
     ''' <summary>
     ''' The file is read line by line. The first character of each line selects the field, and each
@@ -1110,6 +1111,7 @@ Public Class qifall1
         Dim bb1 As Boolean = False
 
         Dim sr As StreamReader = My.Computer.FileSystem.OpenTextFileReader(str1)
+        Try
         ' When tr1 is empty, max(id) is null, the conversion fails and getidcnt1 returns 0, so the
         ' first fitid is 1.
         Dim cnt As Integer = getidcnt1() + 1
@@ -1129,7 +1131,7 @@ Public Class qifall1
             End If
             ' Every L line tries to add its category, so the same category is offered many times.
             If str2.StartsWith("L") Then
-                category1 = str2.Replace("L", "")
+                category1 = Mid(str2, 2)
                 checkcategory1(category1)
             End If
 
@@ -1211,8 +1213,10 @@ Public Class qifall1
             If bb1 Then
             End If
         End While
-        ' The reader is closed only when the loop finishes without an exception.
-        sr.Close()
+        Finally
+            ' The reader is closed whether or not the loop finishes without an exception.
+            sr.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' This runs the given SQL text as it is, with no parameters.

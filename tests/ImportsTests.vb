@@ -227,8 +227,8 @@ Public Class ImportsTests
         ImportQif()
         ' The opening balance makes the account; P and M make the payee; a negative amount is a
         ' debit, a positive one a credit; updateall sets categories from rules1.
-        Harness.Same("Checking|Bank|1000.00|2014-01-01", String.Join(";", Rows("select name1, type1, balance, date1 from tbalances1")), "account")
-        Harness.Same("ShopRent|2014-01-05|250.00|0.00|Checking|Housing;Salary|2014-01-06|0.00|300.00|Checking|Misc", String.Join(";", Rows()), "tr1")
+        Harness.Same("Car Loan|Bank|1000.00|2014-01-01", String.Join(";", Rows("select name1, type1, balance, date1 from tbalances1")), "account")
+        Harness.Same("ShopRent|2014-01-05|250.00|0.00|Car Loan|Housing;Salary|2014-01-06|0.00|300.00|Car Loan|Misc", String.Join(";", Rows()), "tr1")
         Harness.Check(TransactionsShown(), "transall1 shown")
     End Sub
 
