@@ -13,7 +13,9 @@ Public Class RuleUpdater
         Dim frm As New defaultcategories1
         myconnection11 = New SqlCeConnection
         myconnection11.ConnectionString = My.Settings.Test11ConnectionString
+        Dim dr1 As SqlCeDataReader = Nothing
         myconnection11.Open()
+        Try
         cmd11 = New SqlCeCommand
         cmd11.Connection = myconnection11
         ' The updates go through a second connection while the reader on the first one is still
@@ -23,7 +25,6 @@ Public Class RuleUpdater
         myconnection2.Open()
         cmd2 = New SqlCeCommand
         cmd2.Connection = myconnection2
-        Dim dr1 As SqlCeDataReader
         ' These resets must run before the rule loops. A payee with no rule ends as 'Misc' with a
         ' blank description and a blank essentials flag.
         cmd2.CommandText = "update tr1 set category='Misc'"
@@ -69,8 +70,11 @@ Public Class RuleUpdater
             cmd2.ExecuteNonQuery()
         End While
         dr1.Close()
-        myconnection11.Close()
-        myconnection2.Close()
+        Finally
+            If dr1 IsNot Nothing Then dr1.Close()
+            myconnection11.Close()
+            If myconnection2 IsNot Nothing Then myconnection2.Close()
+        End Try
         ' Runs only after both connections are closed.
         update1()
         frm.loadtrrules1()
@@ -85,7 +89,9 @@ Public Class RuleUpdater
         Dim myconnection11, myconnection2 As SqlCeConnection
         myconnection11 = New SqlCeConnection
         myconnection11.ConnectionString = My.Settings.Test11ConnectionString
+        Dim dr1 As SqlCeDataReader = Nothing
         myconnection11.Open()
+        Try
         cmd11 = New SqlCeCommand
         cmd11.Connection = myconnection11
         myconnection2 = New SqlCeConnection
@@ -93,7 +99,6 @@ Public Class RuleUpdater
         myconnection2.Open()
         cmd2 = New SqlCeCommand
         cmd2.Connection = myconnection2
-        Dim dr1 As SqlCeDataReader
 
         cmd2.CommandText = "update tr11 set category=''"
         cmd2.ExecuteNonQuery()
@@ -134,8 +139,11 @@ Public Class RuleUpdater
             cmd2.ExecuteNonQuery()
         End While
         dr1.Close()
-        myconnection11.Close()
-        myconnection2.Close()
+        Finally
+            If dr1 IsNot Nothing Then dr1.Close()
+            myconnection11.Close()
+            If myconnection2 IsNot Nothing Then myconnection2.Close()
+        End Try
     End Sub
 
 End Class
