@@ -56,8 +56,8 @@ Public Class TransactionManager
             sqlcmdup1.CommandText = "update tr1 set category=@category where payee=@payee"
             ' Category and payee are not trimmed here, unlike the other lookups and update1. A
             ' rule payee with surrounding spaces matches only tr1 rows that have the same spaces.
-            ' GetString throws on a NULL column, which stops this method with the fields already
-            ' blanked.
+            ' A rule row with a NULL column is skipped.
+            If sqlrdr1.IsDBNull(0) OrElse sqlrdr1.IsDBNull(1) Then Continue While
             sqlcmdup1.Parameters.AddWithValue("@category", sqlrdr1.GetString(1))
             sqlcmdup1.Parameters.AddWithValue("@payee", sqlrdr1.GetString(0))
             sqlcmdup1.ExecuteNonQuery()
@@ -70,6 +70,7 @@ Public Class TransactionManager
         While sqlrdr1.Read
             sqlcmdup1.Parameters.Clear()
             sqlcmdup1.CommandText = "update tr1 set description=@description where payee=@payee"
+            If sqlrdr1.IsDBNull(0) OrElse sqlrdr1.IsDBNull(1) Then Continue While
             sqlcmdup1.Parameters.AddWithValue("@description", Trim(sqlrdr1.GetString(1)))
             sqlcmdup1.Parameters.AddWithValue("@payee", Trim(sqlrdr1.GetString(0)))
             sqlcmdup1.ExecuteNonQuery()
@@ -82,6 +83,7 @@ Public Class TransactionManager
         While sqlrdr1.Read
             sqlcmdup1.Parameters.Clear()
             sqlcmdup1.CommandText = "update tr1 set essentials1=@essentials1 where payee=@payee"
+            If sqlrdr1.IsDBNull(0) OrElse sqlrdr1.IsDBNull(1) Then Continue While
             sqlcmdup1.Parameters.AddWithValue("@essentials1", Trim(sqlrdr1.GetString(1)))
             sqlcmdup1.Parameters.AddWithValue("@payee", Trim(sqlrdr1.GetString(0)))
             sqlcmdup1.ExecuteNonQuery()
@@ -221,20 +223,21 @@ Public Class TransactionManager
                 ' amount with credit1 "0". No account or fitid is stored.
                 If rdr1.GetValue(6).ToString().Contains("Cr") Then
                     sqlcmdici1.Parameters.Clear()
-                    sqlcmdici1.CommandText = "Insert into dbo.tr1 (payee,date,amount,credit1) values(@payee,@date,@amount,@credit1)"
+                    sqlcmdici1.CommandText = "Insert into tr1 (payee,date,amount,credit1) values(@payee,@date,@amount,@credit1)"
                     sqlcmdici1.Parameters.AddWithValue("@payee", rdr1.GetValue(5).ToString)
                     sqlcmdici1.Parameters.AddWithValue("@date", CStr(parsedate1(Trim(rdr1.GetValue(2).ToString()))))
                     sqlcmdici1.Parameters.AddWithValue("@amount", "0")
                     sqlcmdici1.Parameters.AddWithValue("@credit1", CStr(Convert.ToDecimal(Trim(rdr1.GetValue(7).ToString()))))
+                    sqlcmdici1.ExecuteNonQuery()
                 ElseIf rdr1.GetValue(6).ToString().Contains("Dr") Then
                     sqlcmdici1.Parameters.Clear()
-                    sqlcmdici1.CommandText = "Insert into dbo.tr1 (payee,date,amount,credit1) values(@payee,@date,@amount,@credit1)"
+                    sqlcmdici1.CommandText = "Insert into tr1 (payee,date,amount,credit1) values(@payee,@date,@amount,@credit1)"
                     sqlcmdici1.Parameters.AddWithValue("@payee", rdr1.GetValue(5).ToString)
                     sqlcmdici1.Parameters.AddWithValue("@date", CStr(parsedate1(Trim(rdr1.GetValue(2).ToString()))))
                     sqlcmdici1.Parameters.AddWithValue("@amount", CStr(Convert.ToDecimal(Trim(rdr1.GetValue(7).ToString()))))
                     sqlcmdici1.Parameters.AddWithValue("@credit1", "0")
+                    sqlcmdici1.ExecuteNonQuery()
                 End If
-                sqlcmdici1.ExecuteNonQuery()
 
             Catch exc11 As System.Exception
                 err1 = err1 & row1.ToString & " "
@@ -273,13 +276,14 @@ Public Class TransactionManager
 
         accountid1 = ""
 
-        Dim xlapp As Object
+        Dim xlapp As Object = Nothing
+        Dim xlwb As Object = Nothing
+        Dim xlws As Object = Nothing
+        Try
         ' Excel is driven late-bound through COM, so Excel must be installed and member names are
         ' checked only at run time.
         xlapp = CreateObject("Excel.Application")
-        Dim xlwb As Object
         xlwb = xlapp.Workbooks.Open(strf1)
-        Dim xlws As Object
         xlws = xlwb.Worksheets(1)
         Dim m As Integer
         m = 1
@@ -320,8 +324,9 @@ Public Class TransactionManager
 
         Dim banktrx1u As String = xlws.cells(k1, 2).value
         Dim err1 As String = ""
-        ' Rows are read until column 2 holds exactly "Total".
-        While banktrx1u <> "Total"
+        Dim lastrow1 As Integer = xlws.UsedRange.Row + xlws.UsedRange.Rows.Count - 1
+        ' Rows are read until column 2 holds exactly "Total" or the last used row is passed.
+        While banktrx1u <> "Total" AndAlso k1 <= lastrow1
 
             'idcnt1 variable increments with every loop and forms the fitid
             Try
@@ -386,10 +391,14 @@ Public Class TransactionManager
 
         End While
 
+        If err1 <> "" Then
+            MsgBox("error reading rows " & err1)
+        End If
+
         Try
             sqlcmdciti1.Parameters.Clear()
             ' Only an existing tbalances1 row whose name1 equals the chosen account is updated. If
-            ' none matches, nothing changes and no error is raised. Any failure here is ignored.
+            ' none matches, nothing changes and no error is raised. A failure here is shown in a message.
             sqlcmdciti1.CommandText = "Update tbalances1 set balance=@balance, date1=@date1, acctid=@acctid where name1=@name1"
             sqlcmdciti1.Parameters.AddWithValue("@balance", CStr(Convert.ToDecimal(accountbal1)))
             sqlcmdciti1.Parameters.AddWithValue("@date1", CStr(accountdt1))
@@ -397,12 +406,16 @@ Public Class TransactionManager
             sqlcmdciti1.Parameters.AddWithValue("@name1", accounts1)
             sqlcmdciti1.ExecuteNonQuery()
         Catch exc1 As System.Exception
+            MsgBox("error saving balance " & exc1.Message)
         End Try
 
+        Finally
         xlws = Nothing
+        If xlwb IsNot Nothing Then xlwb.Close(False)
         xlwb = Nothing
-        xlapp.quit()
+        If xlapp IsNot Nothing Then xlapp.quit()
         sqlconnciti1.Close()
+        End Try
 
     End Sub
 
@@ -417,6 +430,7 @@ Public Class TransactionManager
         idcnt1 = obj2.getidcnt1()
 
         textfile1 = My.Computer.FileSystem.OpenTextFileReader(f1)
+        Try
 
         Dim txtlog1 As Integer
 
@@ -444,11 +458,13 @@ Public Class TransactionManager
             If skipcnt1 > 3 Then
                 str1 = c.Split(vbTab)
 
-                ' A line with fewer than two tab fields ends the whole import, not just that line.
-                ' A line with two to seven fields still reaches str1(7) below and throws
-                ' IndexOutOfRangeException, which nothing here catches.
+                ' A line with fewer than two tab fields, such as the blank line after the rows, ends
+                ' the whole import. A line with two to seven fields is skipped.
                 If str1.Length < 2 Then
                     GoTo line1
+                End If
+                If str1.Length < 8 Then
+                    Continue While
                 End If
 
                 filter1 = filter1 & Trim(str1(2)) & "," & Trim(str1(5)) & "," & Trim(str1(6)) & "," & Trim(str1(7)) & vbCrLf
@@ -461,7 +477,9 @@ Public Class TransactionManager
 
 line1:
 
-        textfile1.Close()
+        Finally
+            textfile1.Close()
+        End Try
 
     End Sub
     Sub insertdata(ByVal date1 As Date, ByVal payee1 As String, ByVal type1 As String, ByVal credit1 As Decimal, ByVal k As Integer, ByVal acct1 As String)
@@ -511,12 +529,11 @@ line1:
                 sqlcmd1.Parameters.AddWithValue("@accounts1", acct1)
                 sqlcmd1.Parameters.AddWithValue("@fitid", k.ToString)
                 Try
-                    ' A failed insert is dropped without a message, so the caller cannot tell
-                    ' which lines were lost.
+                    ' A failed insert is reported in a message naming the payee and date.
                     sqlcmd1.ExecuteNonQuery()
                     id1 = id1 + 1
                 Catch exp3 As Exception
-
+                    MsgBox("error inserting " & payee1 & " " & CStr(date1) & vbCrLf & exp3.Message)
                 End Try
             Catch exp1 As Exception
             End Try
@@ -673,7 +690,7 @@ line1:
             row1 = row1 + 1
             Try
                 sqlcmdaciti1.Parameters.Clear()
-                sqlcmdaciti1.CommandText = "Insert into dbo.tr1 (payee,date,amount,credit1) values(@payee,@date,@amount,@credit1)"
+                sqlcmdaciti1.CommandText = "Insert into tr1 (payee,date,amount,credit1) values(@payee,@date,@amount,@credit1)"
                 sqlcmdaciti1.Parameters.AddWithValue("@payee", rdr1.GetValue(1).ToString)
                 ' Column 0 is the date, 1 the payee, 2 the amount and 3 the credit. No account or
                 ' fitid is stored.
@@ -748,6 +765,9 @@ line1:
 
         rdr1.Close()
 
+        If err1 <> "" Then
+            MsgBox("error reading rows " & err1)
+        End If
         sqlconn1.Close()
         sqlconnbanka1.Close()
     End Sub

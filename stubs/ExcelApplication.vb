@@ -1,7 +1,8 @@
 ' Stand-in for Microsoft Excel automation: the COM object that CreateObject("Excel.Application") makes
 ' (upload1 and TransactionManager.importciti1 drive it late bound). Mono's CreateObject finds this
 ' class by its ProgId among the assemblies beside the program. Only the members the program calls are
-' here: Workbooks.Open(path), Worksheets(index), Cells(row, column).Value (read and set) and Quit.
+' here: Workbooks.Open(path), Worksheets(index), Close, Cells(row, column).Value (read and set),
+' UsedRange.Row, UsedRange.Rows.Count and Quit.
 ' Workbooks (.xls and .xlsx) are read through ExcelDataReader; cells set by the program change only
 ' the copy in memory, as the program never saves the workbook.
 
@@ -37,6 +38,10 @@ Namespace Excel
                 Return Sheets(Index - 1)
             End Get
         End Property
+
+        ' The file was only read, and the cells set by the program are dropped.
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
+        End Sub
 
         ' Every sheet of the file, each a list of rows of cell values (Nothing for an empty cell).
         Friend Shared Function Load(ByVal path As String) As Workbook
@@ -75,18 +80,54 @@ Namespace Excel
                 Return New Range(Me, RowIndex - 1, ColumnIndex - 1)
             End Get
         End Property
+
+        ' The rows from the first to the last that hold a value; A1 alone on an empty sheet.
+        Public ReadOnly Property UsedRange As Range
+            Get
+                Dim first As Integer = -1, last As Integer = -1
+                For i = 0 To Rows.Count - 1
+                    If Array.Exists(Rows(i), Function(v) v IsNot Nothing) Then
+                        If first < 0 Then first = i
+                        last = i
+                    End If
+                Next
+                If first < 0 Then Return New Range(Me, 0, 0)
+                Return New Range(Me, first, 0, last - first + 1)
+            End Get
+        End Property
     End Class
 
-    ' One cell.
+    ' One cell, or for UsedRange a block of rows starting at that cell.
     Public Class Range
         Private ReadOnly sheet As Worksheet
-        Private ReadOnly r, c As Integer
+        Private ReadOnly r, c, height As Integer
 
-        Friend Sub New(ByVal sheet As Worksheet, ByVal r As Integer, ByVal c As Integer)
+        Friend Sub New(ByVal sheet As Worksheet, ByVal r As Integer, ByVal c As Integer, Optional ByVal height As Integer = 1)
             Me.sheet = sheet
             Me.r = r
             Me.c = c
+            Me.height = height
         End Sub
+
+        ' The 1-based number of the first row.
+        Public ReadOnly Property Row As Integer
+            Get
+                Return r + 1
+            End Get
+        End Property
+
+        ' Only Rows.Count is called, so the rows are the range itself and Count is their number.
+        Public ReadOnly Property Rows As Range
+            Get
+                Return Me
+            End Get
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return height
+            End Get
+        End Property
 
         Public Property Value As Object
             Get
