@@ -35,6 +35,7 @@ Public Class calendar1
         tot2 = 0
         Dim blf1 As Boolean
         blf1 = False
+        Try
         While dr.Read = True
             ' Each entry is the payee, the amount shown negated, the credit, then a separator
             ' line.
@@ -44,8 +45,10 @@ Public Class calendar1
             blf1 = True
 
         End While
-        dr.Close()
-        conn12.Close()
+        Finally
+            dr.Close()
+            conn12.Close()
+        End Try
         str2 = Environment.NewLine
         ' Totals are added only when at least one row was read. With no rows the result is just
         ' two line breaks.
