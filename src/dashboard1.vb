@@ -85,8 +85,11 @@ Public Class dashboard1
         G = PictureBox1.CreateGraphics
         G.Clear(Color.White)
 
+        If ChartFont IsNot Nothing Then ChartFont.Dispose()
         ChartFont = New Font("Verdana", 8)
-        G.DrawLine(New Pen(Color.DarkGray, 3), 130, 10, 130, 70)
+        Using P As New Pen(Color.DarkGray, 3)
+            G.DrawLine(P, 130, 10, 130, 70)
+        End Using
         expense1 = 0
         credit1 = 0
         Try
@@ -109,6 +112,7 @@ Public Class dashboard1
         If (tcredit1 = 0.1) Then tcredit1 = 0
         G.DrawString("Expense " & texpense1, ChartFont, Brushes.DarkGreen, 1, 15)
         G.DrawString("Credit " & tcredit1, ChartFont, Brushes.DarkGreen, 1, 55)
+        G.Dispose()
 
     End Sub
 
@@ -136,9 +140,12 @@ Public Class dashboard1
         Dim G As Graphics
         G = PictureBox1.CreateGraphics
         G.Clear(Color.White)
+        If ChartFont IsNot Nothing Then ChartFont.Dispose()
         ChartFont = New Font("Verdana", 8)
 
-        G.DrawLine(New Pen(Color.DarkGray, 3), 60, 10, 60, 330)
+        Using P As New Pen(Color.DarkGray, 3)
+            G.DrawLine(P, 60, 10, 60, 330)
+        End Using
 
         ' Each window runs from one month end to the next and is labelled with the later month;
         ' the last window is the current month up to now.
@@ -285,6 +292,7 @@ Public Class dashboard1
 
         Catch ex As Exception
         End Try
+        G.Dispose()
 
     End Sub
     ''' <summary>
