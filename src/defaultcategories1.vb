@@ -102,6 +102,7 @@ Public Class defaultcategories1
         cmd2.Connection = cnt2
 
         cmd2.CommandText = "update tr11 set category=''"
+        cmd2.ExecuteNonQuery()
 
 
         cmd2.CommandText = "update tr11 set description=''"
