@@ -13,8 +13,8 @@ Public Class familyall1
             Me.Tblfam1TableAdapter.Update(Me.DataSet1.tblfam1)
             MsgBox("Family Members Added", MsgBoxStyle.Information, "Information")
         Catch ex As Exception
-            ' Every failure of Update shows this message, whatever its cause.
-            MsgBox("All fields are required", MsgBoxStyle.Information, "Information")
+            ' Every failure of Update shows the message of its own cause.
+            MsgBox(ex.Message, MsgBoxStyle.Information, "Information")
         End Try
     End Sub
 
@@ -27,8 +27,7 @@ Public Class familyall1
             obj.deletefam1(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString(), _
                            DataGridView1.Rows(e.RowIndex).Cells(1).Value.ToString(), _
                            Convert.ToDateTime(DataGridView1.Rows(e.RowIndex).Cells(2).Value))
-            ' ClearBeforeFill is set, so this reload also throws away any unsaved grid edits.
-            Me.Tblfam1TableAdapter.Fill(Me.DataSet1.tblfam1)
+            grid1.drop1(Me.DataGridView1, e.RowIndex)
         End If
     End Sub
 

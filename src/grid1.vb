@@ -56,6 +56,16 @@ Public Module grid1
         t.Rows.Add(t.NewRow())
     End Sub
 
+    ''' <summary>
+    ''' After a row is deleted straight in the database: takes it out of the grid's table alone, so
+    ''' that edits not yet saved in other rows stay, as a refill would drop them.
+    ''' </summary>
+    Public Sub drop1(ByVal g As DataGridView, ByVal index As Integer)
+        Dim r As DataRow = CType(g.Rows(index).DataBoundItem, DataRowView).Row
+        r.Delete()
+        If r.RowState = DataRowState.Deleted Then r.AcceptChanges()
+    End Sub
+
     ''' <summary>Before the form's Update: ends the edit in the grid and drops the blank rows.</summary>
     Public Sub end1(ByVal g As DataGridView)
         Dim bs As BindingSource = g.DataSource

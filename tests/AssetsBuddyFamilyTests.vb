@@ -151,9 +151,14 @@ Public Class AssetsBuddyFamilyTests
         fa.DataGridView1.EndEdit()
         fa.DataGridView1.CancelEdit()
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("mm/dd/yyyy")), "data error message")
+        ' A member typed and not yet saved stays when another one is deleted.
+        Harness.TypeRow(fa.DataGridView1, "Ravi", "Son", "01/02/2012")
+        fa.DataGridView1.EndEdit()
         Harness.ClickCell(fa.DataGridView1, 4, 0)
         Harness.Same("0", Scalar("select count(*) from tblfam1"), "member deleted")
-        Harness.Same(0, fa.DataSet1.tblfam1.Count, "grid refilled")
+        Harness.Same(0, fa.DataSet1.tblfam1.Select("name='Maya'").Length, "deleted member gone from the grid")
+        fa.Button1.PerformClick()
+        Harness.Same("Ravi", Scalar("select string_agg(name, ',') from tblfam1"), "unsaved member kept")
     End Sub
 
     Public Sub TestDeletefam1MatchesNameRelationshipAndDate()
