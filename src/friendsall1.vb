@@ -37,10 +37,10 @@ Public Class friendsall1
     End Sub
     Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         Try
-            If e.ColumnIndex = 3 Then
+            If e.ColumnIndex = 3 AndAlso e.RowIndex >= 0 Then
 
                 ' Column 3 is the Delete button column, and cell 0 holds the hidden id. A header
-                ' click gives RowIndex -1, so Rows(-1) throws and the empty Catch ignores it.
+                ' click gives RowIndex -1, so it is skipped.
                 deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
                 ' The refill clears the table first, so unsaved edits in the grid are lost.
                 Me.Friendsall1TableAdapter.Fill(Me.DataSet1.friendsall1)
@@ -48,7 +48,7 @@ Public Class friendsall1
 
 
         Catch ex As Exception
-
+            MsgBox("Error deleting buddy.", MsgBoxStyle.Information, "Information")
         End Try
 
     End Sub
