@@ -23,7 +23,9 @@ Public Class mprofilesall1
             Loop
             dbread.Close()
             dbconn.Close()
-            My.Settings.profile = login1
+            If result Then
+                My.Settings.profile = login1
+            End If
         End Using
         Return (result)
 
@@ -345,6 +347,7 @@ Public Class mprofilesall1
             Try
                 dbcmd.ExecuteNonQuery()
             Catch ex As Exception
+                MsgBox(dbcmd.CommandText & vbCrLf & ex.Message.ToString())
 
             End Try
 
@@ -368,6 +371,7 @@ Public Class mprofilesall1
             Try
                 dbcmd.ExecuteNonQuery()
             Catch ex As Exception
+                MsgBox(dbcmd.CommandText & vbCrLf & ex.Message.ToString())
 
             End Try
 
