@@ -444,8 +444,11 @@ Public Class profilesall11
             cmd = New SqlCeCommand
             cmd.Connection = conn
             cmd.CommandText = "UPDATE friendstr1 SET payee = '' WHERE (payee Is NULL)"
+            cmd.ExecuteNonQuery()
             cmd.CommandText = "UPDATE friendstr1 SET amount = 0 WHERE (amount Is NULL)"
+            cmd.ExecuteNonQuery()
             cmd.CommandText = "UPDATE friendstr1 SET credit1 = 0 WHERE (credit1 Is NULL)"
+            cmd.ExecuteNonQuery()
             cmd.CommandText = "select payee,date,amount,credit1 from friendstr1"
             cmd.CommandText = "select payee,date,amount,credit1,description from friendstr1 where profiles1=@profile"
             cmd.Parameters.AddWithValue("@profile", If(My.Settings.profile, ""))
