@@ -33,7 +33,9 @@ Public Class shares1
             ' the table.
             Me.Securities1TableAdapter.Fill(Me.DataSet1.securities1)
         Catch ex As Exception
-            MsgBox("error updating table. " + ex.Message.ToString(), MsgBoxStyle.Information, "Information")
+            If MsgBox("error updating table. " + ex.Message.ToString() + " Close anyway?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Information") = MsgBoxResult.No Then
+                e.Cancel = True
+            End If
         End Try
     End Sub
 
@@ -84,6 +86,9 @@ Public Class shares1
                 Me.Securities1TableAdapter.Fill(Me.DataSet1.securities1)
             End If
         Catch ex As Exception
+            If e.RowIndex >= 0 Then
+                MsgBox("error deleting row. " + ex.Message.ToString(), MsgBoxStyle.Information, "Information")
+            End If
 
         End Try
     End Sub
