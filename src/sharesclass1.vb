@@ -39,7 +39,7 @@ Public Class sharesclass1
 
     ''' <summary>
     ''' Undoes checkshares1 after loading by turning '' and 0 back into NULL. A real zero in buy1,
-    ''' sale1 or qty is also turned into NULL.
+    ''' bcom1, sale1, scom1 or qty is also turned into NULL.
     ''' </summary>
     Public Sub loadsec1()
         Using db As New SqlServerCe.SqlCeConnection
@@ -53,11 +53,11 @@ Public Class sharesclass1
             cmd.ExecuteNonQuery()
             cmd.CommandText = "update securities1 set buy1=NULL where buy1=0"
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update securities1 set bcom1=NULL where bcom1=''"
+            cmd.CommandText = "update securities1 set bcom1=NULL where bcom1=0"
             cmd.ExecuteNonQuery()
             cmd.CommandText = "update securities1 set sale1=NULL where sale1=0"
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update securities1 set scom1=NULL where scom1=''"
+            cmd.CommandText = "update securities1 set scom1=NULL where scom1=0"
             cmd.ExecuteNonQuery()
             cmd.CommandText = "update securities1 set buydate1=NULL where buydate1=''"
             cmd.ExecuteNonQuery()
@@ -65,7 +65,8 @@ Public Class sharesclass1
             cmd.ExecuteNonQuery()
             cmd.CommandText = "update securities1 set qty=NULL where qty=0"
             cmd.ExecuteNonQuery()
-            cmd.CommandText = "update securities1 set comments='' where comments is NULL"
+            cmd.CommandText = "update securities1 set comments=NULL where comments=''"
+            cmd.ExecuteNonQuery()
             db.Close()
         End Using
     End Sub
