@@ -40,8 +40,8 @@ Public Class synce1
             While (dr.Read())
 
                 str = "Update tr1 set fitid='" & dr.GetValue(0).ToString() & "' where id=" & Convert.ToInt32(dr.GetValue(0))
-                ' Shows one message box per row before that row's update runs.
-                MsgBox(str)
+                ' Writes each row's statement to the debug output before that row's update runs.
+                System.Diagnostics.Debug.WriteLine(str)
                 ' Runs on a second connection while the reader still holds this one open.
                 insertdata1(str)
             End While
@@ -119,6 +119,7 @@ Public Class synce1
             cmdmdf.ExecuteNonQuery()
 
             cmdmdf.CommandText = "UPDATE tr1 SET date1 = '' WHERE (date1 Is NULL)"
+            cmdmdf.ExecuteNonQuery()
             cmdmdf.CommandText = "UPDATE tr1 SET fitid = '' WHERE (fitid Is NULL)"
 
             cmdmdf.CommandText = "select payee, date, description,category,amount,credit1 from tr1"
@@ -479,13 +480,14 @@ Public Class synce1
             cnmdf.ConnectionString = My.Settings.Test11ConnectionString
             cnmdf.Open()
 
-            strmdf = "Delete from sec1 where profile='" & SqlText(My.Settings.profile) & "'"
+            strmdf = "Delete from securities1 where profile='" & SqlText(My.Settings.profile) & "'"
             insertdata(strmdf)
             cmdmdf = New SqlCeCommand()
             cmdmdf.Connection = cnmdf
+            cmdmdf.Transaction = cnmdf.BeginTransaction()
 
-            ' These placeholders let the conversions below run, and they are turned back into NULL
-            ' after the copy.
+            ' These placeholders let the conversions below run, and the transaction is rolled back
+            ' after the copy so the source keeps its original values.
             cmdmdf.CommandText = "UPDATE securities1 SET comments = '' WHERE (comments Is NULL)"
             cmdmdf.ExecuteNonQuery()
 
@@ -528,8 +530,8 @@ Public Class synce1
 
             drmdf.Close()
 
-            ' Restores nulls in the source once the reader is closed. Any value that was already 0
-            ' or an empty string before the copy also becomes NULL here.
+            ' These run inside the transaction once the reader is closed; the rollback below undoes
+            ' them along with the placeholders, so no source value changes.
             cmdmdf.CommandText = "UPDATE securities1 SET comments = NULL WHERE (comments='')"
             cmdmdf.ExecuteNonQuery()
 
@@ -551,6 +553,7 @@ Public Class synce1
             cmdmdf.CommandText = "UPDATE securities1 SET saledate1 = NULL WHERE (saledate1='')"
             cmdmdf.ExecuteNonQuery()
 
+            cmdmdf.Transaction.Rollback()
             cnmdf.Close()
 
         End Using

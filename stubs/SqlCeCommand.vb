@@ -158,15 +158,19 @@ Namespace System.Data.SqlServerCe
 
         ' SQL CE turned '' into 1900-01-01 for a datetime column and 0 for a number; the program relies
         ' on that in statements like "UPDATE tr1 SET date1 = '' WHERE (date1 Is NULL)". When PostgreSQL
-        ' rejects such a statement's only '' literal, it runs again with that literal replaced.
+        ' rejects such a statement's only '' literal, it runs again with that literal replaced. In a
+        ' transaction, a savepoint keeps the rejected try from ending it.
         Private Function Run(Of T)(f As Func(Of Global.Npgsql.NpgsqlCommand, T)) As T
             If _conn Is Nothing Then Throw New InvalidOperationException("The command has no connection.")
+            Dim tx As SqlCeTransaction = _conn.Tx
+            If tx IsNot Nothing Then tx.Pg.Save("sqlce")
             Try
                 Using c As Global.Npgsql.NpgsqlCommand = MakeCommand(Nothing)
                     Return f(c)
                 End Using
             Catch ex As Global.Npgsql.PostgresException When (ex.SqlState = "22007" OrElse ex.SqlState = "22008" OrElse ex.SqlState = "22P02") AndAlso
                     SqlCeSql.CountEmptyLiterals(_text) = 1
+                If tx IsNot Nothing Then tx.Pg.Rollback("sqlce")
                 Using c As Global.Npgsql.NpgsqlCommand = MakeCommand(If(ex.SqlState = "22P02", "'0'", "'1900-01-01'"))
                     Return f(c)
                 End Using

@@ -91,6 +91,7 @@ Namespace System.Data.SqlServerCe
             If _pg Is Nothing Then Return
             _pg.Dispose()
             _pg = Nothing
+            Tx = Nothing
             OnStateChange(New StateChangeEventArgs(ConnectionState.Open, ConnectionState.Closed))
         End Sub
 
@@ -103,9 +104,17 @@ Namespace System.Data.SqlServerCe
             Throw New NotSupportedException()
         End Sub
 
-        ' The program starts no transaction.
+        ' The transaction begun on this connection and not yet ended, or Nothing.
+        Friend Tx As SqlCeTransaction
+
+        Public Shadows Function BeginTransaction() As SqlCeTransaction
+            Return CType(BeginDbTransaction(IsolationLevel.Unspecified), SqlCeTransaction)
+        End Function
+
+        ' Every later command on the connection runs in it, as PostgreSQL does.
         Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As Common.DbTransaction
-            Throw New NotSupportedException()
+            Tx = New SqlCeTransaction(Me, Pg.BeginTransaction())
+            Return Tx
         End Function
 
         Protected Overrides Function CreateDbCommand() As Common.DbCommand
@@ -186,31 +195,38 @@ Namespace System.Data.SqlServerCe
         End Sub
     End Class
 
-    ' Only the typed TableAdapters' Transaction property names this type; nothing makes one.
+    ' A PostgreSQL transaction on the connection that began it.
     Public NotInheritable Class SqlCeTransaction
         Inherits Common.DbTransaction
 
-        Private Sub New()
+        Private ReadOnly conn As SqlCeConnection
+        Friend ReadOnly Pg As Global.Npgsql.NpgsqlTransaction
+
+        Friend Sub New(conn As SqlCeConnection, pg As Global.Npgsql.NpgsqlTransaction)
+            Me.conn = conn
+            Me.Pg = pg
         End Sub
 
         Protected Overrides ReadOnly Property DbConnection As Common.DbConnection
             Get
-                Return Nothing
+                Return conn
             End Get
         End Property
 
         Public Overrides ReadOnly Property IsolationLevel As IsolationLevel
             Get
-                Return IsolationLevel.Unspecified
+                Return Pg.IsolationLevel
             End Get
         End Property
 
         Public Overrides Sub Commit()
-            Throw New NotSupportedException()
+            Pg.Commit()
+            conn.Tx = Nothing
         End Sub
 
         Public Overrides Sub Rollback()
-            Throw New NotSupportedException()
+            Pg.Rollback()
+            conn.Tx = Nothing
         End Sub
     End Class
 

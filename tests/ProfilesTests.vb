@@ -175,6 +175,7 @@ Public Class ProfilesTests
         calnevel.My.MyProject.Forms.backupsync1.Button1.PerformClick()
         Harness.Check(Harness.Messages.Last().Contains("exported"), "exported")
         Harness.Same("Shop|12.5|anna", Rows(T12, "select payee,amount,profile from tr1"), "tr1 in Test12")
+        Harness.Same("False|False", Rows(T11, "select sale1 is null, comments is null from securities1"), "a zero sale and an empty comment stay")
         Exec(T11, "delete from tr1", "delete from tbalances1", "delete from tblassetstr1")
         m.ImportForMobileEditionToolStripMenuItem.PerformClick()
         calnevel.My.MyProject.Forms.backupsync2.Button1.PerformClick()
