@@ -25,7 +25,7 @@ Public Class taxr1
         While dr.Read = True
             Dim flag As Boolean = True
             For i As Integer = 0 To lilust.Items.Count() - 1
-                If lilust.Items(i).ToString() = dr.GetString(0) Then
+                If lilust.Items(i).ToString() = Trim(dr.GetString(0)) Then
                     flag = False
                 End If
             Next
