@@ -17,7 +17,9 @@ Public Class taxr11
                 Me.Tax1TableAdapter.Fill(Me.DataSet1.tax1)
             End If
         Catch ex As Exception
-
+            If e.RowIndex >= 0 Then
+                MsgBox(ex.Message)
+            End If
         End Try
 
     End Sub
