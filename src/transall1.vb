@@ -3,15 +3,18 @@ Public Class transall1
     Private Sub transall1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             Me.Cursor = Cursors.WaitCursor
-            ' Pending edits are saved before the rules and tax assignments are reloaded. Errors
-            ' are ignored and closing goes ahead.
+            ' Pending edits are saved before the rules and tax assignments are reloaded. On an
+            ' error the user chooses whether closing goes ahead.
             Me.Tr1TableAdapter.Update(Me.DataSet1.tr1)
             Dim c12 As New changetax1
             c12.loadtrrules1()
             c12.loadtrtax1()
             Me.Cursor = Cursors.Default
         Catch ex As Exception
-
+            Me.Cursor = Cursors.Default
+            If MsgBox("error saving changes. " & ex.Message & " Close anyway?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Information") = MsgBoxResult.No Then
+                e.Cancel = True
+            End If
         End Try
 
     End Sub
@@ -71,17 +74,15 @@ Public Class transall1
         Try
 
             ' Column 12 is the Delete button column, by its position in the designer's AddRange
-            ' order. A header click has RowIndex -1, which throws and is swallowed.
-            If e.ColumnIndex = 12 Then
+            ' order. A header click has RowIndex -1 and is skipped.
+            If e.ColumnIndex = 12 AndAlso e.RowIndex >= 0 Then
                 Dim c1 As New TransactionManager
                 c1.deletecol(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
-                ' ClearBeforeFill is set, so this refill discards any grid edits not yet saved
-                ' with Update.
-                Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
+                grid1.drop1(Me.DataGridView1, e.RowIndex)
             End If
 
         Catch ex As Exception
-
+            MsgBox("error deleting the row. " & ex.Message, 64, "Information")
         End Try
 
     End Sub
@@ -147,8 +148,8 @@ Public Class transall1
 
                 ' These settings pass the current values into the dialog, and the dialog's choice
                 ' is read back from them afterwards.
-                My.Settings.category1 = DataGridView1.Rows(e.RowIndex).Cells(3).Value
-                My.Settings.account1 = DataGridView1.Rows(e.RowIndex).Cells(2).Value
+                My.Settings.category1 = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(3).Value)
+                My.Settings.account1 = Convert.ToString(DataGridView1.Rows(e.RowIndex).Cells(2).Value)
                 My.Settings.Save()
 
                 If ac1.payee1.Length > 0 Then
