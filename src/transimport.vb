@@ -54,6 +54,7 @@ Public Class transimport
         Dim status1 As Boolean = True
         If ComboBox1.SelectedIndex < 0 Then
             MsgBox("Please select accounts.", MsgBoxStyle.Information, "Information")
+            Exit Sub
         End If
         If TextBox2.Text = "" Then
             MsgBox("Please select location.", MsgBoxStyle.Information, "Information")
