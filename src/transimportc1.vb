@@ -32,6 +32,7 @@ Public Class transimportc1
         Dim fitid1 As Integer
         Dim sr1 As StreamReader
         sr1 = My.Computer.FileSystem.OpenTextFileReader(str1)
+        Try
         Dim obc3 As New TransactionManager
         Dim sqlf1 As String = ""
         Dim memo11 As String = ""
@@ -69,7 +70,7 @@ Public Class transimportc1
                 Dim sqlr1 As String = "delete from tr1 where payee=@p0 and date=@p1 and amount=@p2 and credit1=@p3"
                 Dim sqlf11 As String = "insert into tr1 (payee,date,amount,credit1,accounts1,fitid) values(@p0,@p1,@p2,@p3,@p4,@p5)"
                 Try
-                    executetr1(sqlr1, memo11, memo1, CStr(dat1), CStr(credit1))
+                    executetr1(sqlr1, memo11, CStr(Convert.ToDateTime(memo1)), CStr(dat1), CStr(credit1))
                 Catch ex As Exception
 
                 End Try
@@ -82,7 +83,9 @@ Public Class transimportc1
 
             End If
         End While
+        Finally
         sr1.Close()
+        End Try
     End Sub
 
     Private Sub executetr1(ByVal sql1 As String, ByVal ParamArray values1 As String())
@@ -102,8 +105,8 @@ Public Class transimportc1
     Public Sub importall21(ByVal strf1 As String, ByVal accounts1 As String)
         Dim sr2 As StreamReader = My.Computer.FileSystem.OpenTextFileReader(strf1)
         Dim str2 As String = My.Computer.FileSystem.ReadAllText(strf1)
-        str2 = str2.Replace("\n", "")
-        str2 = str2.Replace("\r", "")
+        str2 = str2.Replace(vbLf, "")
+        str2 = str2.Replace(vbCr, "")
         MsgBox(RTrim(str2))
         sr2.Close()
 
@@ -117,7 +120,6 @@ Public Class transimportc1
             st1 = st1.Replace(")", "")
             st1 = st1.Replace("'", "")
             st1 = st1.Replace(ControlChars.Quote, "")
-            MsgBox(st1)
             Dim words1 As String = st1
             Dim separator1 As Char() = New Char(0) {","c}
             Dim words As String() = words1.Split(separator1)
