@@ -28,6 +28,7 @@ Public Class upload1
         idcnt1 = qif11.getidcnt1 + 1
 
         Dim objex1, excel1, c1 As Object
+        Try
         objex1 = CreateObject("Excel.Application")
         Dim i1 As Integer
 
@@ -60,8 +61,8 @@ aga1:
                 If Me.rules1 = "csv1" Then
                     ' Blank debit or credit cells are written as 0 into the open sheet, so the
                     ' Convert.ToDecimal calls below do not fail on an empty string.
-                    If Trim(c1.cells(a1, 6).value.ToString) = "" Then c1.cells(a1, 6).value = 0
-                    If Trim(c1.cells(a1, 5).value.ToString) = "" Then c1.cells(a1, 5).value = 0
+                    If Trim(CStr(c1.cells(a1, 6).value)) = "" Then c1.cells(a1, 6).value = 0
+                    If Trim(CStr(c1.cells(a1, 5).value)) = "" Then c1.cells(a1, 5).value = 0
 
                     com1.CommandText = "Insert into tr1 (date, payee,amount, credit1,accounts1,fitid) values(@date, @payee, @amount, @credit1, @accounts1, @fitid)"
                     com1.Parameters.Clear()
@@ -91,11 +92,14 @@ aga1:
 
         Loop
 
+        Finally
         c1 = Nothing
+        If excel1 IsNot Nothing Then excel1.Close(False)
         excel1 = Nothing
-        objex1.Quit()
+        If objex1 IsNot Nothing Then objex1.Quit()
 
         con1.Close()
+        End Try
         updateall()
         LoadGrid()
 
@@ -121,6 +125,7 @@ aga1:
 
 
         Dim objex1, excel1, c1 As Object
+        Try
         objex1 = CreateObject("Excel.Application")
         Dim i1 As Integer
 
@@ -178,6 +183,8 @@ aga1:
                             com1.Parameters.AddWithValue("@credit1", Convert.ToDecimal(Trim(c1.cells(a1, 8).value.ToString)))
                             com1.Parameters.AddWithValue("@accounts1", ComboBox1.SelectedItem.ToString)
                             com1.Parameters.AddWithValue("@fitid", idcnt1.ToString)
+                        Else
+                            GoTo nextrow1
                         End If
                     End If
 
@@ -193,17 +200,21 @@ aga1:
             Catch ex As Exception
                 MsgBox("error reading row " & a1 & vbCrLf & ex.Message.ToString, MsgBoxStyle.Information, "Information")
             End Try
+nextrow1:
 
             a1 = a1 + 1
             cell11 = c1.cells(a1, 1).value
 
         Loop
 
+        Finally
         c1 = Nothing
+        If excel1 IsNot Nothing Then excel1.Close(False)
         excel1 = Nothing
-        objex1.Quit()
+        If objex1 IsNot Nothing Then objex1.Quit()
 
         con1.Close()
+        End Try
 
         updateall()
         LoadGrid()
@@ -465,6 +476,7 @@ aga1:
         Dim com2 As New SqlServerCe.SqlCeCommand
         com2.Connection = con2
 
+        Try
         com2.CommandText = "update tr1 set category=''"
         com2.ExecuteNonQuery()
 
@@ -482,8 +494,10 @@ aga1:
         Loop
         reader1.Close()
 
+        Finally
         con1.Close()
         con2.Close()
+        End Try
 
     End Sub
 

@@ -80,24 +80,25 @@ Public Class ImportsTests
         Return calnevel.My.MyProject.Forms.transall1.Visible
     End Function
 
-    ''' <summary>State Bank of India: rows below "Txn Date"/"Value Date"; blank amounts hold a space; row 4 has a bad date.</summary>
+    ''' <summary>State Bank of India: rows below "Txn Date"/"Value Date"; blank amounts hold a space or nothing; row 4 has a bad date.</summary>
     Private Shared Function SbiFile() As String
         Return WriteXls("sbi1.xls", {
             New Object() {"Account Name", "Me"},
             New Object() {"Txn Date", "Value Date", "Description", "Ref No./Cheque No.", "Debit", "Credit", "Balance"},
-            New Object() {#1/5/2014#, #1/5/2014#, "Grocer Mart", " ", 12.5, " ", 987.5},
+            New Object() {#1/5/2014#, #1/5/2014#, "Grocer Mart", " ", 12.5, Nothing, 987.5},
             New Object() {"bad", "bad", "Broken", " ", 1.0, " ", 986.5},
             New Object() {#1/13/2014#, #1/13/2014#, "Salary", " ", " ", 1000.0, 1986.5}})
     End Function
 
-    ''' <summary>ICICI Excel: data two rows below "No  ", from the row numbered 1; "Dr   "/"Cr   " marks; day/month/year text dates.</summary>
+    ''' <summary>ICICI Excel: data two rows below "No  ", from the row numbered 1; "Dr   "/"Cr   " marks, none on the last row; day/month/year text dates.</summary>
     Private Shared Function IciciFile() As String
         Return WriteXls("icici1.xls", {
             New Object() {"Statement"},
             New Object() {"No  ", "Transaction ID", "Txn Posted Date", "Value Date", "Cheque no.", "Description", "Cr/Dr", "Amount"},
             New Object() {"-"},
             New Object() {1.0, "S1", "05/01/2014", "05/01/2014", "-", "Grocer Mart", "Dr   ", 12.5},
-            New Object() {2.0, "S2", "13/01/2014", "13/01/2014", "-", "Salary", "Cr   ", 1000.0}})
+            New Object() {2.0, "S2", "13/01/2014", "13/01/2014", "-", "Salary", "Cr   ", 1000.0},
+            New Object() {3.0, "S3", "14/01/2014", "14/01/2014", "-", "Closing", "", 0.0}})
     End Function
 
     ''' <summary>Citibank India: an "Account" line, data three rows below "Date"/"Description", rows until "Total".</summary>
@@ -185,6 +186,7 @@ Public Class ImportsTests
         calnevel.My.MySettings.Default.icici1 = "excel1"
         UploadExcel(OpenUpload(Harness.MainWindow().ICICIBankFormatToolStripMenuItem, "ICICI"), IciciFile())
         Harness.Same("Grocer Mart|2014-01-05|12.50|0.00|ICICI|Misc;Salary|2014-01-13|0.00|1000.00|ICICI|Misc", String.Join(";", Rows()), "tr1")
+        Harness.Check(Not Harness.Messages.Any(Function(m) m.Contains("error reading row")), "unmarked row passed over")
     End Sub
 
     Public Sub TestCitiImportUpdatesAccountBalance()
