@@ -22,7 +22,6 @@ Public Class assets1
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Tblassets1TableAdapter.Update(row1)
-            Me.Tblassets1TableAdapter.Fill(Me.DataSet1.tblassets1)
         End If
     End Sub
 

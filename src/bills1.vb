@@ -21,7 +21,6 @@ Public Class bills1
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Billesotf1TableAdapter.Update(row1)
-            Me.Billesotf1TableAdapter.Fill(Me.DataSet1.billesotf1)
         End If
     End Sub
 

@@ -21,7 +21,6 @@ Public Class billsr11
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Billsr1TableAdapter.Update(row1)
-            Me.Billsr1TableAdapter.Fill(Me.DataSet1.billsr1)
         End If
     End Sub
 

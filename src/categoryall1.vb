@@ -20,8 +20,7 @@ Public Class categoryall1
         If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             Dim obj As New TransactionManager
             obj.deletecategory1(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString)
-            ' The delete bypasses DataSet1, so the grid is refilled; unsaved edits are dropped.
-            Me.Category1TableAdapter.Fill(Me.DataSet1.category1)
+            grid1.drop1(Me.DataGridView1, e.RowIndex)
         End If
     End Sub
 

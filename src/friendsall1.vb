@@ -20,8 +20,8 @@ Public Class friendsall1
         End Try
     End Sub
     ''' <summary>
-    ''' Deletes straight from the database, not from DataSet1, so the caller must refill before the
-    ''' grid stops showing the row.
+    ''' Deletes straight from the database, not from DataSet1, so the caller must take the row out of
+    ''' the grid.
     ''' </summary>
     Public Sub deletecol1(ByVal id As Integer)
         Using con As New SqlCeConnection
@@ -42,8 +42,7 @@ Public Class friendsall1
                 ' Column 3 is the Delete button column, and cell 0 holds the hidden id. A header
                 ' click gives RowIndex -1, so it is skipped.
                 deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString()))
-                ' The refill clears the table first, so unsaved edits in the grid are lost.
-                Me.Friendsall1TableAdapter.Fill(Me.DataSet1.friendsall1)
+                grid1.drop1(Me.DataGridView1, e.RowIndex)
             End If
 
 

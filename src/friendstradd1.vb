@@ -22,7 +22,6 @@ Public Class friendstradd1
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Friendstr1TableAdapter.Update(row1)
-            Me.Friendstr1TableAdapter.Fill(Me.DataSet1.friendstr1)
         End If
     End Sub
 

@@ -23,7 +23,7 @@ Public Class futuretr1
         If e.ColumnIndex = 6 AndAlso e.RowIndex >= 0 Then
             Dim obj As New TransactionManager
             obj.deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(5).Value))
-            Me.Tr11TableAdapter.Fill(Me.DataSet1.tr11)
+            grid1.drop1(Me.DataGridView1, e.RowIndex)
         End If
     End Sub
 

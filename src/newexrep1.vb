@@ -21,7 +21,6 @@ Public Class newexrep1
             Dim row1 As DataRow = CType(DataGridView1.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
             row1.Delete()
             Me.Tbletr1TableAdapter.Update(row1)
-            Me.Tbletr1TableAdapter.Fill(Me.DataSet1.tbletr1)
         End If
     End Sub
 

@@ -79,11 +79,10 @@ Public Class shares1
         Try
             If e.ColumnIndex = 10 Then
                 Dim spvcls1 As New DatabaseWriter
-                ' The row is deleted in the database at once, and the refill below then discards
-                ' any unsaved grid edits. A header click gives row -1, which throws and is ignored
-                ' by the Catch.
+                ' The row is deleted in the database at once. A header click gives row -1, which
+                ' throws and is ignored by the Catch.
                 spvcls1.deletecol1(CInt(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString))
-                Me.Securities1TableAdapter.Fill(Me.DataSet1.securities1)
+                grid1.drop1(Me.DataGridView1, e.RowIndex)
             End If
         Catch ex As Exception
             If e.RowIndex >= 0 Then

@@ -19,8 +19,7 @@ Public Class tax1
         If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 AndAlso DataGridView1.Rows(e.RowIndex).Cells(0).Value IsNot Nothing Then
             Dim obj As New TransactionManager
             obj.deletetax1(DataGridView1.Rows(e.RowIndex).Cells(0).Value.ToString)
-            ' ClearBeforeFill is True, so this refill also discards any unsaved edits.
-            Me.TaxTableAdapter.Fill(Me.DataSet1.tax)
+            grid1.drop1(Me.DataGridView1, e.RowIndex)
         End If
     End Sub
 
