@@ -1,5 +1,5 @@
 ''' <summary>
-''' J15 (capital assets), J21 (buddy split) and J26 (family), opened from MDIParent1's menus.
+''' Capital assets, buddy split and family, opened from MDIParent1's menus.
 ''' </summary>
 Public Class AssetsBuddyFamilyTests
     Private Shared Function Child(Of T As Form)(ByVal f As calnevel.MDIParent1) As T

@@ -1,5 +1,5 @@
 ''' <summary>
-''' What every job rests on: the trial and edition checks (J37), which refuse here, and
+''' What every job rests on: the trial and edition checks, which refuse here, and
 ''' current-culture strings summed by date range.
 ''' </summary>
 Public Class FoundationTests

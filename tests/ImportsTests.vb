@@ -1,6 +1,6 @@
 ''' <summary>
-''' J9 (Import > QIF Format / Microsoft Money Export QIF Files through qifimport1 and qifall1), J10 (every
-''' import path of upload1.Button2_Click) and J35's ecv1. Text files are in tests/data/imports; the .xls
+''' Import > QIF Format / Microsoft Money Export QIF Files (qifimport1 and qifall1), every import
+''' path of upload1.Button2_Click and its sample link's ecv1. Text files are in tests/data/imports; the .xls
 ''' workbooks are written here with NPOI.
 ''' </summary>
 Public Class ImportsTests

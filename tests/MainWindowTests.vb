@@ -1,5 +1,5 @@
 ''' <summary>
-''' J1, J6, J11 and the menu wiring of MDIParent1 (src/Form1.vb).
+''' Program start, File > Exit, Import > Web Import and the menu wiring of MDIParent1 (src/Form1.vb).
 ''' </summary>
 Public Class MainWindowTests
     Private Shared Function StartMainForm() As calnevel.MDIParent1
@@ -77,7 +77,7 @@ Public Class MainWindowTests
         Harness.Same("icici", calnevel.My.MySettings.Default.bank1, "ICICI bank1")
         f.SpendingCategoryRulesToolStripMenuItem.PerformClick()
         Harness.Same("rules1", calnevel.My.MySettings.Default.rules1, "rules mode")
-        ' J11 shows its message; J6 closes the program.
+        ' Web Import shows its message; Exit closes the program.
         f.WebImportToolStripMenuItem.PerformClick()
         Harness.Check(Harness.Messages.Any(Function(m) m.Contains("WebImport")), "web import message")
         f.ExitToolStripMenuItem.PerformClick()

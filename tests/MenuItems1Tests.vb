@@ -1,5 +1,6 @@
 ''' <summary>
-''' R5, R6, R8, R9, R12, R13, R14 and R17: the menu items of MDIParent1 that had no screen.
+''' Delete All Transactions, Future Transactions, Bills, Expense Report, Merge or Split, OFX import,
+''' My Statements and Essentials rules: the menu items of MDIParent1 that had no screen.
 ''' </summary>
 Public Class MenuItems1Tests
     Private Shared Function StartMainForm() As calnevel.MDIParent1

@@ -1,7 +1,7 @@
 ''' <summary>
-''' Menu items with no screen, part 2 (R1 to R4, R7, R11, R15 and R16 of MDIParent1 in
-''' src/Form1.vb) and J34: messages, help, configuration, activation, the Saving Goal reports and
-''' the calculators, each clicked with its InputBox answers typed.
+''' Menu items of MDIParent1 in src/Form1.vb with no screen, part 2, and Automate > JustMimic:
+''' messages, help, configuration, activation, the Saving Goal reports and the calculators, each
+''' clicked with its InputBox answers typed.
 ''' </summary>
 Public Class MenuItems2Tests
     ''' <summary>Clicks the item with these texts typed into its InputBoxes; the message it ends with.</summary>

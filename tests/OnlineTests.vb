@@ -1,5 +1,5 @@
 ''' <summary>
-''' J36 Check Updates and J12 Import Online Transactions through the vendor stand-in, which the
+''' Check Updates and Import Online Transactions through the vendor stand-in, which the
 ''' program reaches through http_proxy as it does when started by start.sh.
 ''' </summary>
 Public Class OnlineTests

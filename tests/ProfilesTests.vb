@@ -1,5 +1,5 @@
 ''' <summary>
-''' J2 to J5 and J33: profiles saved in Test12 under their name and loaded into Test11
+''' Profiles and Export / Import for Mobile Edition: profiles saved in Test12 under their name and loaded into Test11
 ''' (loadprofile1, mergeprofile1, deleteprofilesall1, File > Save Profile, backupsync1/2).
 ''' </summary>
 Public Class ProfilesTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' J13, J14, J27 (with R10), J28, J29, J30, J32 and J35: the report and tool screens.
+''' The report and tool screens.
 ''' </summary>
 Public Class ReportsToolsTests
     Private Shared Sub AddTr(ByVal payee As String, ByVal category As String, ByVal d As Date, ByVal amount As Double, ByVal credit As Double, Optional ByVal tax As String = "", Optional ByVal essentials As String = "")

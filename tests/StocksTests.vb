@@ -1,5 +1,5 @@
 ''' <summary>
-''' J16 to J20: stocks held, capital gain, present values, gain or loss, stock data import and search.
+''' Stocks held, capital gain, present values, gain or loss, stock data import and search.
 ''' </summary>
 Public Class StocksTests
     Private Shared Function Sql(ByVal text As String) As DataTable

@@ -1,6 +1,5 @@
 ''' <summary>
-''' J7 accounts, J8 transactions, J22 categories, J23 category rules, J24 tax, J25 essentials and
-''' J31 Reset Categories, then the rule and balance code these rest on.
+''' Accounts, transactions, categories, category rules, tax, essentials and Reset Categories, then the rule and balance code these rest on.
 ''' </summary>
 Public Class TransactionsTests
     ''' <summary>The rows of a query, each as its columns' texts joined by "|", in query order.</summary>

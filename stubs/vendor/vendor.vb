@@ -1,4 +1,4 @@
-' Stand-in for the vendor's web servers (PROJECT.md, "Stand-ins" item 4): one small HTTP server on
+' Stand-in for the vendor's web servers: one small HTTP server on
 ' 127.0.0.1 that answers for both host names the program uses,
 '   http://www.updates-vendor.example/version1.txt             (Help > Check Updates, src/checkupdate1.vb)
 '   http://www.sync-host.example/transactions_new/csv12.aspx?userid=USER&password=PASS
