@@ -64,7 +64,7 @@ Public Class transall1
             Me.Tr1TableAdapter.Fill(Me.DataSet1.tr1)
 
         Catch ex As Exception
-            MsgBox("error connecting to database. " & ex.Message.ToString(), 64, "Information")
+            MsgBox("error connecting to database. " & ex.Message.ToString(), MsgBoxStyle.Information, "Information")
         End Try
     End Sub
 
@@ -82,7 +82,7 @@ Public Class transall1
             End If
 
         Catch ex As Exception
-            MsgBox("error deleting the row. " & ex.Message, 64, "Information")
+            MsgBox("error deleting the row. " & ex.Message, MsgBoxStyle.Information, "Information")
         End Try
 
     End Sub
@@ -113,7 +113,7 @@ Public Class transall1
                             System.Diagnostics.Process.Start(DataGridView1.Rows(e.RowIndex).Cells(5).Value.ToString())
                         Catch ex As Exception
 
-                            MsgBox("Invalid file, please change the file location", 64, "Information")
+                            MsgBox("Invalid file, please change the file location", MsgBoxStyle.Information, "Information")
 
                         End Try
 
