@@ -4,28 +4,28 @@ Public Class taxr1
 
     Public Sub loadvendors()
         TreeView1.Nodes.Clear()
-        Dim lilust As New ListBox
-        Dim abc As New SqlCeConnection
+        Dim mappedpayees1 As New ListBox
+        Dim conn1 As New SqlCeConnection
         Dim cmd1 As SqlCeCommand
         Dim dr As SqlCeDataReader
-        abc.ConnectionString = My.Settings.Test11ConnectionString
-        abc.Open()
+        conn1.ConnectionString = My.Settings.Test11ConnectionString
+        conn1.Open()
         cmd1 = New SqlCeCommand
-        cmd1.Connection = abc
+        cmd1.Connection = conn1
         cmd1.CommandText = "Select distinct payee from tax1"
         ' Payees already mapped in tax1 are collected so that only unmapped payees from tr1 appear
         ' in the tree.
         dr = cmd1.ExecuteReader
         While dr.Read = True
-            lilust.Items.Add(Trim(dr.GetString(0)))
+            mappedpayees1.Items.Add(Trim(dr.GetString(0)))
         End While
         dr.Close()
         cmd1.CommandText = "Select distinct payee from tr1"
         dr = cmd1.ExecuteReader
         While dr.Read = True
             Dim flag As Boolean = True
-            For i As Integer = 0 To lilust.Items.Count() - 1
-                If lilust.Items(i).ToString() = Trim(dr.GetString(0)) Then
+            For i As Integer = 0 To mappedpayees1.Items.Count() - 1
+                If mappedpayees1.Items(i).ToString() = Trim(dr.GetString(0)) Then
                     flag = False
                 End If
             Next
@@ -45,35 +45,35 @@ Public Class taxr1
             TreeView1.Nodes.Add(nd)
         End If
         dr.Close()
-        abc.Close()
+        conn1.Close()
     End Sub
 
     Public Sub loadcategory1()
         ComboBox1.Items.Clear()
-        Dim abc As New SqlCeConnection
+        Dim conn1 As New SqlCeConnection
         Dim cmd1 As SqlCeCommand
         Dim dr As SqlCeDataReader
-        abc.ConnectionString = My.Settings.Test11ConnectionString
-        abc.Open()
+        conn1.ConnectionString = My.Settings.Test11ConnectionString
+        conn1.Open()
         cmd1 = New SqlCeCommand
-        cmd1.Connection = abc
+        cmd1.Connection = conn1
         cmd1.CommandText = "Select distinct taxp1 from tax"
         dr = cmd1.ExecuteReader
         While dr.Read = True
             ComboBox1.Items.Add(dr.GetValue(0).ToString)
         End While
         dr.Close()
-        abc.Close()
+        conn1.Close()
     End Sub
 
     Public Sub addtax1()
-        Dim abc As New SqlCeConnection
+        Dim conn1 As New SqlCeConnection
         Dim cmd1 As SqlCeCommand
-        abc.ConnectionString = My.Settings.Test11ConnectionString
+        conn1.ConnectionString = My.Settings.Test11ConnectionString
         Dim stri As String = ""
-        abc.Open()
+        conn1.Open()
         cmd1 = New SqlCeCommand
-        cmd1.Connection = abc
+        cmd1.Connection = conn1
         For i As Integer = 0 To TreeView1.Nodes.Count - 1
             If TreeView1.Nodes(i).Checked = True Then
                 ' The blank filler node is not a payee. Select All checks it too, so it must be
@@ -97,7 +97,7 @@ Public Class taxr1
                 stri = stri + i.ToString + ","
             End If
         Next
-        abc.Close()
+        conn1.Close()
         Try
             Dim words As String() = stri.Split(New Char() {","c})
             For j As Integer = 0 To words.Length - 2
