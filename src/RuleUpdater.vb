@@ -69,7 +69,6 @@ Public Class RuleUpdater
             cmd2.Parameters.AddWithValue("@payee", Trim(dr1.GetString(0)))
             cmd2.ExecuteNonQuery()
         End While
-        dr1.Close()
         Finally
             If dr1 IsNot Nothing Then dr1.Close()
             myconnection11.Close()
@@ -138,7 +137,6 @@ Public Class RuleUpdater
             cmd2.Parameters.AddWithValue("@payee", Trim(dr1.GetString(0)))
             cmd2.ExecuteNonQuery()
         End While
-        dr1.Close()
         Finally
             If dr1 IsNot Nothing Then dr1.Close()
             myconnection11.Close()
