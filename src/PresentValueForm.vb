@@ -19,7 +19,7 @@ Public Class PresentValueForm
             Dim obj As New DatabaseWriter
             obj.insertdata1(sql)
             ' eod1, high1 and low1 all get the entered value, dated today.
-            sql = "Insert into secdata1(sec1,eod1,high1,low1,date1) values('" & ComboBox1.SelectedItem.ToString.Replace("'", "''") & "','" & Convert.ToDouble(TextBox1.Text) & "','" & Convert.ToDouble(TextBox1.Text) & "','" & Convert.ToDouble(TextBox1.Text) & "','" & Now.Date & "')"
+            sql = "Insert into secdata1(sec1,eod1,high1,low1,date1) values('" & ComboBox1.SelectedItem.ToString.Replace("'", "''") & "','" & savep1.SqlValue(Convert.ToDouble(TextBox1.Text)) & "','" & savep1.SqlValue(Convert.ToDouble(TextBox1.Text)) & "','" & savep1.SqlValue(Convert.ToDouble(TextBox1.Text)) & "','" & savep1.SqlValue(Now.Date) & "')"
             obj.insertdata1(sql)
             TextBox1.Text = ""
         Else

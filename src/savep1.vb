@@ -12,6 +12,13 @@ Public Class savep1
         Return If(value, String.Empty).Replace("'", "''")
     End Function
     ''' <summary>
+    ''' Writes a date or number for a SQL literal in one form whatever the culture: dates as
+    ''' 2014-01-05T00:00:00, numbers with a point. Example: 12,5 in a comma-decimal culture gives 12.5.
+    ''' </summary>
+    Friend Shared Function SqlValue(ByVal value As IFormattable) As String
+        Return value.ToString(If(TypeOf value Is Date, "s", Nothing), Globalization.CultureInfo.InvariantCulture)
+    End Function
+    ''' <summary>
     ''' Gives each source tr1 row that has no fitid its own id as text. Example: id 42 runs Update
     ''' tr1 set fitid='42' where id=42.
     ''' </summary>
@@ -88,6 +95,7 @@ Public Class savep1
             cmd1.CommandText = "UPDATE tr1 SET credit1 = 0 WHERE (credit1 Is NULL)"
             cmd1.ExecuteNonQuery()
             cmd1.CommandText = "UPDATE tr1 SET date1 = '' WHERE (date1 Is NULL)"
+            cmd1.ExecuteNonQuery()
 
             cmd1.CommandText = "UPDATE tr1 SET fitid = '' WHERE (fitid Is NULL)"
 
@@ -103,10 +111,10 @@ Public Class savep1
 
             While reader2.Read
                 Dim str As String
-                ' Dates and decimals are written in the current culture's text form, so the target
-                ' must parse them the same way. Convert.ToDateTime rejects DBNull, so date and
-                ' date1 must be set on every source row.
-                str = "insert into tr1(payee,date,description,category,amount,credit1,profile,essentials1,links,accounts1,date1,fitid) values('" & SqlText(reader2.GetValue(0).ToString) & "','" & Convert.ToDateTime(reader2.GetValue(1)) & "','" & SqlText(reader2.GetValue(2).ToString) & "','" & SqlText(reader2.GetValue(3).ToString) & "','" & Convert.ToDecimal(reader2.GetValue(4).ToString) & "','" & Convert.ToDecimal(reader2.GetValue(5)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(6).ToString) & "','" & SqlText(reader2.GetValue(7).ToString) & "','" & SqlText(reader2.GetValue(8).ToString) & "','" & Convert.ToDateTime(reader2.GetValue(9)) & "','" & SqlText(reader2.GetValue(10).ToString) & "')"
+                ' Dates and decimals are written in one form whatever the culture (SqlValue).
+                ' Convert.ToDateTime rejects DBNull, so date and date1 must be set on every source
+                ' row.
+                str = "insert into tr1(payee,date,description,category,amount,credit1,profile,essentials1,links,accounts1,date1,fitid) values('" & SqlText(reader2.GetValue(0).ToString) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(1))) & "','" & SqlText(reader2.GetValue(2).ToString) & "','" & SqlText(reader2.GetValue(3).ToString) & "','" & SqlValue(Convert.ToDecimal(reader2.GetValue(4).ToString)) & "','" & SqlValue(Convert.ToDecimal(reader2.GetValue(5))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(6).ToString) & "','" & SqlText(reader2.GetValue(7).ToString) & "','" & SqlText(reader2.GetValue(8).ToString) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(9))) & "','" & SqlText(reader2.GetValue(10).ToString) & "')"
                 insertdata(str)
             End While
             reader2.Close()
@@ -152,7 +160,7 @@ Public Class savep1
 
             While reader2.Read
                 Dim str As String
-                str = "insert into tr11(payee,date,description,category,amount,credit1,profiles1,essentials1,links) values('" & SqlText(reader2.GetValue(0).ToString) & "','" & Convert.ToDateTime(reader2.GetValue(1)) & "','" & SqlText(reader2.GetValue(2).ToString) & "','" & SqlText(reader2.GetValue(3).ToString) & "','" & Convert.ToDecimal(reader2.GetValue(4).ToString) & "','" & Convert.ToDecimal(reader2.GetValue(5)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(6).ToString) & "','" & SqlText(reader2.GetValue(7).ToString) & "')"
+                str = "insert into tr11(payee,date,description,category,amount,credit1,profiles1,essentials1,links) values('" & SqlText(reader2.GetValue(0).ToString) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(1))) & "','" & SqlText(reader2.GetValue(2).ToString) & "','" & SqlText(reader2.GetValue(3).ToString) & "','" & SqlValue(Convert.ToDecimal(reader2.GetValue(4).ToString)) & "','" & SqlValue(Convert.ToDecimal(reader2.GetValue(5))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(6).ToString) & "','" & SqlText(reader2.GetValue(7).ToString) & "')"
                 insertdata(str)
             End While
             reader2.Close()
@@ -178,7 +186,7 @@ Public Class savep1
             While reader2.Read
                 Dim str As String
                 ' GetString requires a non-NULL category. No default is set for it above.
-                str = "insert into category1 (category,budget,profile) values('" & SqlText(reader2.GetString(0)) & "','" & Convert.ToDecimal(reader2.GetValue(1).ToString) & "','" & SqlText(My.Settings.profile) & "')"
+                str = "insert into category1 (category,budget,profile) values('" & SqlText(reader2.GetString(0)) & "','" & SqlValue(Convert.ToDecimal(reader2.GetValue(1).ToString)) & "','" & SqlText(My.Settings.profile) & "')"
 
                 insertdata(str)
             End While
@@ -314,7 +322,7 @@ Public Class savep1
             While reader2.Read
                 ' acctid has been defaulted, so GetString is safe on it here. date1 gets no
                 ' default and must be non-NULL for Convert.ToDateTime.
-                str = "insert into tbalances1 (acctid,balance,date1,profile,name1,type1) values('" & SqlText(reader2.GetString(0)) & "','" & Convert.ToDecimal(reader2.GetValue(1).ToString) & "','" & Convert.ToDateTime(reader2.GetValue(2)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(3).ToString) & "','" & SqlText(Convert.ToString(reader2.GetValue(4))) & "')"
+                str = "insert into tbalances1 (acctid,balance,date1,profile,name1,type1) values('" & SqlText(reader2.GetString(0)) & "','" & SqlValue(Convert.ToDecimal(reader2.GetValue(1).ToString)) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(2))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(3).ToString) & "','" & SqlText(Convert.ToString(reader2.GetValue(4))) & "')"
                 Call insertdata(str)
             End While
             reader2.Close()
@@ -334,7 +342,7 @@ Public Class savep1
             While reader2.Read
                 Dim str As String
                 ' A NULL name fails GetString, and a NULL bdate1 fails Convert.ToDateTime.
-                str = "insert into tblfam1 (name,relationship,bdate1,profiles1) values('" & SqlText(reader2.GetString(0)) & "','" & SqlText(reader2.GetValue(1).ToString) & "','" & Convert.ToDateTime(reader2.GetValue(2)) & "','" & SqlText(My.Settings.profile) & "')"
+                str = "insert into tblfam1 (name,relationship,bdate1,profiles1) values('" & SqlText(reader2.GetString(0)) & "','" & SqlText(reader2.GetValue(1).ToString) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(2))) & "','" & SqlText(My.Settings.profile) & "')"
                 Call insertdata(str)
 
             End While
@@ -386,7 +394,7 @@ Public Class savep1
 
                 ' The source id is written explicitly rather than generated, so target rows keep
                 ' their source ids. Money values go through Double, qty through Int32.
-                Call insertdata("Insert into securities1(id,sec1,buy1,bcom1,sale1,scom1,buydate1,saledate1,comments,qty,profile) values('" & reader2.GetInt32(0) & "','" & SqlText(reader2.GetValue(1).ToString) & "','" & Convert.ToDouble(reader2.GetValue(2)) & "','" & Convert.ToDouble(reader2.GetValue(3)) & "','" & Convert.ToDouble(reader2.GetValue(4)) & "','" & Convert.ToDouble(reader2.GetValue(5)) & "','" & Convert.ToDateTime(reader2.GetValue(6)) & "','" & Convert.ToDateTime(reader2.GetValue(7)) & "','" & SqlText(reader2.GetValue(8).ToString) & "','" & Convert.ToInt32(reader2.GetValue(9)) & "','" & SqlText(My.Settings.profile) & "')")
+                Call insertdata("Insert into securities1(id,sec1,buy1,bcom1,sale1,scom1,buydate1,saledate1,comments,qty,profile) values('" & reader2.GetInt32(0) & "','" & SqlText(reader2.GetValue(1).ToString) & "','" & SqlValue(Convert.ToDouble(reader2.GetValue(2))) & "','" & SqlValue(Convert.ToDouble(reader2.GetValue(3))) & "','" & SqlValue(Convert.ToDouble(reader2.GetValue(4))) & "','" & SqlValue(Convert.ToDouble(reader2.GetValue(5))) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(6))) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(7))) & "','" & SqlText(reader2.GetValue(8).ToString) & "','" & Convert.ToInt32(reader2.GetValue(9)) & "','" & SqlText(My.Settings.profile) & "')")
 
             End While
             reader2.Close()
@@ -490,7 +498,7 @@ Public Class savep1
                 Dim str As String
                 ' payee is defaulted, so GetString works on it. date is not, and
                 ' Convert.ToDateTime rejects DBNull.
-                str = "Insert into friendstr1(payee,date,amount,credit1,profiles1,description) values('" & SqlText(reader2.GetString(0)) & "','" & Convert.ToDateTime(reader2.GetValue(1)) & "','" & Convert.ToDouble(reader2.GetValue(2)) & "','" & Convert.ToDouble(reader2.GetValue(3)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(4).ToString) & "')"
+                str = "Insert into friendstr1(payee,date,amount,credit1,profiles1,description) values('" & SqlText(reader2.GetString(0)) & "','" & SqlValue(Convert.ToDateTime(reader2.GetValue(1))) & "','" & SqlValue(Convert.ToDouble(reader2.GetValue(2))) & "','" & SqlValue(Convert.ToDouble(reader2.GetValue(3))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(reader2.GetValue(4).ToString) & "')"
 
                 insertdata(str)
             End While
@@ -543,7 +551,7 @@ Public Class savep1
             Dim reader2 As SqlCeDataReader = cmd1.ExecuteReader
             Dim str As String
             While reader2.Read
-                str = "insert into tblassetstr1(assetname1,payee,date,amount,credit1,profiles1) values('" & SqlText(reader2.GetValue(0).ToString) & "','" & SqlText(Convert.ToString(reader2.GetValue(1))) & "','" & System.Convert.ToDateTime(reader2.GetValue(2)) & "','" & System.Convert.ToDouble(reader2.GetValue(3)) & "','" & System.Convert.ToDouble(reader2.GetValue(4)) & "','" & SqlText(My.Settings.profile) & "')"
+                str = "insert into tblassetstr1(assetname1,payee,date,amount,credit1,profiles1) values('" & SqlText(reader2.GetValue(0).ToString) & "','" & SqlText(Convert.ToString(reader2.GetValue(1))) & "','" & SqlValue(System.Convert.ToDateTime(reader2.GetValue(2))) & "','" & SqlValue(System.Convert.ToDouble(reader2.GetValue(3))) & "','" & SqlValue(System.Convert.ToDouble(reader2.GetValue(4))) & "','" & SqlText(My.Settings.profile) & "')"
                 Call insertdata(str)
             End While
             reader2.Close()

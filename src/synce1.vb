@@ -135,9 +135,8 @@ Public Class synce1
             While (drmdf.Read())
 
                 ' The profile is taken from settings, not from the source row. Dates and decimals
-                ' are joined in as text in the current culture's format, and the target parses
-                ' that text. Both sides therefore depend on the same culture.
-                strtr1 = "insert into tr1(payee,date,description,category,amount,credit1,profile,essentials1,links,accounts1,date1,fitid) values('" & SqlText(drmdf.GetValue(0).ToString()) & "','" & Convert.ToDateTime(drmdf.GetValue(1)) & "','" & SqlText(drmdf.GetValue(2).ToString()) & "','" & SqlText(drmdf.GetValue(3).ToString()) & "','" & Convert.ToDecimal(drmdf.GetValue(4).ToString()) & "','" & Convert.ToDecimal(drmdf.GetValue(5)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(6).ToString()) & "','" & SqlText(drmdf.GetValue(7).ToString()) & "','" & SqlText(drmdf.GetValue(8).ToString()) & "','" & Convert.ToDateTime(drmdf.GetValue(9)) & "','" & SqlText(drmdf.GetValue(10).ToString()) & "')"
+                ' are joined in as text in one form whatever the culture (savep1.SqlValue).
+                strtr1 = "insert into tr1(payee,date,description,category,amount,credit1,profile,essentials1,links,accounts1,date1,fitid) values('" & SqlText(drmdf.GetValue(0).ToString()) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(1))) & "','" & SqlText(drmdf.GetValue(2).ToString()) & "','" & SqlText(drmdf.GetValue(3).ToString()) & "','" & savep1.SqlValue(Convert.ToDecimal(drmdf.GetValue(4).ToString())) & "','" & savep1.SqlValue(Convert.ToDecimal(drmdf.GetValue(5))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(6).ToString()) & "','" & SqlText(drmdf.GetValue(7).ToString()) & "','" & SqlText(drmdf.GetValue(8).ToString()) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(9))) & "','" & SqlText(drmdf.GetValue(10).ToString()) & "')"
                 ' insertdata shows a failing statement and swallows the error, so a bad row is
                 ' skipped and the loop goes on.
                 insertdata(strtr1)
@@ -199,7 +198,7 @@ Public Class synce1
             While (drmdf.Read())
 
                 ' The source column link is written to the target column links.
-                strtr1 = "insert into tr11(payee,date,description,category,amount,credit1,profiles1,essentials1,links) values('" & SqlText(drmdf.GetValue(0).ToString()) & "','" & Convert.ToDateTime(drmdf.GetValue(1)) & "','" & SqlText(drmdf.GetValue(2).ToString()) & "','" & SqlText(drmdf.GetValue(3).ToString()) & "','" & Convert.ToDecimal(drmdf.GetValue(4).ToString()) & "','" & Convert.ToDecimal(drmdf.GetValue(5)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(6).ToString()) & "','" & SqlText(drmdf.GetValue(7).ToString()) & "')"
+                strtr1 = "insert into tr11(payee,date,description,category,amount,credit1,profiles1,essentials1,links) values('" & SqlText(drmdf.GetValue(0).ToString()) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(1))) & "','" & SqlText(drmdf.GetValue(2).ToString()) & "','" & SqlText(drmdf.GetValue(3).ToString()) & "','" & savep1.SqlValue(Convert.ToDecimal(drmdf.GetValue(4).ToString())) & "','" & savep1.SqlValue(Convert.ToDecimal(drmdf.GetValue(5))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(6).ToString()) & "','" & SqlText(drmdf.GetValue(7).ToString()) & "')"
                 insertdata(strtr1)
             End While
 
@@ -236,7 +235,7 @@ Public Class synce1
 
                 ' GetString needs category to be non-null, because only budget is filled
                 ' beforehand.
-                strtr1 = "insert into category1 (category,budget,profile) values('" & SqlText(drmdf.GetString(0)) & "','" & Convert.ToDecimal(drmdf.GetValue(1).ToString) & "','" & SqlText(My.Settings.profile) & "')"
+                strtr1 = "insert into category1 (category,budget,profile) values('" & SqlText(drmdf.GetString(0)) & "','" & savep1.SqlValue(Convert.ToDecimal(drmdf.GetValue(1).ToString)) & "','" & SqlText(My.Settings.profile) & "')"
                 insertdata(strtr1)
             End While
 
@@ -428,7 +427,7 @@ Public Class synce1
 
                 ' acctid is filled above, so GetString does not meet a null there. date1 gets no
                 ' filling and is converted as read.
-                strtr1 = "insert into tbalances1 (acctid,balance,date1,profile,name1,type1) values('" & SqlText(drmdf.GetString(0)) & "','" & Convert.ToDecimal(drmdf.GetValue(1).ToString) & "','" & Convert.ToDateTime(drmdf.GetValue(2)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(3).ToString) & "','" & SqlText(drmdf.GetValue(4).ToString) & "')"
+                strtr1 = "insert into tbalances1 (acctid,balance,date1,profile,name1,type1) values('" & SqlText(drmdf.GetString(0)) & "','" & savep1.SqlValue(Convert.ToDecimal(drmdf.GetValue(1).ToString)) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(2))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(3).ToString) & "','" & SqlText(drmdf.GetValue(4).ToString) & "')"
 
                 insertdata(strtr1)
             End While
@@ -460,7 +459,7 @@ Public Class synce1
             While (drmdf.Read())
 
                 ' name is read with GetString and must be non-null.
-                strtr1 = "insert into tblfam1 (name,relationship,bdate1,profiles1) values('" & SqlText(drmdf.GetString(0)) & "','" & SqlText(drmdf.GetValue(1).ToString) & "','" & Convert.ToDateTime(drmdf.GetValue(2)) & "','" & SqlText(My.Settings.profile) & "')"
+                strtr1 = "insert into tblfam1 (name,relationship,bdate1,profiles1) values('" & SqlText(drmdf.GetString(0)) & "','" & SqlText(drmdf.GetValue(1).ToString) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(2))) & "','" & SqlText(My.Settings.profile) & "')"
                 insertdata(strtr1)
             End While
 
@@ -523,7 +522,7 @@ Public Class synce1
 
                 ' This assignment replaces the string built just above, so only the securities1
                 ' insert is sent. The source id is written explicitly rather than generated.
-                strtr1 = "Insert into securities1(id,sec1,buy1,bcom1,sale1,scom1,buydate1,saledate1,comments,qty,profile) values('" & drmdf.GetInt32(0) & "','" & SqlText(drmdf.GetValue(1).ToString()) & "','" & Convert.ToDouble(drmdf.GetValue(2)) & "','" & Convert.ToDouble(drmdf.GetValue(3)) & "','" & Convert.ToDouble(drmdf.GetValue(4)) & "','" & Convert.ToDouble(drmdf.GetValue(5)) & "','" & Convert.ToDateTime(drmdf.GetValue(6)) & "','" & Convert.ToDateTime(drmdf.GetValue(7)) & "','" & SqlText(drmdf.GetValue(8).ToString()) & "','" & Convert.ToInt32(drmdf.GetValue(9)) & "','" & SqlText(My.Settings.profile) & "')"
+                strtr1 = "Insert into securities1(id,sec1,buy1,bcom1,sale1,scom1,buydate1,saledate1,comments,qty,profile) values('" & drmdf.GetInt32(0) & "','" & SqlText(drmdf.GetValue(1).ToString()) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(2))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(3))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(4))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(5))) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(6))) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(7))) & "','" & SqlText(drmdf.GetValue(8).ToString()) & "','" & Convert.ToInt32(drmdf.GetValue(9)) & "','" & SqlText(My.Settings.profile) & "')"
 
                 insertdata(strtr1)
             End While
@@ -659,7 +658,7 @@ Public Class synce1
 
             While (drmdf.Read())
 
-                strtr1 = "Insert into friendstr1(payee,date,amount,credit1,profiles1,description) values('" & SqlText(drmdf.GetString(0)) & "','" & Convert.ToDateTime(drmdf.GetValue(1)) & "','" & Convert.ToDouble(drmdf.GetValue(2)) & "','" & Convert.ToDouble(drmdf.GetValue(3)) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(4).ToString) & "')"
+                strtr1 = "Insert into friendstr1(payee,date,amount,credit1,profiles1,description) values('" & SqlText(drmdf.GetString(0)) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(1))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(2))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(3))) & "','" & SqlText(My.Settings.profile) & "','" & SqlText(drmdf.GetValue(4).ToString) & "')"
                 insertdata(strtr1)
 
             End While
@@ -731,7 +730,7 @@ Public Class synce1
 
             While (drmdf.Read())
 
-                strtr1 = "insert into tblassetstr1(assetname1,payee,date,amount,credit1,profiles1) values('" & SqlText(drmdf.GetValue(0).ToString) & "','" & SqlText(drmdf.GetValue(1).ToString) & "','" & Convert.ToDateTime(drmdf.GetValue(2)) & "','" & Convert.ToDouble(drmdf.GetValue(3)) & "','" & Convert.ToDouble(drmdf.GetValue(4)) & "','" & SqlText(My.Settings.profile) & "')"
+                strtr1 = "insert into tblassetstr1(assetname1,payee,date,amount,credit1,profiles1) values('" & SqlText(drmdf.GetValue(0).ToString) & "','" & SqlText(drmdf.GetValue(1).ToString) & "','" & savep1.SqlValue(Convert.ToDateTime(drmdf.GetValue(2))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(3))) & "','" & savep1.SqlValue(Convert.ToDouble(drmdf.GetValue(4))) & "','" & SqlText(My.Settings.profile) & "')"
                 insertdata(strtr1)
 
             End While

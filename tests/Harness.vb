@@ -19,6 +19,7 @@ Public Class Harness
         timer1.Start()
         Dim passed As Integer = 0, failed As Integer = 0
         Dim filter As String = If(args.Length > 0, args(0), "")
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         For Each t As Type In GetType(Harness).Assembly.GetTypes().Where(Function(x) x.IsPublic AndAlso x.IsClass).OrderBy(Function(x) x.Name)
             For Each m As MethodInfo In t.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Where(Function(x) x.Name.StartsWith("Test")).OrderBy(Function(x) x.Name)
                 Dim name As String = t.Name & "." & m.Name
@@ -28,6 +29,7 @@ Public Class Harness
                     Messages.Clear()
                     Answers.Clear()
                     Typed.Clear()
+                    Threading.Thread.CurrentThread.CurrentCulture = culture
                     m.Invoke(Activator.CreateInstance(t), Nothing)
                     passed += 1
                     Console.WriteLine("PASS " & name)

@@ -112,6 +112,24 @@ Public Class ProfilesTests
         Harness.Same(before, Working(), "same data back")
     End Sub
 
+    Public Sub TestSaveAndExportCopyEveryRowInADayFirstCommaCulture()
+        calnevel.My.MySettings.Default.profile = "anna"
+        EnterWorkingData()
+        Exec(T11, "insert into tr1 (payee,date,amount,credit1,fitid,date1) values ('Bus','2014-01-06',2.5,0,'F2',NULL)")
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim m As New calnevel.MDIParent1
+        m.SaveToolStripMenuItem.PerformClick()
+        Harness.Check(Harness.Messages.Last().Contains("Profile saved"), "saved, the row with no date1 too")
+        Dim trSql As String = "select payee,date,amount from tr1", balanceSql As String = "select name1,balance,date1 from tbalances1"
+        Dim source As String = Rows(T11, trSql) & "#" & Rows(T11, balanceSql)
+        Harness.Same(source, Rows(T12, trSql) & "#" & Rows(T12, balanceSql), "saved as in Test11")
+        Exec(T12, "delete from tr1", "delete from tbalances1")
+        m.Show()
+        m.ExportForMobileEditionToolStripMenuItem.PerformClick()
+        calnevel.My.MyProject.Forms.backupsync1.Button1.PerformClick()
+        Harness.Same(source, Rows(T12, trSql) & "#" & Rows(T12, balanceSql), "exported as in Test11")
+    End Sub
+
     Public Sub TestMergeMultipliesAmountsByFactorAndKeepsData()
         calnevel.My.MySettings.Default.profile = "anna"
         Exec(T12, "insert into tblprofilesall1 (profiles1,password) values ('anna','pw'),('ben','pw2')",

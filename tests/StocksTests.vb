@@ -97,6 +97,12 @@ Public Class StocksTests
         Harness.Same(10, g.Rows(0).Cells(2).Value, "quantity of the unsold lot")
         Harness.Same(150.0F, g.Rows(0).Cells(3).Value, "present value")
         Harness.Same(1500.0F, g.Rows(0).Cells(4).Value, "net present value")
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        f.TextBox1.Text = "150,5"
+        f.Button1.PerformClick()
+        Dim t As DataTable = Sql("select date1,eod1 from secdata1 where sec1='INFY'")
+        Harness.Same(Now.Date, t.Rows(0)(0), "dated today in a day-first culture")
+        Harness.Same(150.5D, t.Rows(0)(1), "a comma-decimal value")
     End Sub
 
     Public Sub TestLoadtbl1TakesLatestValueByNameOrCode()
