@@ -76,12 +76,14 @@ Public Class calcallbal1
             acctid1 = dr.GetValue(0).ToString()
             
             ' Starting the day after the stored date keeps transactions already counted in the
-            ' balance from being added again.
-            calc1(dr.GetDateTime(2).AddDays(1), Now())
+            ' balance from being added again. Counting ends with yesterday, and the balance is dated
+            ' yesterday (a later stored date stays), so a transaction dated today that is entered
+            ' later is still counted.
+            calc1(dr.GetDateTime(2).AddDays(1), Now().Date.AddSeconds(-1))
             ' Example: stored 100 plus credits 50 minus spending 20 gives 130.
             nbal = Convert.ToDouble(dr.GetValue(1).ToString()) + tcredit1 - texpense1
             query = "update tbalances1 set balance=@p0,date1=@p1 where name1=@p2"
-            insertdata1(query, CStr(nbal), CStr(Now().Date), dr.GetValue(0).ToString())
+            insertdata1(query, CStr(nbal), CStr(If(dr.GetDateTime(2) > Now().Date.AddDays(-1), dr.GetDateTime(2), Now().Date.AddDays(-1))), dr.GetValue(0).ToString())
             
         End While
         dr.Close()

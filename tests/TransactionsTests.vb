@@ -122,7 +122,8 @@ Public Class TransactionsTests
     End Sub
 
     Public Sub TestUpdateacctsCountsOnlyLaterTransactionsOfEachAccountOnce()
-        Harness.Exec("insert into tbalances1 (name1,balance,date1) values('A',100,'2014-01-01'),('B',100,'2014-01-01')")
+        Harness.Exec("insert into tbalances1 (name1,balance,date1) values('A',100,'2014-01-01'),('B',100,'2014-01-01'),('C',100,current_date)")
+        AddTr("Tea", "C", Now.Date, 3, 0)
         AddTr("Old", "A", #1/1/2014#, 5, 0)
         AddTr("Salary", "A", #2/1/2014#, 0, 50)
         AddTr("Safeway", "A", #2/2/2014#, 20, 0)
@@ -130,10 +131,16 @@ Public Class TransactionsTests
         Harness.Exec("insert into tr1 (payee,accounts1,date,credit1,fitid) values('Salary','B','2014-02-01',30,'B1')")
         Dim cb1 As New calcallbal1
         cb1.updateaccts()
-        Harness.Same("130|130", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "stored plus later credits minus later spending")
-        Harness.Same(Now.Date, CDate(Rows("select date1 from tbalances1 where name1='A'")), "balance dated today")
+        Harness.Same("130|130|100", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "stored plus later credits minus later spending")
+        Harness.Same(Now.Date.AddDays(-1), CDate(Rows("select date1 from tbalances1 where name1='A'")), "balance dated yesterday")
+        AddTr("Cafe", "A", Now.Date, 10, 0)
         cb1.updateaccts()
-        Harness.Same("130|130", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "not counted twice")
+        Harness.Same("130|130|100", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "not counted twice, today not yet")
+        ' A day later, for the program: every date one day back.
+        Harness.Exec("update tr1 set date=date-interval '1 day'")
+        Harness.Exec("update tbalances1 set date1=date1-interval '1 day'")
+        cb1.updateaccts()
+        Harness.Same("120|130|100", Rows("select balance from tbalances1 order by name1").Replace(";", "|"), "yesterday's transaction counted, a balance dated that day kept")
     End Sub
 
     Public Sub TestCategoryAddedAndDeleted()
