@@ -64,6 +64,8 @@ Public Class calcallbal1
         Dim dr As System.Data.SqlServerCe.SqlCeDataReader
         Dim nbal As Double
         Dim query As String
+        ' Read once, so every account is counted through the same day even across midnight.
+        Dim yesterday As Date = Now().Date.AddDays(-1)
 
         cn.ConnectionString = My.Settings.Test11ConnectionString
         cn.Open()
@@ -79,11 +81,11 @@ Public Class calcallbal1
             ' balance from being added again. Counting ends with yesterday, and the balance is dated
             ' yesterday (a later stored date stays), so a transaction dated today that is entered
             ' later is still counted.
-            calc1(dr.GetDateTime(2).AddDays(1), Now().Date.AddSeconds(-1))
+            calc1(dr.GetDateTime(2).AddDays(1), yesterday.AddDays(1).AddSeconds(-1))
             ' Example: stored 100 plus credits 50 minus spending 20 gives 130.
             nbal = Convert.ToDouble(dr.GetValue(1).ToString()) + tcredit1 - texpense1
             query = "update tbalances1 set balance=@p0,date1=@p1 where name1=@p2"
-            insertdata1(query, CStr(nbal), CStr(If(dr.GetDateTime(2) > Now().Date.AddDays(-1), dr.GetDateTime(2), Now().Date.AddDays(-1))), dr.GetValue(0).ToString())
+            insertdata1(query, CStr(nbal), CStr(If(dr.GetDateTime(2) > yesterday, dr.GetDateTime(2), yesterday)), dr.GetValue(0).ToString())
             
         End While
         dr.Close()
